@@ -10,10 +10,9 @@ Partial Public Class FormGame
     Private Sub PictureBoxField921_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField921.Paint
         ' With the option off, the handler draws nothing and the cell shows only its image.
         If script.MiniUnitInfoOn Then
-            With script
                 ' FieldState, Energy and Ammo must all use the same index pair, or the bars show
                 ' another cell's values. Each copy of this handler differs only in that pair.
-                Select Case .FieldState(30, 20)
+                Select Case script.FieldState(30, 20)
                     ' Only these unit and tower types get bars. Any other value, including an
                     ' empty cell, matches no case and draws nothing.
                     Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
@@ -23,18 +22,18 @@ Partial Public Class FormGame
                         ' edge. It covers only the energy row (y side - 8 to side - 6). With side
                         ' 32 that is y 24 to 26; y 27 is a gap, the ammo row is y 28 to 30, and y
                         ' 31 stays clear. Sides below 8 push the bars above the top edge.
-                        Dim MaxRectangle As New Rectangle(1, .FieldSideLength - 8, .FieldSideLength - 2, 3)
+                        Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                         ' The width scales Energy against 200 over side - 2 pixels. VB "/" divides
                         ' in floating point, so this does not truncate; "\" would give 0 for any
                         ' Energy below 200. Example: Energy 100, side 32 gives 100 / 200 * 30 = 15
                         ' pixels. Values above 200 draw wider than the maroon strip.
-                        Dim NowEnergyRectangle As New Rectangle(1, .FieldSideLength - 8, CInt(.Energy(30, 20) / 200 * (.FieldSideLength - 2)), 3)
+                        Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(30, 20) / 200 * (script.FieldSideLength - 2)), 3)
                         ' The width scales Ammo against 8 on its own row, 4 pixels from the
                         ' bottom. CInt rounds halves to even. Example: Ammo 3, side 32 gives 3 / 8
                         ' * 30 = 11.25, so 11 pixels. Ammo 1, side 22 gives 2.5, so 2. There is no
                         ' maroon backing under this row, so the cell image shows beside a short
                         ' ammo bar.
-                        Dim NowAmmoRectangle As New Rectangle(1, .FieldSideLength - 4, CInt(.Ammo(30, 20) / 8 * (.FieldSideLength - 2)), 3)
+                        Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(30, 20) / 8 * (script.FieldSideLength - 2)), 3)
                         ' The base must be filled before the lime bar. Swapping the order would
                         ' paint maroon over the energy level.
                         e.Graphics.FillRectangle(Brushes.Maroon, MaxRectangle)
@@ -45,7 +44,6 @@ Partial Public Class FormGame
                         ' rectangles, so its place in the order does not matter.
                         e.Graphics.FillRectangle(Brushes.Yellow, NowAmmoRectangle)
                 End Select
-            End With
         End If
     End Sub
 
@@ -55,19 +53,17 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField922_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField922.Paint
         If script.MiniUnitInfoOn Then
-            With script
-                Select Case .FieldState(30, 21)
+                Select Case script.FieldState(30, 21)
                     Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
                         UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
                         UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
-                        Dim MaxRectangle As New Rectangle(1, .FieldSideLength - 8, .FieldSideLength - 2, 3)
-                        Dim NowEnergyRectangle As New Rectangle(1, .FieldSideLength - 8, CInt(.Energy(30, 21) / 200 * (.FieldSideLength - 2)), 3)
-                        Dim NowAmmoRectangle As New Rectangle(1, .FieldSideLength - 4, CInt(.Ammo(30, 21) / 8 * (.FieldSideLength - 2)), 3)
+                        Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
+                        Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(30, 21) / 200 * (script.FieldSideLength - 2)), 3)
+                        Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(30, 21) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, MaxRectangle)
                         e.Graphics.FillRectangle(Brushes.Lime, NowEnergyRectangle)
                         e.Graphics.FillRectangle(Brushes.Yellow, NowAmmoRectangle)
                 End Select
-            End With
         End If
     End Sub
 
@@ -76,19 +72,17 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField923_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField923.Paint
         If script.MiniUnitInfoOn Then
-            With script
-                Select Case .FieldState(30, 22)
+                Select Case script.FieldState(30, 22)
                     Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
                         UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
                         UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
-                        Dim MaxRectangle As New Rectangle(1, .FieldSideLength - 8, .FieldSideLength - 2, 3)
-                        Dim NowEnergyRectangle As New Rectangle(1, .FieldSideLength - 8, CInt(.Energy(30, 22) / 200 * (.FieldSideLength - 2)), 3)
-                        Dim NowAmmoRectangle As New Rectangle(1, .FieldSideLength - 4, CInt(.Ammo(30, 22) / 8 * (.FieldSideLength - 2)), 3)
+                        Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
+                        Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(30, 22) / 200 * (script.FieldSideLength - 2)), 3)
+                        Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(30, 22) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, MaxRectangle)
                         e.Graphics.FillRectangle(Brushes.Lime, NowEnergyRectangle)
                         e.Graphics.FillRectangle(Brushes.Yellow, NowAmmoRectangle)
                 End Select
-            End With
         End If
     End Sub
 
@@ -97,19 +91,17 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField924_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField924.Paint
         If script.MiniUnitInfoOn Then
-            With script
-                Select Case .FieldState(30, 23)
+                Select Case script.FieldState(30, 23)
                     Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
                         UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
                         UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
-                        Dim MaxRectangle As New Rectangle(1, .FieldSideLength - 8, .FieldSideLength - 2, 3)
-                        Dim NowEnergyRectangle As New Rectangle(1, .FieldSideLength - 8, CInt(.Energy(30, 23) / 200 * (.FieldSideLength - 2)), 3)
-                        Dim NowAmmoRectangle As New Rectangle(1, .FieldSideLength - 4, CInt(.Ammo(30, 23) / 8 * (.FieldSideLength - 2)), 3)
+                        Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
+                        Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(30, 23) / 200 * (script.FieldSideLength - 2)), 3)
+                        Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(30, 23) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, MaxRectangle)
                         e.Graphics.FillRectangle(Brushes.Lime, NowEnergyRectangle)
                         e.Graphics.FillRectangle(Brushes.Yellow, NowAmmoRectangle)
                 End Select
-            End With
         End If
     End Sub
 
@@ -118,19 +110,17 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField925_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField925.Paint
         If script.MiniUnitInfoOn Then
-            With script
-                Select Case .FieldState(30, 24)
+                Select Case script.FieldState(30, 24)
                     Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
                         UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
                         UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
-                        Dim MaxRectangle As New Rectangle(1, .FieldSideLength - 8, .FieldSideLength - 2, 3)
-                        Dim NowEnergyRectangle As New Rectangle(1, .FieldSideLength - 8, CInt(.Energy(30, 24) / 200 * (.FieldSideLength - 2)), 3)
-                        Dim NowAmmoRectangle As New Rectangle(1, .FieldSideLength - 4, CInt(.Ammo(30, 24) / 8 * (.FieldSideLength - 2)), 3)
+                        Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
+                        Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(30, 24) / 200 * (script.FieldSideLength - 2)), 3)
+                        Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(30, 24) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, MaxRectangle)
                         e.Graphics.FillRectangle(Brushes.Lime, NowEnergyRectangle)
                         e.Graphics.FillRectangle(Brushes.Yellow, NowAmmoRectangle)
                 End Select
-            End With
         End If
     End Sub
 
@@ -139,19 +129,17 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField926_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField926.Paint
         If script.MiniUnitInfoOn Then
-            With script
-                Select Case .FieldState(30, 25)
+                Select Case script.FieldState(30, 25)
                     Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
                         UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
                         UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
-                        Dim MaxRectangle As New Rectangle(1, .FieldSideLength - 8, .FieldSideLength - 2, 3)
-                        Dim NowEnergyRectangle As New Rectangle(1, .FieldSideLength - 8, CInt(.Energy(30, 25) / 200 * (.FieldSideLength - 2)), 3)
-                        Dim NowAmmoRectangle As New Rectangle(1, .FieldSideLength - 4, CInt(.Ammo(30, 25) / 8 * (.FieldSideLength - 2)), 3)
+                        Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
+                        Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(30, 25) / 200 * (script.FieldSideLength - 2)), 3)
+                        Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(30, 25) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, MaxRectangle)
                         e.Graphics.FillRectangle(Brushes.Lime, NowEnergyRectangle)
                         e.Graphics.FillRectangle(Brushes.Yellow, NowAmmoRectangle)
                 End Select
-            End With
         End If
     End Sub
 
@@ -160,19 +148,17 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField927_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField927.Paint
         If script.MiniUnitInfoOn Then
-            With script
-                Select Case .FieldState(30, 26)
+                Select Case script.FieldState(30, 26)
                     Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
                         UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
                         UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
-                        Dim MaxRectangle As New Rectangle(1, .FieldSideLength - 8, .FieldSideLength - 2, 3)
-                        Dim NowEnergyRectangle As New Rectangle(1, .FieldSideLength - 8, CInt(.Energy(30, 26) / 200 * (.FieldSideLength - 2)), 3)
-                        Dim NowAmmoRectangle As New Rectangle(1, .FieldSideLength - 4, CInt(.Ammo(30, 26) / 8 * (.FieldSideLength - 2)), 3)
+                        Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
+                        Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(30, 26) / 200 * (script.FieldSideLength - 2)), 3)
+                        Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(30, 26) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, MaxRectangle)
                         e.Graphics.FillRectangle(Brushes.Lime, NowEnergyRectangle)
                         e.Graphics.FillRectangle(Brushes.Yellow, NowAmmoRectangle)
                 End Select
-            End With
         End If
     End Sub
 
@@ -181,19 +167,17 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField928_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField928.Paint
         If script.MiniUnitInfoOn Then
-            With script
-                Select Case .FieldState(30, 27)
+                Select Case script.FieldState(30, 27)
                     Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
                         UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
                         UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
-                        Dim MaxRectangle As New Rectangle(1, .FieldSideLength - 8, .FieldSideLength - 2, 3)
-                        Dim NowEnergyRectangle As New Rectangle(1, .FieldSideLength - 8, CInt(.Energy(30, 27) / 200 * (.FieldSideLength - 2)), 3)
-                        Dim NowAmmoRectangle As New Rectangle(1, .FieldSideLength - 4, CInt(.Ammo(30, 27) / 8 * (.FieldSideLength - 2)), 3)
+                        Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
+                        Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(30, 27) / 200 * (script.FieldSideLength - 2)), 3)
+                        Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(30, 27) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, MaxRectangle)
                         e.Graphics.FillRectangle(Brushes.Lime, NowEnergyRectangle)
                         e.Graphics.FillRectangle(Brushes.Yellow, NowAmmoRectangle)
                 End Select
-            End With
         End If
     End Sub
 
@@ -202,19 +186,17 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField929_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField929.Paint
         If script.MiniUnitInfoOn Then
-            With script
-                Select Case .FieldState(30, 28)
+                Select Case script.FieldState(30, 28)
                     Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
                         UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
                         UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
-                        Dim MaxRectangle As New Rectangle(1, .FieldSideLength - 8, .FieldSideLength - 2, 3)
-                        Dim NowEnergyRectangle As New Rectangle(1, .FieldSideLength - 8, CInt(.Energy(30, 28) / 200 * (.FieldSideLength - 2)), 3)
-                        Dim NowAmmoRectangle As New Rectangle(1, .FieldSideLength - 4, CInt(.Ammo(30, 28) / 8 * (.FieldSideLength - 2)), 3)
+                        Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
+                        Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(30, 28) / 200 * (script.FieldSideLength - 2)), 3)
+                        Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(30, 28) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, MaxRectangle)
                         e.Graphics.FillRectangle(Brushes.Lime, NowEnergyRectangle)
                         e.Graphics.FillRectangle(Brushes.Yellow, NowAmmoRectangle)
                 End Select
-            End With
         End If
     End Sub
 
@@ -223,19 +205,17 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField930_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField930.Paint
         If script.MiniUnitInfoOn Then
-            With script
-                Select Case .FieldState(30, 29)
+                Select Case script.FieldState(30, 29)
                     Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
                         UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
                         UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
-                        Dim MaxRectangle As New Rectangle(1, .FieldSideLength - 8, .FieldSideLength - 2, 3)
-                        Dim NowEnergyRectangle As New Rectangle(1, .FieldSideLength - 8, CInt(.Energy(30, 29) / 200 * (.FieldSideLength - 2)), 3)
-                        Dim NowAmmoRectangle As New Rectangle(1, .FieldSideLength - 4, CInt(.Ammo(30, 29) / 8 * (.FieldSideLength - 2)), 3)
+                        Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
+                        Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(30, 29) / 200 * (script.FieldSideLength - 2)), 3)
+                        Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(30, 29) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, MaxRectangle)
                         e.Graphics.FillRectangle(Brushes.Lime, NowEnergyRectangle)
                         e.Graphics.FillRectangle(Brushes.Yellow, NowAmmoRectangle)
                 End Select
-            End With
         End If
     End Sub
 
@@ -245,19 +225,17 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField931_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField931.Paint
         If script.MiniUnitInfoOn Then
-            With script
-                Select Case .FieldState(31, 0)
+                Select Case script.FieldState(31, 0)
                     Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
                         UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
                         UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
-                        Dim MaxRectangle As New Rectangle(1, .FieldSideLength - 8, .FieldSideLength - 2, 3)
-                        Dim NowEnergyRectangle As New Rectangle(1, .FieldSideLength - 8, CInt(.Energy(31, 0) / 200 * (.FieldSideLength - 2)), 3)
-                        Dim NowAmmoRectangle As New Rectangle(1, .FieldSideLength - 4, CInt(.Ammo(31, 0) / 8 * (.FieldSideLength - 2)), 3)
+                        Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
+                        Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(31, 0) / 200 * (script.FieldSideLength - 2)), 3)
+                        Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(31, 0) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, MaxRectangle)
                         e.Graphics.FillRectangle(Brushes.Lime, NowEnergyRectangle)
                         e.Graphics.FillRectangle(Brushes.Yellow, NowAmmoRectangle)
                 End Select
-            End With
         End If
     End Sub
 
@@ -266,19 +244,17 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField932_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField932.Paint
         If script.MiniUnitInfoOn Then
-            With script
-                Select Case .FieldState(31, 1)
+                Select Case script.FieldState(31, 1)
                     Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
                         UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
                         UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
-                        Dim MaxRectangle As New Rectangle(1, .FieldSideLength - 8, .FieldSideLength - 2, 3)
-                        Dim NowEnergyRectangle As New Rectangle(1, .FieldSideLength - 8, CInt(.Energy(31, 1) / 200 * (.FieldSideLength - 2)), 3)
-                        Dim NowAmmoRectangle As New Rectangle(1, .FieldSideLength - 4, CInt(.Ammo(31, 1) / 8 * (.FieldSideLength - 2)), 3)
+                        Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
+                        Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(31, 1) / 200 * (script.FieldSideLength - 2)), 3)
+                        Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(31, 1) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, MaxRectangle)
                         e.Graphics.FillRectangle(Brushes.Lime, NowEnergyRectangle)
                         e.Graphics.FillRectangle(Brushes.Yellow, NowAmmoRectangle)
                 End Select
-            End With
         End If
     End Sub
 
@@ -287,19 +263,17 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField933_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField933.Paint
         If script.MiniUnitInfoOn Then
-            With script
-                Select Case .FieldState(31, 2)
+                Select Case script.FieldState(31, 2)
                     Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
                         UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
                         UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
-                        Dim MaxRectangle As New Rectangle(1, .FieldSideLength - 8, .FieldSideLength - 2, 3)
-                        Dim NowEnergyRectangle As New Rectangle(1, .FieldSideLength - 8, CInt(.Energy(31, 2) / 200 * (.FieldSideLength - 2)), 3)
-                        Dim NowAmmoRectangle As New Rectangle(1, .FieldSideLength - 4, CInt(.Ammo(31, 2) / 8 * (.FieldSideLength - 2)), 3)
+                        Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
+                        Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(31, 2) / 200 * (script.FieldSideLength - 2)), 3)
+                        Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(31, 2) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, MaxRectangle)
                         e.Graphics.FillRectangle(Brushes.Lime, NowEnergyRectangle)
                         e.Graphics.FillRectangle(Brushes.Yellow, NowAmmoRectangle)
                 End Select
-            End With
         End If
     End Sub
 
@@ -308,19 +282,17 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField934_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField934.Paint
         If script.MiniUnitInfoOn Then
-            With script
-                Select Case .FieldState(31, 3)
+                Select Case script.FieldState(31, 3)
                     Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
                         UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
                         UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
-                        Dim MaxRectangle As New Rectangle(1, .FieldSideLength - 8, .FieldSideLength - 2, 3)
-                        Dim NowEnergyRectangle As New Rectangle(1, .FieldSideLength - 8, CInt(.Energy(31, 3) / 200 * (.FieldSideLength - 2)), 3)
-                        Dim NowAmmoRectangle As New Rectangle(1, .FieldSideLength - 4, CInt(.Ammo(31, 3) / 8 * (.FieldSideLength - 2)), 3)
+                        Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
+                        Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(31, 3) / 200 * (script.FieldSideLength - 2)), 3)
+                        Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(31, 3) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, MaxRectangle)
                         e.Graphics.FillRectangle(Brushes.Lime, NowEnergyRectangle)
                         e.Graphics.FillRectangle(Brushes.Yellow, NowAmmoRectangle)
                 End Select
-            End With
         End If
     End Sub
 
@@ -329,19 +301,17 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField935_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField935.Paint
         If script.MiniUnitInfoOn Then
-            With script
-                Select Case .FieldState(31, 4)
+                Select Case script.FieldState(31, 4)
                     Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
                         UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
                         UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
-                        Dim MaxRectangle As New Rectangle(1, .FieldSideLength - 8, .FieldSideLength - 2, 3)
-                        Dim NowEnergyRectangle As New Rectangle(1, .FieldSideLength - 8, CInt(.Energy(31, 4) / 200 * (.FieldSideLength - 2)), 3)
-                        Dim NowAmmoRectangle As New Rectangle(1, .FieldSideLength - 4, CInt(.Ammo(31, 4) / 8 * (.FieldSideLength - 2)), 3)
+                        Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
+                        Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(31, 4) / 200 * (script.FieldSideLength - 2)), 3)
+                        Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(31, 4) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, MaxRectangle)
                         e.Graphics.FillRectangle(Brushes.Lime, NowEnergyRectangle)
                         e.Graphics.FillRectangle(Brushes.Yellow, NowAmmoRectangle)
                 End Select
-            End With
         End If
     End Sub
 
@@ -350,19 +320,17 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField936_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField936.Paint
         If script.MiniUnitInfoOn Then
-            With script
-                Select Case .FieldState(31, 5)
+                Select Case script.FieldState(31, 5)
                     Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
                         UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
                         UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
-                        Dim MaxRectangle As New Rectangle(1, .FieldSideLength - 8, .FieldSideLength - 2, 3)
-                        Dim NowEnergyRectangle As New Rectangle(1, .FieldSideLength - 8, CInt(.Energy(31, 5) / 200 * (.FieldSideLength - 2)), 3)
-                        Dim NowAmmoRectangle As New Rectangle(1, .FieldSideLength - 4, CInt(.Ammo(31, 5) / 8 * (.FieldSideLength - 2)), 3)
+                        Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
+                        Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(31, 5) / 200 * (script.FieldSideLength - 2)), 3)
+                        Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(31, 5) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, MaxRectangle)
                         e.Graphics.FillRectangle(Brushes.Lime, NowEnergyRectangle)
                         e.Graphics.FillRectangle(Brushes.Yellow, NowAmmoRectangle)
                 End Select
-            End With
         End If
     End Sub
 
@@ -371,19 +339,17 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField937_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField937.Paint
         If script.MiniUnitInfoOn Then
-            With script
-                Select Case .FieldState(31, 6)
+                Select Case script.FieldState(31, 6)
                     Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
                         UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
                         UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
-                        Dim MaxRectangle As New Rectangle(1, .FieldSideLength - 8, .FieldSideLength - 2, 3)
-                        Dim NowEnergyRectangle As New Rectangle(1, .FieldSideLength - 8, CInt(.Energy(31, 6) / 200 * (.FieldSideLength - 2)), 3)
-                        Dim NowAmmoRectangle As New Rectangle(1, .FieldSideLength - 4, CInt(.Ammo(31, 6) / 8 * (.FieldSideLength - 2)), 3)
+                        Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
+                        Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(31, 6) / 200 * (script.FieldSideLength - 2)), 3)
+                        Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(31, 6) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, MaxRectangle)
                         e.Graphics.FillRectangle(Brushes.Lime, NowEnergyRectangle)
                         e.Graphics.FillRectangle(Brushes.Yellow, NowAmmoRectangle)
                 End Select
-            End With
         End If
     End Sub
 
@@ -392,19 +358,17 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField938_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField938.Paint
         If script.MiniUnitInfoOn Then
-            With script
-                Select Case .FieldState(31, 7)
+                Select Case script.FieldState(31, 7)
                     Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
                         UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
                         UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
-                        Dim MaxRectangle As New Rectangle(1, .FieldSideLength - 8, .FieldSideLength - 2, 3)
-                        Dim NowEnergyRectangle As New Rectangle(1, .FieldSideLength - 8, CInt(.Energy(31, 7) / 200 * (.FieldSideLength - 2)), 3)
-                        Dim NowAmmoRectangle As New Rectangle(1, .FieldSideLength - 4, CInt(.Ammo(31, 7) / 8 * (.FieldSideLength - 2)), 3)
+                        Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
+                        Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(31, 7) / 200 * (script.FieldSideLength - 2)), 3)
+                        Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(31, 7) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, MaxRectangle)
                         e.Graphics.FillRectangle(Brushes.Lime, NowEnergyRectangle)
                         e.Graphics.FillRectangle(Brushes.Yellow, NowAmmoRectangle)
                 End Select
-            End With
         End If
     End Sub
 
@@ -413,19 +377,17 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField939_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField939.Paint
         If script.MiniUnitInfoOn Then
-            With script
-                Select Case .FieldState(31, 8)
+                Select Case script.FieldState(31, 8)
                     Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
                         UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
                         UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
-                        Dim MaxRectangle As New Rectangle(1, .FieldSideLength - 8, .FieldSideLength - 2, 3)
-                        Dim NowEnergyRectangle As New Rectangle(1, .FieldSideLength - 8, CInt(.Energy(31, 8) / 200 * (.FieldSideLength - 2)), 3)
-                        Dim NowAmmoRectangle As New Rectangle(1, .FieldSideLength - 4, CInt(.Ammo(31, 8) / 8 * (.FieldSideLength - 2)), 3)
+                        Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
+                        Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(31, 8) / 200 * (script.FieldSideLength - 2)), 3)
+                        Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(31, 8) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, MaxRectangle)
                         e.Graphics.FillRectangle(Brushes.Lime, NowEnergyRectangle)
                         e.Graphics.FillRectangle(Brushes.Yellow, NowAmmoRectangle)
                 End Select
-            End With
         End If
     End Sub
 
@@ -434,19 +396,17 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField940_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField940.Paint
         If script.MiniUnitInfoOn Then
-            With script
-                Select Case .FieldState(31, 9)
+                Select Case script.FieldState(31, 9)
                     Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
                         UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
                         UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
-                        Dim MaxRectangle As New Rectangle(1, .FieldSideLength - 8, .FieldSideLength - 2, 3)
-                        Dim NowEnergyRectangle As New Rectangle(1, .FieldSideLength - 8, CInt(.Energy(31, 9) / 200 * (.FieldSideLength - 2)), 3)
-                        Dim NowAmmoRectangle As New Rectangle(1, .FieldSideLength - 4, CInt(.Ammo(31, 9) / 8 * (.FieldSideLength - 2)), 3)
+                        Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
+                        Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(31, 9) / 200 * (script.FieldSideLength - 2)), 3)
+                        Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(31, 9) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, MaxRectangle)
                         e.Graphics.FillRectangle(Brushes.Lime, NowEnergyRectangle)
                         e.Graphics.FillRectangle(Brushes.Yellow, NowAmmoRectangle)
                 End Select
-            End With
         End If
     End Sub
 
@@ -455,19 +415,17 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField941_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField941.Paint
         If script.MiniUnitInfoOn Then
-            With script
-                Select Case .FieldState(31, 10)
+                Select Case script.FieldState(31, 10)
                     Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
                         UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
                         UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
-                        Dim MaxRectangle As New Rectangle(1, .FieldSideLength - 8, .FieldSideLength - 2, 3)
-                        Dim NowEnergyRectangle As New Rectangle(1, .FieldSideLength - 8, CInt(.Energy(31, 10) / 200 * (.FieldSideLength - 2)), 3)
-                        Dim NowAmmoRectangle As New Rectangle(1, .FieldSideLength - 4, CInt(.Ammo(31, 10) / 8 * (.FieldSideLength - 2)), 3)
+                        Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
+                        Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(31, 10) / 200 * (script.FieldSideLength - 2)), 3)
+                        Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(31, 10) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, MaxRectangle)
                         e.Graphics.FillRectangle(Brushes.Lime, NowEnergyRectangle)
                         e.Graphics.FillRectangle(Brushes.Yellow, NowAmmoRectangle)
                 End Select
-            End With
         End If
     End Sub
 
@@ -476,19 +434,17 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField942_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField942.Paint
         If script.MiniUnitInfoOn Then
-            With script
-                Select Case .FieldState(31, 11)
+                Select Case script.FieldState(31, 11)
                     Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
                         UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
                         UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
-                        Dim MaxRectangle As New Rectangle(1, .FieldSideLength - 8, .FieldSideLength - 2, 3)
-                        Dim NowEnergyRectangle As New Rectangle(1, .FieldSideLength - 8, CInt(.Energy(31, 11) / 200 * (.FieldSideLength - 2)), 3)
-                        Dim NowAmmoRectangle As New Rectangle(1, .FieldSideLength - 4, CInt(.Ammo(31, 11) / 8 * (.FieldSideLength - 2)), 3)
+                        Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
+                        Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(31, 11) / 200 * (script.FieldSideLength - 2)), 3)
+                        Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(31, 11) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, MaxRectangle)
                         e.Graphics.FillRectangle(Brushes.Lime, NowEnergyRectangle)
                         e.Graphics.FillRectangle(Brushes.Yellow, NowAmmoRectangle)
                 End Select
-            End With
         End If
     End Sub
 

@@ -19,13 +19,12 @@ Partial Public Class FormGame
 
         ' Each member is read through script on every repaint, so the bars always show the values
         ' current at paint time.
-        With script
             ' Nothing here forces a repaint, so switching this option only takes effect once the
             ' box is next redrawn.
-            If .MiniUnitInfoOn Then
+            If script.MiniUnitInfoOn Then
                 ' Any state not listed in the Case below falls through and draws nothing, leaving
                 ' the picture as it is.
-                Select Case .FieldState(32, 4)
+                Select Case script.FieldState(32, 4)
 
                     ' Only these state values get bars. Values such as 0, 3, 6, 9 and 12 to 15 are
                     ' skipped, as is anything above 19.
@@ -36,17 +35,17 @@ Partial Public Class FormGame
                         ' The background spans x = 1 to side - 2, keeping a 1-pixel margin on each
                         ' side. It sits three pixels tall from side - 8. With side 32 it covers
                         ' columns 1 to 30 and rows 24 to 26.
-                        RectangleEnergyBack = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.FieldSideLength - 2), 3)
+                        RectangleEnergyBack = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.FieldSideLength - 2), 3)
                         ' The "/" operator yields a Double, so CInt is needed under Option Strict.
                         ' CInt rounds to the nearest integer, with halves going to the even
                         ' neighbour. Energy 100 with side 32 gives 100 / 200 * 30 = 15 pixels, and
                         ' 200 fills the full 30. Energy 0 gives width 0, which paints nothing.
-                        RectangleEnergy = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.Energy(32, 4) / 200 * (.FieldSideLength - 2)), 3)
+                        RectangleEnergy = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.Energy(32, 4) / 200 * (script.FieldSideLength - 2)), 3)
                         ' The ammo bar starts at side - 4, one pixel below the energy bar's last
                         ' row, which leaves a gap row at side - 5. Ammo 8 fills the width, and
                         ' ammo 3 with side 32 gives 3 / 8 * 30 = 11.25, which rounds to 11. This
                         ' bar has no background strip, so an empty ammo bar leaves no mark.
-                        RectangleAmmo = New Rectangle(1, CInt(.FieldSideLength - 4), CInt(.Ammo(32, 4) / 8 * (.FieldSideLength - 2)), 3)
+                        RectangleAmmo = New Rectangle(1, CInt(script.FieldSideLength - 4), CInt(script.Ammo(32, 4) / 8 * (script.FieldSideLength - 2)), 3)
                         ' Brushes.Maroon and the other Brushes members are shared system brushes,
                         ' so they must not be disposed here.
                         e.Graphics.FillRectangle(Brushes.Maroon, RectangleEnergyBack)
@@ -56,7 +55,6 @@ Partial Public Class FormGame
                         e.Graphics.FillRectangle(Brushes.Yellow, RectangleAmmo)
                 End Select
             End If
-        End With
 
     End Sub
 
@@ -67,24 +65,22 @@ Partial Public Class FormGame
         ByVal sender As Object, ByVal e As PaintEventArgs) _
         Handles PictureBoxField966.Paint
 
-        With script
-            If .MiniUnitInfoOn Then
+            If script.MiniUnitInfoOn Then
                 ' Reads row 5, which matches 966 - 961.
-                Select Case .FieldState(32, 5)
+                Select Case script.FieldState(32, 5)
 
                     Case 1, 2, 4, 5, 7, 8, 10, 11, 16, 17, 18, 19
                         Dim RectangleEnergyBack As Rectangle
                         Dim RectangleEnergy As Rectangle
                         Dim RectangleAmmo As Rectangle
-                        RectangleEnergyBack = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.FieldSideLength - 2), 3)
-                        RectangleEnergy = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.Energy(32, 5) / 200 * (.FieldSideLength - 2)), 3)
-                        RectangleAmmo = New Rectangle(1, CInt(.FieldSideLength - 4), CInt(.Ammo(32, 5) / 8 * (.FieldSideLength - 2)), 3)
+                        RectangleEnergyBack = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.FieldSideLength - 2), 3)
+                        RectangleEnergy = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.Energy(32, 5) / 200 * (script.FieldSideLength - 2)), 3)
+                        RectangleAmmo = New Rectangle(1, CInt(script.FieldSideLength - 4), CInt(script.Ammo(32, 5) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, RectangleEnergyBack)
                         e.Graphics.FillRectangle(Brushes.Lime, RectangleEnergy)
                         e.Graphics.FillRectangle(Brushes.Yellow, RectangleAmmo)
                 End Select
             End If
-        End With
 
     End Sub
 
@@ -95,24 +91,22 @@ Partial Public Class FormGame
         ByVal sender As Object, ByVal e As PaintEventArgs) _
         Handles PictureBoxField967.Paint
 
-        With script
-            If .MiniUnitInfoOn Then
+            If script.MiniUnitInfoOn Then
                 ' Reads row 6, which matches 967 - 961.
-                Select Case .FieldState(32, 6)
+                Select Case script.FieldState(32, 6)
 
                     Case 1, 2, 4, 5, 7, 8, 10, 11, 16, 17, 18, 19
                         Dim RectangleEnergyBack As Rectangle
                         Dim RectangleEnergy As Rectangle
                         Dim RectangleAmmo As Rectangle
-                        RectangleEnergyBack = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.FieldSideLength - 2), 3)
-                        RectangleEnergy = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.Energy(32, 6) / 200 * (.FieldSideLength - 2)), 3)
-                        RectangleAmmo = New Rectangle(1, CInt(.FieldSideLength - 4), CInt(.Ammo(32, 6) / 8 * (.FieldSideLength - 2)), 3)
+                        RectangleEnergyBack = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.FieldSideLength - 2), 3)
+                        RectangleEnergy = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.Energy(32, 6) / 200 * (script.FieldSideLength - 2)), 3)
+                        RectangleAmmo = New Rectangle(1, CInt(script.FieldSideLength - 4), CInt(script.Ammo(32, 6) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, RectangleEnergyBack)
                         e.Graphics.FillRectangle(Brushes.Lime, RectangleEnergy)
                         e.Graphics.FillRectangle(Brushes.Yellow, RectangleAmmo)
                 End Select
             End If
-        End With
 
     End Sub
 
@@ -123,24 +117,22 @@ Partial Public Class FormGame
         ByVal sender As Object, ByVal e As PaintEventArgs) _
         Handles PictureBoxField968.Paint
 
-        With script
-            If .MiniUnitInfoOn Then
+            If script.MiniUnitInfoOn Then
                 ' Reads row 7, which matches 968 - 961.
-                Select Case .FieldState(32, 7)
+                Select Case script.FieldState(32, 7)
 
                     Case 1, 2, 4, 5, 7, 8, 10, 11, 16, 17, 18, 19
                         Dim RectangleEnergyBack As Rectangle
                         Dim RectangleEnergy As Rectangle
                         Dim RectangleAmmo As Rectangle
-                        RectangleEnergyBack = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.FieldSideLength - 2), 3)
-                        RectangleEnergy = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.Energy(32, 7) / 200 * (.FieldSideLength - 2)), 3)
-                        RectangleAmmo = New Rectangle(1, CInt(.FieldSideLength - 4), CInt(.Ammo(32, 7) / 8 * (.FieldSideLength - 2)), 3)
+                        RectangleEnergyBack = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.FieldSideLength - 2), 3)
+                        RectangleEnergy = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.Energy(32, 7) / 200 * (script.FieldSideLength - 2)), 3)
+                        RectangleAmmo = New Rectangle(1, CInt(script.FieldSideLength - 4), CInt(script.Ammo(32, 7) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, RectangleEnergyBack)
                         e.Graphics.FillRectangle(Brushes.Lime, RectangleEnergy)
                         e.Graphics.FillRectangle(Brushes.Yellow, RectangleAmmo)
                 End Select
             End If
-        End With
 
     End Sub
 
@@ -151,24 +143,22 @@ Partial Public Class FormGame
         ByVal sender As Object, ByVal e As PaintEventArgs) _
         Handles PictureBoxField969.Paint
 
-        With script
-            If .MiniUnitInfoOn Then
+            If script.MiniUnitInfoOn Then
                 ' Reads row 8, which matches 969 - 961.
-                Select Case .FieldState(32, 8)
+                Select Case script.FieldState(32, 8)
 
                     Case 1, 2, 4, 5, 7, 8, 10, 11, 16, 17, 18, 19
                         Dim RectangleEnergyBack As Rectangle
                         Dim RectangleEnergy As Rectangle
                         Dim RectangleAmmo As Rectangle
-                        RectangleEnergyBack = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.FieldSideLength - 2), 3)
-                        RectangleEnergy = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.Energy(32, 8) / 200 * (.FieldSideLength - 2)), 3)
-                        RectangleAmmo = New Rectangle(1, CInt(.FieldSideLength - 4), CInt(.Ammo(32, 8) / 8 * (.FieldSideLength - 2)), 3)
+                        RectangleEnergyBack = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.FieldSideLength - 2), 3)
+                        RectangleEnergy = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.Energy(32, 8) / 200 * (script.FieldSideLength - 2)), 3)
+                        RectangleAmmo = New Rectangle(1, CInt(script.FieldSideLength - 4), CInt(script.Ammo(32, 8) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, RectangleEnergyBack)
                         e.Graphics.FillRectangle(Brushes.Lime, RectangleEnergy)
                         e.Graphics.FillRectangle(Brushes.Yellow, RectangleAmmo)
                 End Select
             End If
-        End With
 
     End Sub
 
@@ -179,24 +169,22 @@ Partial Public Class FormGame
         ByVal sender As Object, ByVal e As PaintEventArgs) _
         Handles PictureBoxField970.Paint
 
-        With script
-            If .MiniUnitInfoOn Then
+            If script.MiniUnitInfoOn Then
                 ' Reads row 9, which matches 970 - 961.
-                Select Case .FieldState(32, 9)
+                Select Case script.FieldState(32, 9)
 
                     Case 1, 2, 4, 5, 7, 8, 10, 11, 16, 17, 18, 19
                         Dim RectangleEnergyBack As Rectangle
                         Dim RectangleEnergy As Rectangle
                         Dim RectangleAmmo As Rectangle
-                        RectangleEnergyBack = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.FieldSideLength - 2), 3)
-                        RectangleEnergy = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.Energy(32, 9) / 200 * (.FieldSideLength - 2)), 3)
-                        RectangleAmmo = New Rectangle(1, CInt(.FieldSideLength - 4), CInt(.Ammo(32, 9) / 8 * (.FieldSideLength - 2)), 3)
+                        RectangleEnergyBack = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.FieldSideLength - 2), 3)
+                        RectangleEnergy = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.Energy(32, 9) / 200 * (script.FieldSideLength - 2)), 3)
+                        RectangleAmmo = New Rectangle(1, CInt(script.FieldSideLength - 4), CInt(script.Ammo(32, 9) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, RectangleEnergyBack)
                         e.Graphics.FillRectangle(Brushes.Lime, RectangleEnergy)
                         e.Graphics.FillRectangle(Brushes.Yellow, RectangleAmmo)
                 End Select
             End If
-        End With
 
     End Sub
 
@@ -207,24 +195,22 @@ Partial Public Class FormGame
         ByVal sender As Object, ByVal e As PaintEventArgs) _
         Handles PictureBoxField971.Paint
 
-        With script
-            If .MiniUnitInfoOn Then
+            If script.MiniUnitInfoOn Then
                 ' Reads row 10, which matches 971 - 961.
-                Select Case .FieldState(32, 10)
+                Select Case script.FieldState(32, 10)
 
                     Case 1, 2, 4, 5, 7, 8, 10, 11, 16, 17, 18, 19
                         Dim RectangleEnergyBack As Rectangle
                         Dim RectangleEnergy As Rectangle
                         Dim RectangleAmmo As Rectangle
-                        RectangleEnergyBack = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.FieldSideLength - 2), 3)
-                        RectangleEnergy = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.Energy(32, 10) / 200 * (.FieldSideLength - 2)), 3)
-                        RectangleAmmo = New Rectangle(1, CInt(.FieldSideLength - 4), CInt(.Ammo(32, 10) / 8 * (.FieldSideLength - 2)), 3)
+                        RectangleEnergyBack = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.FieldSideLength - 2), 3)
+                        RectangleEnergy = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.Energy(32, 10) / 200 * (script.FieldSideLength - 2)), 3)
+                        RectangleAmmo = New Rectangle(1, CInt(script.FieldSideLength - 4), CInt(script.Ammo(32, 10) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, RectangleEnergyBack)
                         e.Graphics.FillRectangle(Brushes.Lime, RectangleEnergy)
                         e.Graphics.FillRectangle(Brushes.Yellow, RectangleAmmo)
                 End Select
             End If
-        End With
 
     End Sub
 
@@ -235,24 +221,22 @@ Partial Public Class FormGame
         ByVal sender As Object, ByVal e As PaintEventArgs) _
         Handles PictureBoxField972.Paint
 
-        With script
-            If .MiniUnitInfoOn Then
+            If script.MiniUnitInfoOn Then
                 ' Reads row 11, which matches 972 - 961.
-                Select Case .FieldState(32, 11)
+                Select Case script.FieldState(32, 11)
 
                     Case 1, 2, 4, 5, 7, 8, 10, 11, 16, 17, 18, 19
                         Dim RectangleEnergyBack As Rectangle
                         Dim RectangleEnergy As Rectangle
                         Dim RectangleAmmo As Rectangle
-                        RectangleEnergyBack = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.FieldSideLength - 2), 3)
-                        RectangleEnergy = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.Energy(32, 11) / 200 * (.FieldSideLength - 2)), 3)
-                        RectangleAmmo = New Rectangle(1, CInt(.FieldSideLength - 4), CInt(.Ammo(32, 11) / 8 * (.FieldSideLength - 2)), 3)
+                        RectangleEnergyBack = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.FieldSideLength - 2), 3)
+                        RectangleEnergy = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.Energy(32, 11) / 200 * (script.FieldSideLength - 2)), 3)
+                        RectangleAmmo = New Rectangle(1, CInt(script.FieldSideLength - 4), CInt(script.Ammo(32, 11) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, RectangleEnergyBack)
                         e.Graphics.FillRectangle(Brushes.Lime, RectangleEnergy)
                         e.Graphics.FillRectangle(Brushes.Yellow, RectangleAmmo)
                 End Select
             End If
-        End With
 
     End Sub
 
@@ -263,24 +247,22 @@ Partial Public Class FormGame
         ByVal sender As Object, ByVal e As PaintEventArgs) _
         Handles PictureBoxField973.Paint
 
-        With script
-            If .MiniUnitInfoOn Then
+            If script.MiniUnitInfoOn Then
                 ' Reads row 12, which matches 973 - 961.
-                Select Case .FieldState(32, 12)
+                Select Case script.FieldState(32, 12)
 
                     Case 1, 2, 4, 5, 7, 8, 10, 11, 16, 17, 18, 19
                         Dim RectangleEnergyBack As Rectangle
                         Dim RectangleEnergy As Rectangle
                         Dim RectangleAmmo As Rectangle
-                        RectangleEnergyBack = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.FieldSideLength - 2), 3)
-                        RectangleEnergy = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.Energy(32, 12) / 200 * (.FieldSideLength - 2)), 3)
-                        RectangleAmmo = New Rectangle(1, CInt(.FieldSideLength - 4), CInt(.Ammo(32, 12) / 8 * (.FieldSideLength - 2)), 3)
+                        RectangleEnergyBack = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.FieldSideLength - 2), 3)
+                        RectangleEnergy = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.Energy(32, 12) / 200 * (script.FieldSideLength - 2)), 3)
+                        RectangleAmmo = New Rectangle(1, CInt(script.FieldSideLength - 4), CInt(script.Ammo(32, 12) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, RectangleEnergyBack)
                         e.Graphics.FillRectangle(Brushes.Lime, RectangleEnergy)
                         e.Graphics.FillRectangle(Brushes.Yellow, RectangleAmmo)
                 End Select
             End If
-        End With
 
     End Sub
 
@@ -291,24 +273,22 @@ Partial Public Class FormGame
         ByVal sender As Object, ByVal e As PaintEventArgs) _
         Handles PictureBoxField974.Paint
 
-        With script
-            If .MiniUnitInfoOn Then
+            If script.MiniUnitInfoOn Then
                 ' Reads row 13, which matches 974 - 961.
-                Select Case .FieldState(32, 13)
+                Select Case script.FieldState(32, 13)
 
                     Case 1, 2, 4, 5, 7, 8, 10, 11, 16, 17, 18, 19
                         Dim RectangleEnergyBack As Rectangle
                         Dim RectangleEnergy As Rectangle
                         Dim RectangleAmmo As Rectangle
-                        RectangleEnergyBack = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.FieldSideLength - 2), 3)
-                        RectangleEnergy = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.Energy(32, 13) / 200 * (.FieldSideLength - 2)), 3)
-                        RectangleAmmo = New Rectangle(1, CInt(.FieldSideLength - 4), CInt(.Ammo(32, 13) / 8 * (.FieldSideLength - 2)), 3)
+                        RectangleEnergyBack = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.FieldSideLength - 2), 3)
+                        RectangleEnergy = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.Energy(32, 13) / 200 * (script.FieldSideLength - 2)), 3)
+                        RectangleAmmo = New Rectangle(1, CInt(script.FieldSideLength - 4), CInt(script.Ammo(32, 13) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, RectangleEnergyBack)
                         e.Graphics.FillRectangle(Brushes.Lime, RectangleEnergy)
                         e.Graphics.FillRectangle(Brushes.Yellow, RectangleAmmo)
                 End Select
             End If
-        End With
 
     End Sub
 
@@ -319,24 +299,22 @@ Partial Public Class FormGame
         ByVal sender As Object, ByVal e As PaintEventArgs) _
         Handles PictureBoxField975.Paint
 
-        With script
-            If .MiniUnitInfoOn Then
+            If script.MiniUnitInfoOn Then
                 ' Reads row 14, which matches 975 - 961.
-                Select Case .FieldState(32, 14)
+                Select Case script.FieldState(32, 14)
 
                     Case 1, 2, 4, 5, 7, 8, 10, 11, 16, 17, 18, 19
                         Dim RectangleEnergyBack As Rectangle
                         Dim RectangleEnergy As Rectangle
                         Dim RectangleAmmo As Rectangle
-                        RectangleEnergyBack = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.FieldSideLength - 2), 3)
-                        RectangleEnergy = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.Energy(32, 14) / 200 * (.FieldSideLength - 2)), 3)
-                        RectangleAmmo = New Rectangle(1, CInt(.FieldSideLength - 4), CInt(.Ammo(32, 14) / 8 * (.FieldSideLength - 2)), 3)
+                        RectangleEnergyBack = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.FieldSideLength - 2), 3)
+                        RectangleEnergy = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.Energy(32, 14) / 200 * (script.FieldSideLength - 2)), 3)
+                        RectangleAmmo = New Rectangle(1, CInt(script.FieldSideLength - 4), CInt(script.Ammo(32, 14) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, RectangleEnergyBack)
                         e.Graphics.FillRectangle(Brushes.Lime, RectangleEnergy)
                         e.Graphics.FillRectangle(Brushes.Yellow, RectangleAmmo)
                 End Select
             End If
-        End With
 
     End Sub
 
@@ -347,24 +325,22 @@ Partial Public Class FormGame
         ByVal sender As Object, ByVal e As PaintEventArgs) _
         Handles PictureBoxField976.Paint
 
-        With script
-            If .MiniUnitInfoOn Then
+            If script.MiniUnitInfoOn Then
                 ' Reads row 15, which matches 976 - 961.
-                Select Case .FieldState(32, 15)
+                Select Case script.FieldState(32, 15)
 
                     Case 1, 2, 4, 5, 7, 8, 10, 11, 16, 17, 18, 19
                         Dim RectangleEnergyBack As Rectangle
                         Dim RectangleEnergy As Rectangle
                         Dim RectangleAmmo As Rectangle
-                        RectangleEnergyBack = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.FieldSideLength - 2), 3)
-                        RectangleEnergy = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.Energy(32, 15) / 200 * (.FieldSideLength - 2)), 3)
-                        RectangleAmmo = New Rectangle(1, CInt(.FieldSideLength - 4), CInt(.Ammo(32, 15) / 8 * (.FieldSideLength - 2)), 3)
+                        RectangleEnergyBack = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.FieldSideLength - 2), 3)
+                        RectangleEnergy = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.Energy(32, 15) / 200 * (script.FieldSideLength - 2)), 3)
+                        RectangleAmmo = New Rectangle(1, CInt(script.FieldSideLength - 4), CInt(script.Ammo(32, 15) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, RectangleEnergyBack)
                         e.Graphics.FillRectangle(Brushes.Lime, RectangleEnergy)
                         e.Graphics.FillRectangle(Brushes.Yellow, RectangleAmmo)
                 End Select
             End If
-        End With
 
     End Sub
 
@@ -375,24 +351,22 @@ Partial Public Class FormGame
         ByVal sender As Object, ByVal e As PaintEventArgs) _
         Handles PictureBoxField977.Paint
 
-        With script
-            If .MiniUnitInfoOn Then
+            If script.MiniUnitInfoOn Then
                 ' Reads row 16, which matches 977 - 961.
-                Select Case .FieldState(32, 16)
+                Select Case script.FieldState(32, 16)
 
                     Case 1, 2, 4, 5, 7, 8, 10, 11, 16, 17, 18, 19
                         Dim RectangleEnergyBack As Rectangle
                         Dim RectangleEnergy As Rectangle
                         Dim RectangleAmmo As Rectangle
-                        RectangleEnergyBack = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.FieldSideLength - 2), 3)
-                        RectangleEnergy = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.Energy(32, 16) / 200 * (.FieldSideLength - 2)), 3)
-                        RectangleAmmo = New Rectangle(1, CInt(.FieldSideLength - 4), CInt(.Ammo(32, 16) / 8 * (.FieldSideLength - 2)), 3)
+                        RectangleEnergyBack = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.FieldSideLength - 2), 3)
+                        RectangleEnergy = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.Energy(32, 16) / 200 * (script.FieldSideLength - 2)), 3)
+                        RectangleAmmo = New Rectangle(1, CInt(script.FieldSideLength - 4), CInt(script.Ammo(32, 16) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, RectangleEnergyBack)
                         e.Graphics.FillRectangle(Brushes.Lime, RectangleEnergy)
                         e.Graphics.FillRectangle(Brushes.Yellow, RectangleAmmo)
                 End Select
             End If
-        End With
 
     End Sub
 
@@ -403,24 +377,22 @@ Partial Public Class FormGame
         ByVal sender As Object, ByVal e As PaintEventArgs) _
         Handles PictureBoxField978.Paint
 
-        With script
-            If .MiniUnitInfoOn Then
+            If script.MiniUnitInfoOn Then
                 ' Reads row 17, which matches 978 - 961.
-                Select Case .FieldState(32, 17)
+                Select Case script.FieldState(32, 17)
 
                     Case 1, 2, 4, 5, 7, 8, 10, 11, 16, 17, 18, 19
                         Dim RectangleEnergyBack As Rectangle
                         Dim RectangleEnergy As Rectangle
                         Dim RectangleAmmo As Rectangle
-                        RectangleEnergyBack = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.FieldSideLength - 2), 3)
-                        RectangleEnergy = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.Energy(32, 17) / 200 * (.FieldSideLength - 2)), 3)
-                        RectangleAmmo = New Rectangle(1, CInt(.FieldSideLength - 4), CInt(.Ammo(32, 17) / 8 * (.FieldSideLength - 2)), 3)
+                        RectangleEnergyBack = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.FieldSideLength - 2), 3)
+                        RectangleEnergy = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.Energy(32, 17) / 200 * (script.FieldSideLength - 2)), 3)
+                        RectangleAmmo = New Rectangle(1, CInt(script.FieldSideLength - 4), CInt(script.Ammo(32, 17) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, RectangleEnergyBack)
                         e.Graphics.FillRectangle(Brushes.Lime, RectangleEnergy)
                         e.Graphics.FillRectangle(Brushes.Yellow, RectangleAmmo)
                 End Select
             End If
-        End With
 
     End Sub
 
@@ -431,24 +403,22 @@ Partial Public Class FormGame
         ByVal sender As Object, ByVal e As PaintEventArgs) _
         Handles PictureBoxField979.Paint
 
-        With script
-            If .MiniUnitInfoOn Then
+            If script.MiniUnitInfoOn Then
                 ' Reads row 18, which matches 979 - 961.
-                Select Case .FieldState(32, 18)
+                Select Case script.FieldState(32, 18)
 
                     Case 1, 2, 4, 5, 7, 8, 10, 11, 16, 17, 18, 19
                         Dim RectangleEnergyBack As Rectangle
                         Dim RectangleEnergy As Rectangle
                         Dim RectangleAmmo As Rectangle
-                        RectangleEnergyBack = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.FieldSideLength - 2), 3)
-                        RectangleEnergy = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.Energy(32, 18) / 200 * (.FieldSideLength - 2)), 3)
-                        RectangleAmmo = New Rectangle(1, CInt(.FieldSideLength - 4), CInt(.Ammo(32, 18) / 8 * (.FieldSideLength - 2)), 3)
+                        RectangleEnergyBack = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.FieldSideLength - 2), 3)
+                        RectangleEnergy = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.Energy(32, 18) / 200 * (script.FieldSideLength - 2)), 3)
+                        RectangleAmmo = New Rectangle(1, CInt(script.FieldSideLength - 4), CInt(script.Ammo(32, 18) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, RectangleEnergyBack)
                         e.Graphics.FillRectangle(Brushes.Lime, RectangleEnergy)
                         e.Graphics.FillRectangle(Brushes.Yellow, RectangleAmmo)
                 End Select
             End If
-        End With
 
     End Sub
 
@@ -459,24 +429,22 @@ Partial Public Class FormGame
         ByVal sender As Object, ByVal e As PaintEventArgs) _
         Handles PictureBoxField980.Paint
 
-        With script
-            If .MiniUnitInfoOn Then
+            If script.MiniUnitInfoOn Then
                 ' Reads row 19, which matches 980 - 961.
-                Select Case .FieldState(32, 19)
+                Select Case script.FieldState(32, 19)
 
                     Case 1, 2, 4, 5, 7, 8, 10, 11, 16, 17, 18, 19
                         Dim RectangleEnergyBack As Rectangle
                         Dim RectangleEnergy As Rectangle
                         Dim RectangleAmmo As Rectangle
-                        RectangleEnergyBack = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.FieldSideLength - 2), 3)
-                        RectangleEnergy = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.Energy(32, 19) / 200 * (.FieldSideLength - 2)), 3)
-                        RectangleAmmo = New Rectangle(1, CInt(.FieldSideLength - 4), CInt(.Ammo(32, 19) / 8 * (.FieldSideLength - 2)), 3)
+                        RectangleEnergyBack = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.FieldSideLength - 2), 3)
+                        RectangleEnergy = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.Energy(32, 19) / 200 * (script.FieldSideLength - 2)), 3)
+                        RectangleAmmo = New Rectangle(1, CInt(script.FieldSideLength - 4), CInt(script.Ammo(32, 19) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, RectangleEnergyBack)
                         e.Graphics.FillRectangle(Brushes.Lime, RectangleEnergy)
                         e.Graphics.FillRectangle(Brushes.Yellow, RectangleAmmo)
                 End Select
             End If
-        End With
 
     End Sub
 
@@ -487,24 +455,22 @@ Partial Public Class FormGame
         ByVal sender As Object, ByVal e As PaintEventArgs) _
         Handles PictureBoxField981.Paint
 
-        With script
-            If .MiniUnitInfoOn Then
+            If script.MiniUnitInfoOn Then
                 ' Reads row 20, which matches 981 - 961.
-                Select Case .FieldState(32, 20)
+                Select Case script.FieldState(32, 20)
 
                     Case 1, 2, 4, 5, 7, 8, 10, 11, 16, 17, 18, 19
                         Dim RectangleEnergyBack As Rectangle
                         Dim RectangleEnergy As Rectangle
                         Dim RectangleAmmo As Rectangle
-                        RectangleEnergyBack = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.FieldSideLength - 2), 3)
-                        RectangleEnergy = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.Energy(32, 20) / 200 * (.FieldSideLength - 2)), 3)
-                        RectangleAmmo = New Rectangle(1, CInt(.FieldSideLength - 4), CInt(.Ammo(32, 20) / 8 * (.FieldSideLength - 2)), 3)
+                        RectangleEnergyBack = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.FieldSideLength - 2), 3)
+                        RectangleEnergy = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.Energy(32, 20) / 200 * (script.FieldSideLength - 2)), 3)
+                        RectangleAmmo = New Rectangle(1, CInt(script.FieldSideLength - 4), CInt(script.Ammo(32, 20) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, RectangleEnergyBack)
                         e.Graphics.FillRectangle(Brushes.Lime, RectangleEnergy)
                         e.Graphics.FillRectangle(Brushes.Yellow, RectangleAmmo)
                 End Select
             End If
-        End With
 
     End Sub
 
@@ -515,24 +481,22 @@ Partial Public Class FormGame
         ByVal sender As Object, ByVal e As PaintEventArgs) _
         Handles PictureBoxField982.Paint
 
-        With script
-            If .MiniUnitInfoOn Then
+            If script.MiniUnitInfoOn Then
                 ' Reads row 21, which matches 982 - 961.
-                Select Case .FieldState(32, 21)
+                Select Case script.FieldState(32, 21)
 
                     Case 1, 2, 4, 5, 7, 8, 10, 11, 16, 17, 18, 19
                         Dim RectangleEnergyBack As Rectangle
                         Dim RectangleEnergy As Rectangle
                         Dim RectangleAmmo As Rectangle
-                        RectangleEnergyBack = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.FieldSideLength - 2), 3)
-                        RectangleEnergy = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.Energy(32, 21) / 200 * (.FieldSideLength - 2)), 3)
-                        RectangleAmmo = New Rectangle(1, CInt(.FieldSideLength - 4), CInt(.Ammo(32, 21) / 8 * (.FieldSideLength - 2)), 3)
+                        RectangleEnergyBack = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.FieldSideLength - 2), 3)
+                        RectangleEnergy = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.Energy(32, 21) / 200 * (script.FieldSideLength - 2)), 3)
+                        RectangleAmmo = New Rectangle(1, CInt(script.FieldSideLength - 4), CInt(script.Ammo(32, 21) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, RectangleEnergyBack)
                         e.Graphics.FillRectangle(Brushes.Lime, RectangleEnergy)
                         e.Graphics.FillRectangle(Brushes.Yellow, RectangleAmmo)
                 End Select
             End If
-        End With
 
     End Sub
 
@@ -543,24 +507,22 @@ Partial Public Class FormGame
         ByVal sender As Object, ByVal e As PaintEventArgs) _
         Handles PictureBoxField983.Paint
 
-        With script
-            If .MiniUnitInfoOn Then
+            If script.MiniUnitInfoOn Then
                 ' Reads row 22, which matches 983 - 961.
-                Select Case .FieldState(32, 22)
+                Select Case script.FieldState(32, 22)
 
                     Case 1, 2, 4, 5, 7, 8, 10, 11, 16, 17, 18, 19
                         Dim RectangleEnergyBack As Rectangle
                         Dim RectangleEnergy As Rectangle
                         Dim RectangleAmmo As Rectangle
-                        RectangleEnergyBack = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.FieldSideLength - 2), 3)
-                        RectangleEnergy = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.Energy(32, 22) / 200 * (.FieldSideLength - 2)), 3)
-                        RectangleAmmo = New Rectangle(1, CInt(.FieldSideLength - 4), CInt(.Ammo(32, 22) / 8 * (.FieldSideLength - 2)), 3)
+                        RectangleEnergyBack = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.FieldSideLength - 2), 3)
+                        RectangleEnergy = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.Energy(32, 22) / 200 * (script.FieldSideLength - 2)), 3)
+                        RectangleAmmo = New Rectangle(1, CInt(script.FieldSideLength - 4), CInt(script.Ammo(32, 22) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, RectangleEnergyBack)
                         e.Graphics.FillRectangle(Brushes.Lime, RectangleEnergy)
                         e.Graphics.FillRectangle(Brushes.Yellow, RectangleAmmo)
                 End Select
             End If
-        End With
 
     End Sub
 
@@ -571,24 +533,22 @@ Partial Public Class FormGame
         ByVal sender As Object, ByVal e As PaintEventArgs) _
         Handles PictureBoxField984.Paint
 
-        With script
-            If .MiniUnitInfoOn Then
+            If script.MiniUnitInfoOn Then
                 ' Reads row 23, which matches 984 - 961.
-                Select Case .FieldState(32, 23)
+                Select Case script.FieldState(32, 23)
 
                     Case 1, 2, 4, 5, 7, 8, 10, 11, 16, 17, 18, 19
                         Dim RectangleEnergyBack As Rectangle
                         Dim RectangleEnergy As Rectangle
                         Dim RectangleAmmo As Rectangle
-                        RectangleEnergyBack = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.FieldSideLength - 2), 3)
-                        RectangleEnergy = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.Energy(32, 23) / 200 * (.FieldSideLength - 2)), 3)
-                        RectangleAmmo = New Rectangle(1, CInt(.FieldSideLength - 4), CInt(.Ammo(32, 23) / 8 * (.FieldSideLength - 2)), 3)
+                        RectangleEnergyBack = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.FieldSideLength - 2), 3)
+                        RectangleEnergy = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.Energy(32, 23) / 200 * (script.FieldSideLength - 2)), 3)
+                        RectangleAmmo = New Rectangle(1, CInt(script.FieldSideLength - 4), CInt(script.Ammo(32, 23) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, RectangleEnergyBack)
                         e.Graphics.FillRectangle(Brushes.Lime, RectangleEnergy)
                         e.Graphics.FillRectangle(Brushes.Yellow, RectangleAmmo)
                 End Select
             End If
-        End With
 
     End Sub
 
@@ -599,24 +559,22 @@ Partial Public Class FormGame
         ByVal sender As Object, ByVal e As PaintEventArgs) _
         Handles PictureBoxField985.Paint
 
-        With script
-            If .MiniUnitInfoOn Then
+            If script.MiniUnitInfoOn Then
                 ' Reads row 24, which matches 985 - 961.
-                Select Case .FieldState(32, 24)
+                Select Case script.FieldState(32, 24)
 
                     Case 1, 2, 4, 5, 7, 8, 10, 11, 16, 17, 18, 19
                         Dim RectangleEnergyBack As Rectangle
                         Dim RectangleEnergy As Rectangle
                         Dim RectangleAmmo As Rectangle
-                        RectangleEnergyBack = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.FieldSideLength - 2), 3)
-                        RectangleEnergy = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.Energy(32, 24) / 200 * (.FieldSideLength - 2)), 3)
-                        RectangleAmmo = New Rectangle(1, CInt(.FieldSideLength - 4), CInt(.Ammo(32, 24) / 8 * (.FieldSideLength - 2)), 3)
+                        RectangleEnergyBack = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.FieldSideLength - 2), 3)
+                        RectangleEnergy = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.Energy(32, 24) / 200 * (script.FieldSideLength - 2)), 3)
+                        RectangleAmmo = New Rectangle(1, CInt(script.FieldSideLength - 4), CInt(script.Ammo(32, 24) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, RectangleEnergyBack)
                         e.Graphics.FillRectangle(Brushes.Lime, RectangleEnergy)
                         e.Graphics.FillRectangle(Brushes.Yellow, RectangleAmmo)
                 End Select
             End If
-        End With
 
     End Sub
 
@@ -627,24 +585,22 @@ Partial Public Class FormGame
         ByVal sender As Object, ByVal e As PaintEventArgs) _
         Handles PictureBoxField986.Paint
 
-        With script
-            If .MiniUnitInfoOn Then
+            If script.MiniUnitInfoOn Then
                 ' Reads row 25, which matches 986 - 961.
-                Select Case .FieldState(32, 25)
+                Select Case script.FieldState(32, 25)
 
                     Case 1, 2, 4, 5, 7, 8, 10, 11, 16, 17, 18, 19
                         Dim RectangleEnergyBack As Rectangle
                         Dim RectangleEnergy As Rectangle
                         Dim RectangleAmmo As Rectangle
-                        RectangleEnergyBack = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.FieldSideLength - 2), 3)
-                        RectangleEnergy = New Rectangle(1, CInt(.FieldSideLength - 8), CInt(.Energy(32, 25) / 200 * (.FieldSideLength - 2)), 3)
-                        RectangleAmmo = New Rectangle(1, CInt(.FieldSideLength - 4), CInt(.Ammo(32, 25) / 8 * (.FieldSideLength - 2)), 3)
+                        RectangleEnergyBack = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.FieldSideLength - 2), 3)
+                        RectangleEnergy = New Rectangle(1, CInt(script.FieldSideLength - 8), CInt(script.Energy(32, 25) / 200 * (script.FieldSideLength - 2)), 3)
+                        RectangleAmmo = New Rectangle(1, CInt(script.FieldSideLength - 4), CInt(script.Ammo(32, 25) / 8 * (script.FieldSideLength - 2)), 3)
                         e.Graphics.FillRectangle(Brushes.Maroon, RectangleEnergyBack)
                         e.Graphics.FillRectangle(Brushes.Lime, RectangleEnergy)
                         e.Graphics.FillRectangle(Brushes.Yellow, RectangleAmmo)
                 End Select
             End If
-        End With
 
     End Sub
 

@@ -61,4 +61,6 @@ Partial Public Class FormMenu
     Friend WithEvents LabelDifficultyLevel2 As System.Windows.Forms.Label
     Friend WithEvents LabelAttributes As System.Windows.Forms.Label
     Friend WithEvents LabelComputerAttributes As System.Windows.Forms.Label
+    Friend WithEvents LabelKatja As System.Windows.Forms.Label
+    Friend WithEvents LabelKerstin As System.Windows.Forms.Label
 End Class

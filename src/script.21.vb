@@ -1,13 +1,4 @@
-Module script
-    Public DifficultyLevel As Integer
-    Public FieldState(,) As Integer
-    Public Energy(,) As Integer
-    Public ActionsLeft(,) As Integer
-    Public Resources() As Integer
-    Public BlueTurn As Boolean
-    Public OnePlayerMode As Boolean
-    Public Field(,) As Object
-    Public StateSymbol(,) As Object
+Partial Module script
     ''' <summary>
     ''' Sets the cell's image from StateSymbol by its state and a 0/1 action flag. It then swaps in
     ''' an "e" icon for states 1, 2, 7, 8, 16 and 18 when the cell has no energy left. Field and
