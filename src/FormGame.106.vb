@@ -389,4 +389,7 @@ Partial Public Class FormGame
     Private Sub LabelCapitulate_MouseEnter(sender As System.Object, e As System.EventArgs) Handles LabelCapitulate.MouseEnter
         LabelCapitulate.Image = My.Resources.LabelHoverYellow
     End Sub
+    Private Sub LabelCapitulate_MouseLeave(sender As System.Object, e As System.EventArgs) Handles LabelCapitulate.MouseLeave
+        LabelCapitulate.Image = Nothing
+    End Sub
 End Class

@@ -5,7 +5,7 @@ Partial Public Class FormGame
 #End Region
 
     ' ------------------------------------------------------------------------------------------
-    Private Sub FormGame_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub FormGame_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         Select Case e.KeyCode
 
             Case Keys.Escape : PictureBoxExitGame_Click(sender, e)
@@ -30,7 +30,7 @@ Partial Public Class FormGame
     ' ------------------------------------------------------------------------------------------
     ' Makes black borders on top and bottom / left and right for screen resolutions other than 16:10
 
-    Private Sub FormGame_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub FormGame_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         ' Screens narrower than 16:10 get bars at top and bottom. For example, 1280x1024 leaves an
         ' area 1280/1.6 = 800 high, so each bar is (1024-800)/2 = 112 high and the lower one
         ' starts at 912.

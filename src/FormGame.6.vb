@@ -6,7 +6,7 @@ Partial Public Class FormGame
     ''' screen, then sets the toggle icons and the tooltips for the chosen language. After that it
     ''' resumes or starts the game for the selected slot, and only then hides the menu.
     ''' </summary>
-    Private Sub FormGame_Load(sender As Object, e As EventArgs)
+    Private Sub FormGame_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' This runs before any script.Field access and before ScreenWidth, ScreenHeight and
         ' FieldSideLength are read below.
         script.SetObjects()
@@ -14,6 +14,8 @@ Partial Public Class FormGame
         ' The form covers the whole screen from the top-left corner, so all board and panel
         ' coordinates below are screen coordinates.
         Me.SetBounds(0, 0, script.ScreenWidth, script.ScreenHeight)
+        ' The form sees every key first, so FormGame_KeyUp runs whichever board cell has focus.
+        Me.KeyPreview = True
 
         ' The board is 60 by 30 fields, so its target shape is 16:10, a ratio of 1.6. Below 1.6
         ' the width limits the board and it is centered vertically. At exactly 1.6 or above, the

@@ -507,6 +507,229 @@ Partial Module script
     End Sub
 
     ''' <summary>
+    ''' Plays the red unit at (Col, Row) that ComputerChecksForAction has just selected with Action.
+    ''' The unit attacks a blue neighbour if it can, refills at a red base next to it when it needs
+    ''' to, a transporter delivers to a front base next to it, and otherwise the unit steps one
+    ''' field towards its target. Each choice is a click on the neighbour through Action, so the
+    ''' rules apply as for a human. A unit that stepped and has actions left is played again from
+    ''' its new field; a unit that cannot act gives up its actions by a click on itself. So every
+    ''' call ends with the unit's actions used up.
+    ''' </summary>
+    Public Sub ComputerAction(ByVal Col As Integer, ByVal Row As Integer)
+
+        ' DifficultyLevel 1 to 5 sets how far the computer looks for targets: 18 fields at level 1,
+        ' 90 at level 5, which covers the board (two fields are at most 59 + 29 = 88 apart). With
+        ' nothing in sight a unit follows MasterDirection towards blue.
+        Dim Sight As Integer = 18 * DifficultyLevel
+        ' ComputerAttributes 0 and 1 are defensive, 2 and 3 offensive; 0 and 2 are cautious, 1 and
+        ' 3 courageous. A cautious unit goes back to a base for energy at half of the full 200, a
+        ' courageous one at a quarter. An attacker also goes back when its ammo is spent.
+        Dim Offensive As Boolean = ComputerAttributes >= 2
+        Dim EnergyLow As Integer = 50
+        If ComputerAttributes = 0 Or ComputerAttributes = 2 Then EnergyLow = 100
+        Dim NeedsSupplies As Boolean = Energy(Col, Row) < EnergyLow Or (UnitClass(Col, Row) <= 2 And Ammo(Col, Row) = 0)
+
+        ' Marks the defence lines for a class 4 unit and clears both grids for any other class.
+        BuildDefenseLines(Col, Row)
+
+        ' The nearest field of each kind within sight, counted in steps, as units only move to the
+        ' four neighbours. A DistMin still at Sight after the scan means none was found.
+        NextEnemyAttackerDistMin = Sight
+        NextEnemyDefenderDistMin = Sight
+        NextEnemyTransporterDistMin = Sight
+        NextEnemyBaseDistMin = Sight
+        NextEnemyFieldDistMin = Sight
+        NextFriendlyBaseDistMin = Sight
+        NextFrontBaseDistMin = Sight
+        NextPointOfDefenseDistMin = Sight
+        Dim Dist As Integer
+        For c = 0 To 59
+            For r = 0 To 29
+                Dist = Math.Abs(c - Col) + Math.Abs(r - Row)
+                Select Case FieldState(c, r)
+                    Case 1, 4
+                        If Dist < NextEnemyAttackerDistMin Then NextEnemyAttackerDistMin = Dist : NextEnemyAttackerCol = c : NextEnemyAttackerRow = r
+                    Case 2, 5
+                        If Dist < NextEnemyDefenderDistMin Then NextEnemyDefenderDistMin = Dist : NextEnemyDefenderCol = c : NextEnemyDefenderRow = r
+                    Case 16, 17
+                        If Dist < NextEnemyTransporterDistMin Then NextEnemyTransporterDistMin = Dist : NextEnemyTransporterCol = c : NextEnemyTransporterRow = r
+                    Case 3, 13
+                        ' Blue's empty bases and the unassociated ones: both are there to be taken.
+                        If Dist < NextEnemyBaseDistMin Then NextEnemyBaseDistMin = Dist : NextEnemyBaseCol = c : NextEnemyBaseRow = r
+                    Case 0, 12
+                        If Dist < NextEnemyFieldDistMin Then NextEnemyFieldDistMin = Dist : NextEnemyFieldCol = c : NextEnemyFieldRow = r
+                    Case 9
+                        ' A red base with resources refills a unit. One too poor to set any unit is
+                        ' a front base, which a transporter's load sets going again.
+                        If Resources(GetBaseNumber(c, r)) > 0 And Dist < NextFriendlyBaseDistMin Then NextFriendlyBaseDistMin = Dist : NextFriendlyBaseCol = c : NextFriendlyBaseRow = r
+                        If Resources(GetBaseNumber(c, r)) < UnitCostsMin And Dist < NextFrontBaseDistMin Then NextFrontBaseDistMin = Dist : NextFrontBaseCol = c : NextFrontBaseRow = r
+                End Select
+                If PointOfDefenseToGo(c, r) And Dist < NextPointOfDefenseDistMin Then NextPointOfDefenseDistMin = Dist : NextPointOfDefenseCol = c : NextPointOfDefenseRow = r
+            Next
+        Next
+
+        ' What each neighbour allows, as Action's pairs of states would handle a click on it. U is
+        ' the row above, D the row below. A field off the board counts as rock (15), which allows
+        ' nothing. Only a unit with ammo attacks, and from a base (10) only a blue unit on a field
+        ' ("10>1", "10>2"). A base is attacked while it has resources and conquered when it has
+        ' none, which a defender (8) can do too.
+        Dim StateR As Integer = 15, StateU As Integer = 15, StateD As Integer = 15, StateL As Integer = 15
+        If Col < 59 Then StateR = FieldState(Col + 1, Row)
+        If Row > 0 Then StateU = FieldState(Col, Row - 1)
+        If Row < 29 Then StateD = FieldState(Col, Row + 1)
+        If Col > 0 Then StateL = FieldState(Col - 1, Row)
+        Dim Armed As Boolean = Ammo(Col, Row) > 0
+        Dim OnField As Boolean = FieldState(Col, Row) = 7 Or FieldState(Col, Row) = 8
+
+        AttackAttackerPossibleR = Armed And (StateR = 1 Or (StateR = 4 And OnField))
+        AttackDefenderPossibleR = Armed And (StateR = 2 Or (StateR = 5 And OnField))
+        AttackTransporterPossibleR = Armed And OnField And (StateR = 16 Or StateR = 17)
+        AttackBasePossibleR = OnField And (StateR = 3 Or StateR = 13) And (Armed Or Resources(GetBaseNumber(Col + 1, Row)) = 0)
+        EquipPossibleR = OnField And StateR = 9 And Resources(GetBaseNumber(Col + 1, Row)) > 0
+        DeliverPossibleR = FieldState(Col, Row) = 18 And StateR = 9 And Resources(GetBaseNumber(Col + 1, Row)) < UnitCostsMin
+        MovePossibleR = StateR = 6
+        GainPossibleR = StateR = 0 Or StateR = 12
+        DodgePossibleR = MovePossibleR Or GainPossibleR
+
+        AttackAttackerPossibleU = Armed And (StateU = 1 Or (StateU = 4 And OnField))
+        AttackDefenderPossibleU = Armed And (StateU = 2 Or (StateU = 5 And OnField))
+        AttackTransporterPossibleU = Armed And OnField And (StateU = 16 Or StateU = 17)
+        AttackBasePossibleU = OnField And (StateU = 3 Or StateU = 13) And (Armed Or Resources(GetBaseNumber(Col, Row - 1)) = 0)
+        EquipPossibleU = OnField And StateU = 9 And Resources(GetBaseNumber(Col, Row - 1)) > 0
+        DeliverPossibleU = FieldState(Col, Row) = 18 And StateU = 9 And Resources(GetBaseNumber(Col, Row - 1)) < UnitCostsMin
+        MovePossibleU = StateU = 6
+        GainPossibleU = StateU = 0 Or StateU = 12
+        DodgePossibleU = MovePossibleU Or GainPossibleU
+
+        AttackAttackerPossibleD = Armed And (StateD = 1 Or (StateD = 4 And OnField))
+        AttackDefenderPossibleD = Armed And (StateD = 2 Or (StateD = 5 And OnField))
+        AttackTransporterPossibleD = Armed And OnField And (StateD = 16 Or StateD = 17)
+        AttackBasePossibleD = OnField And (StateD = 3 Or StateD = 13) And (Armed Or Resources(GetBaseNumber(Col, Row + 1)) = 0)
+        EquipPossibleD = OnField And StateD = 9 And Resources(GetBaseNumber(Col, Row + 1)) > 0
+        DeliverPossibleD = FieldState(Col, Row) = 18 And StateD = 9 And Resources(GetBaseNumber(Col, Row + 1)) < UnitCostsMin
+        MovePossibleD = StateD = 6
+        GainPossibleD = StateD = 0 Or StateD = 12
+        DodgePossibleD = MovePossibleD Or GainPossibleD
+
+        AttackAttackerPossibleL = Armed And (StateL = 1 Or (StateL = 4 And OnField))
+        AttackDefenderPossibleL = Armed And (StateL = 2 Or (StateL = 5 And OnField))
+        AttackTransporterPossibleL = Armed And OnField And (StateL = 16 Or StateL = 17)
+        AttackBasePossibleL = OnField And (StateL = 3 Or StateL = 13) And (Armed Or Resources(GetBaseNumber(Col - 1, Row)) = 0)
+        EquipPossibleL = OnField And StateL = 9 And Resources(GetBaseNumber(Col - 1, Row)) > 0
+        DeliverPossibleL = FieldState(Col, Row) = 18 And StateL = 9 And Resources(GetBaseNumber(Col - 1, Row)) < UnitCostsMin
+        MovePossibleL = StateL = 6
+        GainPossibleL = StateL = 0 Or StateL = 12
+        DodgePossibleL = MovePossibleL Or GainPossibleL
+
+        ' Attacks come first. Each later line overrides an earlier one, so a blue attacker goes
+        ' before a defender, and a defender before a transporter or a base.
+        Dim Direction As Char = Nothing
+        If AttackTransporterPossibleR Or AttackBasePossibleR Then Direction = "R"
+        If AttackTransporterPossibleU Or AttackBasePossibleU Then Direction = "U"
+        If AttackTransporterPossibleD Or AttackBasePossibleD Then Direction = "D"
+        If AttackTransporterPossibleL Or AttackBasePossibleL Then Direction = "L"
+        If AttackDefenderPossibleR Then Direction = "R"
+        If AttackDefenderPossibleU Then Direction = "U"
+        If AttackDefenderPossibleD Then Direction = "D"
+        If AttackDefenderPossibleL Then Direction = "L"
+        If AttackAttackerPossibleR Then Direction = "R"
+        If AttackAttackerPossibleU Then Direction = "U"
+        If AttackAttackerPossibleD Then Direction = "D"
+        If AttackAttackerPossibleL Then Direction = "L"
+
+        If Direction = Nothing Then
+            If (EquipPossibleR And NeedsSupplies) Or DeliverPossibleR Then Direction = "R"
+            If (EquipPossibleU And NeedsSupplies) Or DeliverPossibleU Then Direction = "U"
+            If (EquipPossibleD And NeedsSupplies) Or DeliverPossibleD Then Direction = "D"
+            If (EquipPossibleL And NeedsSupplies) Or DeliverPossibleL Then Direction = "L"
+        End If
+
+        ' Otherwise the unit steps towards its target, except a class 4 unit on its defence line,
+        ' which holds it. A transporter heads for a front base, a unit short of supplies for a
+        ' base with resources, an armed attacker for the nearest blue unit (an offensive computer
+        ' for blue's bases first), a class 4 unit for its defence line, and any other unit for
+        ' the nearest field to gain.
+        If Direction = Nothing And Not PointOfDefense(Col, Row) Then
+            Dim TargetCol As Integer = -1
+            Dim TargetRow As Integer = -1
+            If UnitClass(Col, Row) = 6 Then
+                If NextFrontBaseDistMin < Sight Then TargetCol = NextFrontBaseCol : TargetRow = NextFrontBaseRow
+            ElseIf NeedsSupplies And NextFriendlyBaseDistMin < Sight Then
+                TargetCol = NextFriendlyBaseCol : TargetRow = NextFriendlyBaseRow
+            ElseIf Armed Then
+                Dist = Sight
+                If NextEnemyTransporterDistMin < Dist Then Dist = NextEnemyTransporterDistMin : TargetCol = NextEnemyTransporterCol : TargetRow = NextEnemyTransporterRow
+                If NextEnemyDefenderDistMin < Dist Then Dist = NextEnemyDefenderDistMin : TargetCol = NextEnemyDefenderCol : TargetRow = NextEnemyDefenderRow
+                If NextEnemyAttackerDistMin <= Dist And NextEnemyAttackerDistMin < Sight Then TargetCol = NextEnemyAttackerCol : TargetRow = NextEnemyAttackerRow
+                If NextEnemyBaseDistMin < Sight And (Offensive Or TargetCol < 0) Then TargetCol = NextEnemyBaseCol : TargetRow = NextEnemyBaseRow
+            ElseIf NextPointOfDefenseDistMin < Sight Then
+                TargetCol = NextPointOfDefenseCol : TargetRow = NextPointOfDefenseRow
+            ElseIf NextEnemyFieldDistMin < Sight Then
+                TargetCol = NextEnemyFieldCol : TargetRow = NextEnemyFieldRow
+            End If
+
+            ' The step goes along the longer distance to the target first, the shorter second.
+            ' DodgePossible says whether a step there is open at all (Move or GainField).
+            Dim Wanted As Char = MasterDirection
+            Dim Other As Char = Nothing
+            If TargetCol >= 0 Then
+                If Math.Abs(TargetCol - Col) >= Math.Abs(TargetRow - Row) Then
+                    If TargetCol > Col Then Wanted = "R" Else Wanted = "L"
+                    If TargetRow > Row Then Other = "D"
+                    If TargetRow < Row Then Other = "U"
+                Else
+                    If TargetRow > Row Then Wanted = "D" Else Wanted = "U"
+                    If TargetCol > Col Then Other = "R"
+                    If TargetCol < Col Then Other = "L"
+                End If
+            End If
+            Dim Open As String = ""
+            If DodgePossibleR Then Open &= "R"
+            If DodgePossibleU Then Open &= "U"
+            If DodgePossibleD Then Open &= "D"
+            If DodgePossibleL Then Open &= "L"
+
+            If InStr(Open, Wanted) > 0 Then
+                Direction = Wanted
+            ElseIf InStr(Open, Other) > 0 Then
+                Direction = Other
+            Else
+                ' Blocked: the unit dodges to a side, to the same side as last time while that is
+                ' open, so it goes round the obstacle rather than to and fro in front of it.
+                If Wanted = "R" Or Wanted = "L" Then
+                    If DodgePossibleU Then Direction = "U"
+                    If DodgePossibleD And (Direction = Nothing Or LastDodgeDirection(Col, Row) = "D") Then Direction = "D"
+                Else
+                    If DodgePossibleR Then Direction = "R"
+                    If DodgePossibleL And (Direction = Nothing Or LastDodgeDirection(Col, Row) = "L") Then Direction = "L"
+                End If
+                ' Move and GainField carry this to the unit's new field.
+                LastDodgeDirection(Col, Row) = Direction
+            End If
+        End If
+
+        ' The click on the chosen neighbour, or on the unit itself, which gives up its actions.
+        Select Case Direction
+            Case "R" : Action(Col + 1, Row)
+            Case "U" : Action(Col, Row - 1)
+            Case "D" : Action(Col, Row + 1)
+            Case "L" : Action(Col - 1, Row)
+            Case Else : Action(Col, Row)
+        End Select
+
+        ' A unit still selected on its own field was refused (too little energy, say) and gives
+        ' up. One that stepped with actions left is selected on its new field and plays on.
+        If UnitSelectedForAction Then
+            If SelectedForActionCol = Col And SelectedForActionRow = Row Then
+                Action(Col, Row)
+            Else
+                ComputerAction(SelectedForActionCol, SelectedForActionRow)
+            End If
+        End If
+
+    End Sub
+
+    ''' <summary>
     ''' Energy for the unit at (ac, ar), from its UnitClass and ActionsLeft. The cost is 1 when the
     ''' unit has all its actions and grows by 2 for each action already used: 2 × (max − left) + 1.
     ''' Here max is 4 for class 0, 3 for classes 1, 3 and 6, 2 for classes 2 and 4, and 1 for class

@@ -27,6 +27,59 @@ Partial Module script
         Next
         objWriter.Close()
     End Sub
+    ''' <summary>
+    ''' Continues the match saved in slot GameNumber. SaveGame runs as the turn passes from red to
+    ''' blue, so the match goes on at the saved round with blue to move.
+    ''' </summary>
+    Public Sub LoadAndSetValues()
+        Dim Header() As String
+        Dim Values() As String
+        ' The first line holds date, names and round; the second holds all other values in the
+        ' order SaveGame writes them, after a leading ";" that makes Values(0) empty.
+        Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser("RenmelixGame" & GameNumber)
+            MyReader.SetDelimiters(";")
+            Header = MyReader.ReadFields()
+            Values = MyReader.ReadFields()
+        End Using
+
+        ' SetValues shows these, so they are set before it runs.
+        BluePlayerName = Header(1)
+        RedPlayerName = Header(2)
+        DifficultyLevel = Values(7211)
+        ComputerAttributes = Values(7212)
+        ' SetValues clears the match and shows a new one for FieldNumber; the saved values then
+        ' replace its board, resources and round.
+        SetValues()
+
+        GameRound = Header(3)
+        For Base As Integer = 0 To 7
+            Resources(Base) = Values(1 + Base)
+            BaseAttribute(Base) = Values(7213 + Base)
+        Next
+        For Col As Integer = 0 To 59
+            For Row As Integer = 0 To 29
+                FieldState(Col, Row) = Values(9 + (Col * 30 + Row) * 4)
+                UnitClass(Col, Row) = Values(10 + (Col * 30 + Row) * 4)
+                Energy(Col, Row) = Values(11 + (Col * 30 + Row) * 4)
+                Ammo(Col, Row) = Values(12 + (Col * 30 + Row) * 4)
+                ' SetValues gave the new map's blue bases an action. CheckForActions below sets
+                ' only blue's cells, so a saved red cell there would keep it without this.
+                ActionsLeft(Col, Row) = 0
+            Next
+        Next
+        BlueDestroyed = Values(7209)
+        RedDestroyed = Values(7210)
+
+        Select Case Language
+            Case 0 : FormGame.LabelRound.Text = My.Resources.Round0 & " " & GameRound
+            Case 1 : FormGame.LabelRound.Text = My.Resources.Round1 & " " & GameRound
+            Case 2 : FormGame.LabelRound.Text = My.Resources.Round2 & " " & GameRound
+            Case 3 : FormGame.LabelRound.Text = My.Resources.Round3 & " " & GameRound
+        End Select
+        RefreshStatus()
+        CheckForActions()
+        DrawGameField()
+    End Sub
     Public Sub LoadGame(ByVal SavedGameNumber)
         ' Nothing is read from the file here. GameNumber is set before TimerDelay starts.
         GameNumber = SavedGameNumber

@@ -1749,5 +1749,347 @@ Namespace My.Resources
             End Get
         End Property
 
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property UnitClassMA2() As String
+            Get
+                Return ResourceManager.GetString("UnitClassMA2", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property UnitClassMA3() As String
+            Get
+                Return ResourceManager.GetString("UnitClassMA3", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property UnitClassMD0() As String
+            Get
+                Return ResourceManager.GetString("UnitClassMD0", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property UnitClassMD1() As String
+            Get
+                Return ResourceManager.GetString("UnitClassMD1", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property UnitClassMD2() As String
+            Get
+                Return ResourceManager.GetString("UnitClassMD2", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property UnitClassMD3() As String
+            Get
+                Return ResourceManager.GetString("UnitClassMD3", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property UnitClassRD0() As String
+            Get
+                Return ResourceManager.GetString("UnitClassRD0", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property UnitClassRD1() As String
+            Get
+                Return ResourceManager.GetString("UnitClassRD1", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property UnitClassRD2() As String
+            Get
+                Return ResourceManager.GetString("UnitClassRD2", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property UnitClassRD3() As String
+            Get
+                Return ResourceManager.GetString("UnitClassRD3", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property UnitClassSA0() As String
+            Get
+                Return ResourceManager.GetString("UnitClassSA0", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property UnitClassSA1() As String
+            Get
+                Return ResourceManager.GetString("UnitClassSA1", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property UnitClassSA2() As String
+            Get
+                Return ResourceManager.GetString("UnitClassSA2", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property UnitClassSA3() As String
+            Get
+                Return ResourceManager.GetString("UnitClassSA3", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property UnitClassT0() As String
+            Get
+                Return ResourceManager.GetString("UnitClassT0", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property UnitClassT1() As String
+            Get
+                Return ResourceManager.GetString("UnitClassT1", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property UnitClassT2() As String
+            Get
+                Return ResourceManager.GetString("UnitClassT2", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property UnitClassT3() As String
+            Get
+                Return ResourceManager.GetString("UnitClassT3", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property UnitInfo0() As String
+            Get
+                Return ResourceManager.GetString("UnitInfo0", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property UnitInfo1() As String
+            Get
+                Return ResourceManager.GetString("UnitInfo1", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property UnitInfo2() As String
+            Get
+                Return ResourceManager.GetString("UnitInfo2", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property UnitInfo3() As String
+            Get
+                Return ResourceManager.GetString("UnitInfo3", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property Units0() As String
+            Get
+                Return ResourceManager.GetString("Units0", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property Units1() As String
+            Get
+                Return ResourceManager.GetString("Units1", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property Units2() As String
+            Get
+                Return ResourceManager.GetString("Units2", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property Units3() As String
+            Get
+                Return ResourceManager.GetString("Units3", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property UnitSet0() As String
+            Get
+                Return ResourceManager.GetString("UnitSet0", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property UnitSet1() As String
+            Get
+                Return ResourceManager.GetString("UnitSet1", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property UnitSet2() As String
+            Get
+                Return ResourceManager.GetString("UnitSet2", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property UnitSet3() As String
+            Get
+                Return ResourceManager.GetString("UnitSet3", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property Welcome0() As String
+            Get
+                Return ResourceManager.GetString("Welcome0", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property Welcome1() As String
+            Get
+                Return ResourceManager.GetString("Welcome1", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property Welcome2() As String
+            Get
+                Return ResourceManager.GetString("Welcome2", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property Welcome3() As String
+            Get
+                Return ResourceManager.GetString("Welcome3", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property WrittenIn0() As String
+            Get
+                Return ResourceManager.GetString("WrittenIn0", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property WrittenIn1() As String
+            Get
+                Return ResourceManager.GetString("WrittenIn1", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property WrittenIn2() As String
+            Get
+                Return ResourceManager.GetString("WrittenIn2", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized string.
+        '''</summary>
+        Friend ReadOnly Property WrittenIn3() As String
+            Get
+                Return ResourceManager.GetString("WrittenIn3", resourceCulture)
+            End Get
+        End Property
+
     End Module
 End Namespace
