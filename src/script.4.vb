@@ -646,9 +646,9 @@ Partial Module script
 
         ' Otherwise the unit steps towards its target, except a class 4 unit on its defence line,
         ' which holds it. A transporter heads for a front base, a unit short of supplies for a
-        ' base with resources, an armed attacker for the nearest blue unit (an offensive computer
-        ' for blue's bases first), a class 4 unit for its defence line, and any other unit for
-        ' the nearest field to gain.
+        ' base with resources, an armed attacker for the nearest blue unit or else a base to take
+        ' (an offensive computer for the base first), a class 4 unit for its defence line, and any
+        ' other unit for the nearest field to gain.
         If Direction = Nothing And Not PointOfDefense(Col, Row) Then
             Dim TargetCol As Integer = -1
             Dim TargetRow As Integer = -1
