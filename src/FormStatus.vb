@@ -135,12 +135,12 @@ Public Class FormStatus
     End Sub
 
     ''' <summary>
-    ''' The form is hidden rather than closed, so the same instance can be shown again. Load runs
-    ''' only on its first showing, so layout and captions are set once per instance.
+    ''' Close ends ShowDialog; a form shown modally is not disposed by it, so the same instance
+    ''' can be shown again. Hide would leave the board disabled under mono.
     ''' </summary>
     Private Sub PictureBoxClose_Click(sender As Object, e As System.EventArgs) Handles PictureBoxClose.Click
         PlaySound(My.Resources.ClickDouble)
-        Me.Hide()
+        Me.Close()
     End Sub
     ''' <summary>
     ''' Swaps in the highlighted close image while the pointer is over the button. MouseLeave
