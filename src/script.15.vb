@@ -180,6 +180,9 @@ Partial Module script
 		' edge.
 		FormBaseInfo.SetBounds(Field(Col, Row).left - (100 * sf - FieldSideLength / 2), Field(Col, Row).top - (50 * sf), 200 * sf, 50 * sf)
 		FormBaseInfo.Show()
+		' Mono's X11 driver gives the key focus to a form it shows and, unlike Windows, keeps it
+		' there after Hide or a click on the board; the board takes it back so its keys still work.
+		FormGame.Focus()
 		
 	End Sub
 

@@ -118,6 +118,8 @@ Partial Module script
 
             ' Shown only after its bounds are set, so it appears directly in place.
             FormUnitInfo.Show()
+            ' As with the base info: the board takes the key focus back from the popup.
+            FormGame.Focus()
 
         Else
             FormUnitInfo.Hide()

@@ -93,6 +93,13 @@ Public Class GameTests
     End Sub
 
     <Test>
+    Public Sub KeysStillReachTheBoardWhileThePointerShowsABase()
+        Raise(board.PictureBoxField218, "OnMouseEnter", EventArgs.Empty)
+        Assert.IsTrue(Global.Renmelix.My.MyProject.Forms.FormBaseInfo.Visible)
+        Assert.IsTrue(board.Focused)
+    End Sub
+
+    <Test>
     Public Sub DestroyingRedsLastUnitMakesBlueWin()
         For i = 0 To 1799
             If script.FieldState(i \ 30, i Mod 30) >= 7 And script.FieldState(i \ 30, i Mod 30) <= 11 Then script.FieldState(i \ 30, i Mod 30) = 6
