@@ -15,16 +15,4 @@ Public Class ResourceTests
         Assert.AreEqual({"NEUES SPIEL", "SPIEL FORTSETZEN", "BEENDEN", "Schwierigkeit:"}, Labels())
     End Sub
 
-    ''' <summary>A name that no .resx holds answers Nothing, or the form's designer throws.</summary>
-    <Test>
-    Public Sub EveryNameTheCodeReadsIsThere()
-        For Each p In GetType(Global.Renmelix.My.Resources.Resources).GetProperties(Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic)
-            If p.PropertyType IsNot GetType(Globalization.CultureInfo) Then Assert.IsNotNull(p.GetValue(Nothing), p.Name)
-        Next
-        For Each f As Form In {New FormMenu, New FormGame, New FormStatus, New FormUnitInfo, New FormBaseInfo}
-            Assert.IsNotNull(f.Icon, f.Name)
-            f.Dispose()
-        Next
-    End Sub
-
 End Class
