@@ -9,10 +9,6 @@ Public Class DialogTests
     Private clicker As Timer
     Private shown, leftOpen As Boolean
 
-    Private Shared Sub Raise(c As Control, method As String, e As EventArgs)
-        GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {e})
-    End Sub
-
     ''' <summary>
     ''' Once dialog f is up: runs act, notes whether f is still open and then closes it, so that a
     ''' choice that does nothing fails the test instead of hanging it.

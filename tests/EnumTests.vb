@@ -12,8 +12,7 @@ Public Class EnumTests
         Next
         Dim s = script.FieldSideLength, Seen As New SortedSet(Of String)
         Using Bmp As New Bitmap(s, s), g = Graphics.FromImage(Bmp)
-            GetType(Control).GetMethod("OnPaint", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
-                .Invoke(Board.Controls.Find("PictureBoxField" & Box, True)(0), {New PaintEventArgs(g, New Rectangle(0, 0, s, s))})
+            Raise(Board.Controls.Find("PictureBoxField" & Box, True)(0), "OnPaint", New PaintEventArgs(g, New Rectangle(0, 0, s, s)))
             For x = 0 To s - 1
                 For y = 0 To s - 1
                     Dim c = Bmp.GetPixel(x, y).ToArgb()

@@ -6,10 +6,6 @@
 Public Class GameTests
     Private board As FormGame
 
-    Private Shared Sub Raise(c As Control, method As String, e As EventArgs)
-        GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {e})
-    End Sub
-
     ''' <summary>
     ''' Closes form f once it is up, as its close button does, and notes that it was shown.
     ''' </summary>

@@ -5,12 +5,6 @@
 <TestFixture>
 Public Class MenuTests
 
-    Private Shared Sub Raise(c As Object, method As String, e As EventArgs)
-        c.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {e})
-    End Sub
-    Private Shared Sub Click(c As Control)
-        Raise(c, "OnClick", EventArgs.Empty)
-    End Sub
     Private Shared Function TheMenu() As FormMenu
         Return Global.Renmelix.My.MyProject.Forms.FormMenu
     End Function

@@ -8,7 +8,6 @@ Public Class ResourceTests
         Dim Menu = Global.Renmelix.My.MyProject.Forms.FormMenu
         Menu.Show()
         Dim Labels = Function() {Menu.LabelNewGame.Text, Menu.LabelContinueGame.Text, Menu.LabelExit.Text, Menu.LabelDifficultyLevel.Text}
-        Dim Click = Sub(l As Label) GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(l, {EventArgs.Empty})
         Click(Menu.LabelEnglish)
         Assert.AreEqual({"NEW GAME", "CONTINUE GAME", "EXIT", "Difficulty level:"}, Labels())
         Click(Menu.LabelDeutsch)
