@@ -94,7 +94,7 @@ Partial Public Class FormMenu
         End Select
     End Sub
 
-    ' Deutsch, English and Français are languages 0, 1 and 2, the suffixes of the resources.
+    ' Deutsch, English, Français and Italiano are languages 0, 1, 2 and 3, the suffixes of the resources.
     Private Sub LabelDeutsch_Click(sender As Object, e As System.EventArgs) Handles LabelDeutsch.Click
         script.SetLanguage(0)
     End Sub
@@ -103,6 +103,9 @@ Partial Public Class FormMenu
     End Sub
     Private Sub LabelFrancais_Click(sender As Object, e As System.EventArgs) Handles LabelFrancais.Click
         script.SetLanguage(2)
+    End Sub
+    Private Sub LabelItaliano_Click(sender As Object, e As System.EventArgs) Handles LabelItaliano.Click
+        script.SetLanguage(3)
     End Sub
 
     Private Sub LabelNewGame_Click(sender As Object, e As System.EventArgs) Handles LabelNewGame.Click
@@ -274,10 +277,10 @@ Partial Public Class FormMenu
     ''' Every clickable menu label shows the yellow hover image while the pointer is over it, as
     ''' FormGame's LabelCapitulate does.
     ''' </summary>
-    Private Sub Label_MouseEnter(sender As Object, e As System.EventArgs) Handles LabelAbout.MouseEnter, LabelAboutBack.MouseEnter, LabelContinueGame.MouseEnter, LabelContinueGameBack.MouseEnter, LabelDeleteGame1.MouseEnter, LabelDeleteGame2.MouseEnter, LabelDeleteGame3.MouseEnter, LabelDeleteGame4.MouseEnter, LabelDeutsch.MouseEnter, LabelEnglish.MouseEnter, LabelFrancais.MouseEnter, LabelExit.MouseEnter, LabelNewGame.MouseEnter, LabelNewGameBack.MouseEnter, LabelPlay.MouseEnter, LabelSavedGame1.MouseEnter, LabelSavedGame2.MouseEnter, LabelSavedGame3.MouseEnter, LabelSavedGame4.MouseEnter
+    Private Sub Label_MouseEnter(sender As Object, e As System.EventArgs) Handles LabelAbout.MouseEnter, LabelAboutBack.MouseEnter, LabelContinueGame.MouseEnter, LabelContinueGameBack.MouseEnter, LabelDeleteGame1.MouseEnter, LabelDeleteGame2.MouseEnter, LabelDeleteGame3.MouseEnter, LabelDeleteGame4.MouseEnter, LabelDeutsch.MouseEnter, LabelEnglish.MouseEnter, LabelFrancais.MouseEnter, LabelItaliano.MouseEnter, LabelExit.MouseEnter, LabelNewGame.MouseEnter, LabelNewGameBack.MouseEnter, LabelPlay.MouseEnter, LabelSavedGame1.MouseEnter, LabelSavedGame2.MouseEnter, LabelSavedGame3.MouseEnter, LabelSavedGame4.MouseEnter
         sender.Image = My.Resources.LabelHoverYellow
     End Sub
-    Private Sub Label_MouseLeave(sender As Object, e As System.EventArgs) Handles LabelAbout.MouseLeave, LabelAboutBack.MouseLeave, LabelContinueGame.MouseLeave, LabelContinueGameBack.MouseLeave, LabelDeleteGame1.MouseLeave, LabelDeleteGame2.MouseLeave, LabelDeleteGame3.MouseLeave, LabelDeleteGame4.MouseLeave, LabelDeutsch.MouseLeave, LabelEnglish.MouseLeave, LabelFrancais.MouseLeave, LabelExit.MouseLeave, LabelNewGame.MouseLeave, LabelNewGameBack.MouseLeave, LabelPlay.MouseLeave, LabelSavedGame1.MouseLeave, LabelSavedGame2.MouseLeave, LabelSavedGame3.MouseLeave, LabelSavedGame4.MouseLeave
+    Private Sub Label_MouseLeave(sender As Object, e As System.EventArgs) Handles LabelAbout.MouseLeave, LabelAboutBack.MouseLeave, LabelContinueGame.MouseLeave, LabelContinueGameBack.MouseLeave, LabelDeleteGame1.MouseLeave, LabelDeleteGame2.MouseLeave, LabelDeleteGame3.MouseLeave, LabelDeleteGame4.MouseLeave, LabelDeutsch.MouseLeave, LabelEnglish.MouseLeave, LabelFrancais.MouseLeave, LabelItaliano.MouseLeave, LabelExit.MouseLeave, LabelNewGame.MouseLeave, LabelNewGameBack.MouseLeave, LabelPlay.MouseLeave, LabelSavedGame1.MouseLeave, LabelSavedGame2.MouseLeave, LabelSavedGame3.MouseLeave, LabelSavedGame4.MouseLeave
         sender.Image = Nothing
     End Sub
 End Class
