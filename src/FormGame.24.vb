@@ -333,19 +333,22 @@ Partial Public Class FormGame
     ''' on (52,7).
     ''' </summary>
     Public Sub PictureBoxField1771m_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField1771.Paint
-        Select Case script.FieldState(52, 7)
-            Case eState.FIELD_04_BUILDING_CHURCH, eState.FIELD_06_BUILDING_RAILROADCROSSING, eState.FIELD_05_BUILDING_LIGHTHOUSE, eState.FIELD_18_BUILDING_CHURCHTOWER
-                e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 9, 1, script.FieldSideLength - 2, 1)
-                e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 2, 1, script.FieldSideLength - 2, 8)
-                e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 10, 2, script.FieldSideLength - 3, 2)
-                e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 3, 2, script.FieldSideLength - 3, 9)
-            Case eState.FIELD_10_BUILDING_RAILROADSTATION, eState.FIELD_11_BUILDING_FIRESTATION,
-                eState.FIELD_12_BUILDING_POLICESTATION, eState.FIELD_20_BUILDING_PETSHOP
-                e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 9, 1, script.FieldSideLength - 2, 1)
-                e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 2, 1, script.FieldSideLength - 2, 8)
-                e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 10, 2, script.FieldSideLength - 3, 2)
-                e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 3, 2, script.FieldSideLength - 3, 9)
-        End Select
+        If script.FieldState(59, 0) <> 14 And
+            script.FieldState(59, 0) <> 15 Then
+            Select Case script.FieldState(52, 7)
+                Case eState.FIELD_04_BUILDING_CHURCH, eState.FIELD_06_BUILDING_RAILROADCROSSING, eState.FIELD_05_BUILDING_LIGHTHOUSE, eState.FIELD_18_BUILDING_CHURCHTOWER
+                    e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 9, 1, script.FieldSideLength - 2, 1)
+                    e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 2, 1, script.FieldSideLength - 2, 8)
+                    e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 10, 2, script.FieldSideLength - 3, 2)
+                    e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 3, 2, script.FieldSideLength - 3, 9)
+                Case eState.FIELD_10_BUILDING_RAILROADSTATION, eState.FIELD_11_BUILDING_FIRESTATION,
+                    eState.FIELD_12_BUILDING_POLICESTATION, eState.FIELD_20_BUILDING_PETSHOP
+                    e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 9, 1, script.FieldSideLength - 2, 1)
+                    e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 2, 1, script.FieldSideLength - 2, 8)
+                    e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 10, 2, script.FieldSideLength - 3, 2)
+                    e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 3, 2, script.FieldSideLength - 3, 9)
+            End Select
+        End If
     End Sub
     ''' <summary>
     ''' Tile (59,14), number 1785. It is the bottom-right corner of the block centered on (52,7).
