@@ -19,9 +19,11 @@ Partial Public Class FormGame
         ' 17:05 gives "1705". The "00" format pads single digits with a leading zero, and every
         ' comparison below depends on that; unpadded, 7:05 would become "705", match no line, and
         ' leave the previous minute's picture showing.
-        TimeFlag = Format(Now.Hour, "00") & Format(Now.Minute, "00")
+        Dim TimeNow As DateTime = Now
+        TimeFlag = Format(TimeNow.Hour, "00") & Format(TimeNow.Minute, "00")
 
         ' PictureBoxClock (12 Hr)
+        Dim OldImage As System.Drawing.Image = PictureBoxClock.Image
         If TimeFlag = "0000" Or TimeFlag = "1200" Then PictureBoxClock.Image = My.Resources.Resources.Clock1200
         ' Each line below maps two keys twelve hours apart to one image named "Clock" plus the
         ' 12-hour time. Hour 0 counts as 12, so midnight and noon share the Clock12xx images; for
@@ -795,6 +797,8 @@ Partial Public Class FormGame
         ' image resource has to keep the Clock plus 12-hour "HHmm" naming, with 12 in place of 00,
         ' or these references stop compiling.
         If TimeFlag = "1159" Or TimeFlag = "2359" Then PictureBoxClock.Image = My.Resources.Resources.Clock1159
+
+        If OldImage IsNot Nothing AndAlso OldImage IsNot PictureBoxClock.Image Then OldImage.Dispose()
 
         ' Show Time
         ToolTip.SetToolTip(PictureBoxClock, Now.ToShortTimeString)
