@@ -149,6 +149,8 @@ Partial Module script
 
             UnitClass(PassiveCol, PassiveRow) = UnitClass(ActiveCol, ActiveRow)
             UnitClass(ActiveCol, ActiveRow) = 0
+            LastDodgeDirection(PassiveCol, PassiveRow) = LastDodgeDirection(ActiveCol, ActiveRow)
+            LastDodgeDirection(ActiveCol, ActiveRow) = Nothing
             Energy(PassiveCol, PassiveRow) = Energy(ActiveCol, ActiveRow) - EnergyConsumption
             Energy(ActiveCol, ActiveRow) = 0
             Ammo(PassiveCol, PassiveRow) = Ammo(ActiveCol, ActiveRow)
