@@ -48,7 +48,7 @@ Partial Module script
         Advantage = 0.5
 
         'Berechnung:
-        AdvantageBases = NumberOfBlueBases / (NumberOfBlueBases + NumberOfRedBases)
+        If NumberOfBlueBases + NumberOfRedBases > 0 Then : AdvantageBases = NumberOfBlueBases / (NumberOfBlueBases + NumberOfRedBases) : End If
         ' Int32 / Int32 gives a Double here, which is narrowed into the Single. The > 0 guard
         ' keeps the 0.5 default instead of dividing by zero.
         If NumberOfBlueResources + NumberOfRedResources > 0 Then : AdvantageResources = NumberOfBlueResources / (NumberOfBlueResources + NumberOfRedResources) : End If
@@ -60,7 +60,7 @@ Partial Module script
         If BlueDefensivePotential + RedDefensivePotential > 0 Then : AdvantageDefensivePotential = BlueDefensivePotential / (BlueDefensivePotential + RedDefensivePotential) : End If
         If BlueMobility + RedMobility > 0 Then : AdvantageMobility = BlueMobility / (BlueMobility + RedMobility) : End If
         If BlueEnergy + RedEnergy > 0 Then : AdvantageEnergy = BlueEnergy / (BlueEnergy + RedEnergy) : End If
-        Advantage = BlueAdvantage / (BlueAdvantage + RedAdvantage)
+        If BlueAdvantage + RedAdvantage <> 0 Then : Advantage = BlueAdvantage / (BlueAdvantage + RedAdvantage) : End If
 
         'Ausgabe:
         FormStatus.PictureBoxAdvantageBases.SetBounds(((1 - AdvantageBases) * 120 + 120 + (40 - Math.Abs(0.5 - AdvantageBases) * 100) / 2) * sf, 34 * sf, Math.Abs(0.5 - AdvantageBases) * 100 * sf, Math.Abs(0.5 - AdvantageBases) * 16 * sf)
