@@ -172,8 +172,10 @@ Partial Module script
         ' This runs on every language change as well as on the first fill.
         CheckForSavedGames()
         ' Background returns at once, so the launch sound plays while the menu stays responsive.
-        ' It ignores SoundOn and the turn check in PlaySound.
-        My.Computer.Audio.Play(My.Resources.Launch, AudioPlayMode.Background)
+        ' It follows SoundOn but ignores the turn check in PlaySound.
+        If SoundOn = True Then
+            My.Computer.Audio.Play(My.Resources.Launch, AudioPlayMode.Background)
+        End If
     End Sub
 
     ''' <summary>
