@@ -111,7 +111,7 @@ Partial Module script
 
                     'On which fields can a unit shooter attack?
                     '1. Wahlstatt -> Kieselfeld, Feld mit blauer Basis, Feld mit roter Basis, roter Arbeiter, blauer Arbeiter, rote Basis für Arbeiter, blaue Basis für Arbeiter, rotes Geschütz, blaues Geschütz, Feld mit roter Basis für Geschütz, Feld mit blauer Basis für Geschütz, rote Basis für kleinen Satelliten, blaue Basis für kleinen Satelliten, rote Basis für großen Satelliten, blaue Basis für großen Satelliten
-                    Case "1>7", "1>8", "1>10", "1>11", "1>18", "1>19", "4>7", "4>8", "4>18", "7>1", "7>2", "7>4", "7>5", "7>16", "7>17", "10>1", "10>2", "7>16"
+                    Case "1>7", "1>8", "1>10", "1>11", "1>18", "1>19", "4>7", "4>8", "4>18", "7>1", "7>2", "7>4", "7>5", "7>16", "7>17", "10>1", "10>2", "10>16"
 
                         ' Every handler in this Select takes the selected field first and the
                         ' clicked field second. Swapping the argument pairs would make the target

@@ -96,6 +96,15 @@ Public Class GameTests
     End Sub
 
     <Test>
+    Public Sub RedAttackerOnABaseAttacksTheBlueTransporterBesideIt()
+        Place(20, 10, 10, 3)
+        Place(21, 10, 16, 0)
+        script.Action(20, 10)
+        script.Action(21, 10)
+        Assert.AreEqual(0, script.ActionsLeft(20, 10), "the attack uses up the attacker's actions")
+    End Sub
+
+    <Test>
     Public Sub DestroyingRedsLastUnitMakesBlueWin()
         For i = 0 To 1799
             If script.FieldState(i \ 30, i Mod 30) >= 7 And script.FieldState(i \ 30, i Mod 30) <= 11 Then script.FieldState(i \ 30, i Mod 30) = 6
