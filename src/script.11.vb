@@ -37,6 +37,8 @@ Partial Module script
             ' two lines in any pair would move 0 instead.
             UnitClass(PassiveCol, PassiveRow) = UnitClass(ActiveCol, ActiveRow)
             UnitClass(ActiveCol, ActiveRow) = 0
+            LastDodgeDirection(PassiveCol, PassiveRow) = LastDodgeDirection(ActiveCol, ActiveRow)
+            LastDodgeDirection(ActiveCol, ActiveRow) = Nothing
 
             ' Example: 30 energy with a consumption of 12 arrives as 18.
             Energy(PassiveCol, PassiveRow) = Energy(ActiveCol, ActiveRow) - EnergyConsumption

@@ -703,7 +703,7 @@ Partial Module script
                     If DodgePossibleR Then Direction = "R"
                     If DodgePossibleL And (Direction = Nothing Or LastDodgeDirection(Col, Row) = "L") Then Direction = "L"
                 End If
-                ' Move and GainField carry this to the unit's new field.
+                ' Move, Equip, Conquer and GainField carry this to the unit's new field.
                 LastDodgeDirection(Col, Row) = Direction
             End If
         End If
