@@ -4,9 +4,9 @@ Public Class FormExitGame
     ''' </summary>
     Private Sub FormExitGame_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         Me.SetBounds(CInt((script.ScreenWidth - 400 * script.sf) / 2), CInt((script.ScreenHeight - 200 * script.sf) / 2), CInt(400 * script.sf), CInt(200 * script.sf))
-        LabelExitGame.SetBounds(CInt(10 * script.sf), CInt(10 * script.sf), CInt(380 * script.sf), CInt(50 * script.sf)) : LabelExitGame.Font = New Font("Arial Black", 12 * script.sf)
-        LabelExit.SetBounds(CInt(10 * script.sf), CInt(80 * script.sf), CInt(380 * script.sf), CInt(40 * script.sf)) : LabelExit.Font = New Font("Arial Black", 20 * script.sf)
-        LabelBack.SetBounds(CInt(10 * script.sf), CInt(140 * script.sf), CInt(380 * script.sf), CInt(40 * script.sf)) : LabelBack.Font = New Font("Arial Black", 20 * script.sf)
+        LabelExitGame.SetBounds(CInt(10 * script.sf), CInt(10 * script.sf), CInt(380 * script.sf), CInt(50 * script.sf)) : LabelExitGame.Font = New Font("Arial Black", 12 * script.sf, LabelExitGame.Font.Style)
+        LabelExit.SetBounds(CInt(10 * script.sf), CInt(80 * script.sf), CInt(380 * script.sf), CInt(40 * script.sf)) : LabelExit.Font = New Font("Arial Black", 20 * script.sf, LabelExit.Font.Style)
+        LabelBack.SetBounds(CInt(10 * script.sf), CInt(140 * script.sf), CInt(380 * script.sf), CInt(40 * script.sf)) : LabelBack.Font = New Font("Arial Black", 20 * script.sf, LabelBack.Font.Style)
 
         Select Case script.Language
             Case 0

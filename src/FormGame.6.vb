@@ -68,22 +68,22 @@ Partial Public Class FormGame
 
         ' Every position, size and font size from here on is given in 800 by 100 panel units and
         ' multiplied by sf. A new control has to follow the same pattern to scale with the screen.
-        LabelBluePlayerName.Font = New Font("Arial Black", 18 * sf)
+        LabelBluePlayerName.Font = New Font("Arial Black", 18 * sf, LabelBluePlayerName.Font.Style)
 
         LabelVs.SetBounds(350 * sf, 0, 100 * sf, 35 * sf)
-        LabelVs.Font = New Font("Arial Black", 18 * sf)
+        LabelVs.Font = New Font("Arial Black", 18 * sf, LabelVs.Font.Style)
 
         ' BoundsSpecified.Location applies only x and y. The zero width and height are ignored, so
         ' the label keeps its current size.
         LabelRedPlayerName.SetBounds(445 * sf, 0, 0, 0, BoundsSpecified.Location)
-        LabelRedPlayerName.Font = New Font("Arial Black", 18 * sf)
+        LabelRedPlayerName.Font = New Font("Arial Black", 18 * sf, LabelRedPlayerName.Font.Style)
 
         PictureBoxTurn.SetBounds(10 * sf, 39 * sf, 340 * sf, 10 * sf)
 
         PictureBoxStar.SetBounds(10 * sf, 2 * sf, 38 * sf, 36 * sf)
 
         LabelRound.SetBounds(350 * sf, 35 * sf, 100 * sf, 20 * sf)
-        LabelRound.Font = New Font("Arial Black", 10 * sf)
+        LabelRound.Font = New Font("Arial Black", 10 * sf, LabelRound.Font.Style)
 
         PictureBoxClock.SetBounds(385 * sf, 0 * sf, 30 * sf, 10 * sf)
 
@@ -92,13 +92,13 @@ Partial Public Class FormGame
         PictureBoxLogoRight.SetBounds(690 * sf, 65 * sf, 100 * sf, 25 * sf)
 
         LabelBlueAdvantage.SetBounds(350 * sf, 60 * sf, 50 * sf, 20 * sf)
-        LabelBlueAdvantage.Font = New Font("Arial Black", 12 * sf)
+        LabelBlueAdvantage.Font = New Font("Arial Black", 12 * sf, LabelBlueAdvantage.Font.Style)
 
         LabelAdvantage.SetBounds(394 * sf, 60 * sf, 12 * sf, 20 * sf)
-        LabelAdvantage.Font = New Font("Arial Black", 12 * sf)
+        LabelAdvantage.Font = New Font("Arial Black", 12 * sf, LabelAdvantage.Font.Style)
 
         LabelRedAdvantage.SetBounds(400 * sf, 60 * sf, 50 * sf, 20 * sf)
-        LabelRedAdvantage.Font = New Font("Arial Black", 12 * sf)
+        LabelRedAdvantage.Font = New Font("Arial Black", 12 * sf, LabelRedAdvantage.Font.Style)
 
         LabelHelp.SetBounds(10 * sf, 39 * sf, 340 * sf, 60 * sf)
         LabelHelp.Font = New Font("Arial", 6 * sf)
@@ -118,37 +118,37 @@ Partial Public Class FormGame
         PictureBoxBlueDestroyed.SetBounds(118 * sf, 64 * sf, 13 * sf, 13 * sf)
 
         LabelBlueDestroyed.SetBounds(113 * sf, 80 * sf, 23 * sf, 10 * sf)
-        LabelBlueDestroyed.Font = New Font("Arial Black", 6 * sf)
+        LabelBlueDestroyed.Font = New Font("Arial Black", 6 * sf, LabelBlueDestroyed.Font.Style)
 
         PictureBoxBlueField.SetBounds(146 * sf, 64 * sf, 13 * sf, 13 * sf)
 
         LabelBlueFields.SetBounds(140 * sf, 80 * sf, 26 * sf, 10 * sf)
-        LabelBlueFields.Font = New Font("Arial Black", 6 * sf)
+        LabelBlueFields.Font = New Font("Arial Black", 6 * sf, LabelBlueFields.Font.Style)
 
         LabelBlueUnits.SetBounds(170 * sf, 72 * sf, 23 * sf, 10 * sf)
-        LabelBlueUnits.Font = New Font("Arial Black", 6 * sf)
+        LabelBlueUnits.Font = New Font("Arial Black", 6 * sf, LabelBlueUnits.Font.Style)
 
         PictureBoxBlueAttacker.SetBounds(193 * sf, 63 * sf, 13 * sf, 13 * sf)
 
         LabelBlueAttackers.SetBounds(206 * sf, 65 * sf, 23 * sf, 10 * sf)
-        LabelBlueAttackers.Font = New Font("Arial Black", 6 * sf)
+        LabelBlueAttackers.Font = New Font("Arial Black", 6 * sf, LabelBlueAttackers.Font.Style)
 
         PictureBoxBlueDefender.SetBounds(193 * sf, 78 * sf, 13 * sf, 13 * sf)
 
         LabelBlueDefenders.SetBounds(206 * sf, 80 * sf, 23 * sf, 10 * sf)
-        LabelBlueDefenders.Font = New Font("Arial Black", 6 * sf)
+        LabelBlueDefenders.Font = New Font("Arial Black", 6 * sf, LabelBlueDefenders.Font.Style)
 
         LabelOBlue.SetBounds(229 * sf, 57 * sf, 10 * sf, 10 * sf)
-        LabelOBlue.Font = New Font("Arial", 5 * sf)
+        LabelOBlue.Font = New Font("Arial", 5 * sf, LabelOBlue.Font.Style)
 
         LabelDBlue.SetBounds(229 * sf, 67 * sf, 10 * sf, 10 * sf)
-        LabelDBlue.Font = New Font("Arial", 5 * sf)
+        LabelDBlue.Font = New Font("Arial", 5 * sf, LabelDBlue.Font.Style)
 
         LabelMBlue.SetBounds(229 * sf, 77 * sf, 10 * sf, 10 * sf)
-        LabelMBlue.Font = New Font("Arial", 5 * sf)
+        LabelMBlue.Font = New Font("Arial", 5 * sf, LabelMBlue.Font.Style)
 
         LabelEBlue.SetBounds(229 * sf, 87 * sf, 10 * sf, 10 * sf)
-        LabelEBlue.Font = New Font("Arial", 5 * sf)
+        LabelEBlue.Font = New Font("Arial", 5 * sf, LabelEBlue.Font.Style)
 
         PictureBoxBlueOffensive.SetBounds(239 * sf, 60 * sf, 50 * sf, 4 * sf)
 
@@ -161,45 +161,45 @@ Partial Public Class FormGame
         PictureBoxBlueBases.SetBounds(293 * sf, 57 * sf, 55 * sf, 21 * sf)
 
         LabelBlueResources.SetBounds(293 * sf, 78 * sf, 55 * sf, 10 * sf)
-        LabelBlueResources.Font = New Font("Arial Black", 6 * sf)
+        LabelBlueResources.Font = New Font("Arial Black", 6 * sf, LabelBlueResources.Font.Style)
 
         LabelBlueResourceIncrease.SetBounds(293 * sf, 88 * sf, 55 * sf, 9 * sf)
-        LabelBlueResourceIncrease.Font = New Font("Arial Black", 5 * sf)
+        LabelBlueResourceIncrease.Font = New Font("Arial Black", 5 * sf, LabelBlueResourceIncrease.Font.Style)
 
         PictureBoxRedDestroyed.SetBounds(668 * sf, 64 * sf, 13 * sf, 13 * sf)
 
         LabelRedDestroyed.SetBounds(663 * sf, 80 * sf, 23 * sf, 10 * sf)
-        LabelRedDestroyed.Font = New Font("Arial Black", 6 * sf)
+        LabelRedDestroyed.Font = New Font("Arial Black", 6 * sf, LabelRedDestroyed.Font.Style)
 
         PictureBoxRedField.SetBounds(639 * sf, 64 * sf, 13 * sf, 13 * sf)
 
         LabelRedFields.SetBounds(633 * sf, 80 * sf, 26 * sf, 10 * sf)
-        LabelRedFields.Font = New Font("Arial Black", 6 * sf)
+        LabelRedFields.Font = New Font("Arial Black", 6 * sf, LabelRedFields.Font.Style)
 
         LabelRedUnits.SetBounds(510 * sf, 72 * sf, 23 * sf, 10 * sf)
-        LabelRedUnits.Font = New Font("Arial Black", 6 * sf)
+        LabelRedUnits.Font = New Font("Arial Black", 6 * sf, LabelRedUnits.Font.Style)
 
         PictureBoxRedAttacker.SetBounds(533 * sf, 63 * sf, 13 * sf, 13 * sf)
 
         LabelRedAttackers.SetBounds(546 * sf, 65 * sf, 23 * sf, 10 * sf)
-        LabelRedAttackers.Font = New Font("Arial Black", 6 * sf)
+        LabelRedAttackers.Font = New Font("Arial Black", 6 * sf, LabelRedAttackers.Font.Style)
 
         PictureBoxRedDefender.SetBounds(533 * sf, 78 * sf, 13 * sf, 13 * sf)
 
         LabelRedDefenders.SetBounds(546 * sf, 80 * sf, 23 * sf, 10 * sf)
-        LabelRedDefenders.Font = New Font("Arial Black", 6 * sf)
+        LabelRedDefenders.Font = New Font("Arial Black", 6 * sf, LabelRedDefenders.Font.Style)
 
         LabelORed.SetBounds(569 * sf, 57 * sf, 10 * sf, 10 * sf)
-        LabelORed.Font = New Font("Arial", 5 * sf)
+        LabelORed.Font = New Font("Arial", 5 * sf, LabelORed.Font.Style)
 
         LabelDRed.SetBounds(569 * sf, 67 * sf, 10 * sf, 10 * sf)
-        LabelDRed.Font = New Font("Arial", 5 * sf)
+        LabelDRed.Font = New Font("Arial", 5 * sf, LabelDRed.Font.Style)
 
         LabelMRed.SetBounds(569 * sf, 77 * sf, 10 * sf, 10 * sf)
-        LabelMRed.Font = New Font("Arial", 5 * sf)
+        LabelMRed.Font = New Font("Arial", 5 * sf, LabelMRed.Font.Style)
 
         LabelERed.SetBounds(569 * sf, 87 * sf, 10 * sf, 10 * sf)
-        LabelERed.Font = New Font("Arial", 5 * sf)
+        LabelERed.Font = New Font("Arial", 5 * sf, LabelERed.Font.Style)
 
         PictureBoxRedOffensive.SetBounds(579 * sf, 60 * sf, 50 * sf, 4 * sf)
 
@@ -212,23 +212,23 @@ Partial Public Class FormGame
         PictureBoxRedBases.SetBounds(451 * sf, 57 * sf, 55 * sf, 21 * sf)
 
         LabelRedResources.SetBounds(451 * sf, 78 * sf, 55 * sf, 10 * sf)
-        LabelRedResources.Font = New Font("Arial Black", 6 * sf)
+        LabelRedResources.Font = New Font("Arial Black", 6 * sf, LabelRedResources.Font.Style)
 
         LabelRedResourceIncrease.SetBounds(451 * sf, 88 * sf, 55 * sf, 9 * sf)
-        LabelRedResourceIncrease.Font = New Font("Arial Black", 5 * sf)
+        LabelRedResourceIncrease.Font = New Font("Arial Black", 5 * sf, LabelRedResourceIncrease.Font.Style)
 
         ' Only the font is set here. The position stays as designed, and the text is set per
         ' language further down.
-        LabelCapitulate.Font = New Font("Arial Black", 6 * sf)
+        LabelCapitulate.Font = New Font("Arial Black", 6 * sf, LabelCapitulate.Font.Style)
 
         LabelDifficultyLevel.SetBounds(665 * sf, 4 * sf, 32 * sf, 32 * sf)
-        LabelDifficultyLevel.Font = New Font("Arial Black", 18 * sf)
+        LabelDifficultyLevel.Font = New Font("Arial Black", 18 * sf, LabelDifficultyLevel.Font.Style)
 
         LabelAttribute1.SetBounds(565 * sf, 4 * sf, 100 * sf, 16 * sf)
-        LabelAttribute1.Font = New Font("Arial Black", 6 * sf)
+        LabelAttribute1.Font = New Font("Arial Black", 6 * sf, LabelAttribute1.Font.Style)
 
         LabelAttribute2.SetBounds(565 * sf, 20 * sf, 100 * sf, 16 * sf)
-        LabelAttribute2.Font = New Font("Arial Black", 6 * sf)
+        LabelAttribute2.Font = New Font("Arial Black", 6 * sf, LabelAttribute2.Font.Style)
 
         ' The sound and mini unit info icons mirror the current settings before the game is shown,
         ' so the toggles display the right state from the first frame.

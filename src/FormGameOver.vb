@@ -13,7 +13,7 @@ Public Class FormGameOver
         Else
             Me.SetBounds(CInt((script.ScreenWidth - script.ScreenHeight * 1.6) / 2 + script.ScreenHeight * 1.6 / 4), 0, CInt(script.ScreenHeight * 1.6 / 2), CInt(script.ScreenHeight * 1.6 / 2))
         End If
-        LabelWinner.SetBounds(CInt(10 * script.sf), CInt(280 * script.sf), CInt(380 * script.sf), CInt(100 * script.sf)) : LabelWinner.Font = New Font("Arial Black", 20 * script.sf)
+        LabelWinner.SetBounds(CInt(10 * script.sf), CInt(280 * script.sf), CInt(380 * script.sf), CInt(100 * script.sf)) : LabelWinner.Font = New Font("Arial Black", 20 * script.sf, LabelWinner.Font.Style)
         PictureBoxClose.SetBounds(CInt(380 * script.sf), CInt(5 * script.sf), CInt(15 * script.sf), CInt(15 * script.sf))
     End Sub
 

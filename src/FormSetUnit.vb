@@ -4,13 +4,13 @@ Public Class FormSetUnit
     ''' with; the captions are the unit class names in the current language.
     ''' </summary>
     Private Sub FormSetUnit_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
-        LabelUnitClassFA.SetBounds(10 * sf2, 22 * sf2, 165 * sf2, 24 * sf2) : LabelUnitClassFA.Font = New Font("Arial Black", 8 * sf2)
-        LabelUnitClassMA.SetBounds(10 * sf2, 47 * sf2, 165 * sf2, 24 * sf2) : LabelUnitClassMA.Font = New Font("Arial Black", 8 * sf2)
-        LabelUnitClassSA.SetBounds(10 * sf2, 72 * sf2, 165 * sf2, 24 * sf2) : LabelUnitClassSA.Font = New Font("Arial Black", 8 * sf2)
-        LabelUnitClassFD.SetBounds(10 * sf2, 97 * sf2, 165 * sf2, 24 * sf2) : LabelUnitClassFD.Font = New Font("Arial Black", 8 * sf2)
-        LabelUnitClassMD.SetBounds(10 * sf2, 122 * sf2, 165 * sf2, 24 * sf2) : LabelUnitClassMD.Font = New Font("Arial Black", 8 * sf2)
-        LabelUnitClassRD.SetBounds(10 * sf2, 147 * sf2, 165 * sf2, 24 * sf2) : LabelUnitClassRD.Font = New Font("Arial Black", 8 * sf2)
-        LabelUnitClassT.SetBounds(10 * sf2, 172 * sf2, 165 * sf2, 24 * sf2) : LabelUnitClassT.Font = New Font("Arial Black", 8 * sf2)
+        LabelUnitClassFA.SetBounds(10 * sf2, 22 * sf2, 165 * sf2, 24 * sf2) : LabelUnitClassFA.Font = New Font("Arial Black", 8 * sf2, LabelUnitClassFA.Font.Style)
+        LabelUnitClassMA.SetBounds(10 * sf2, 47 * sf2, 165 * sf2, 24 * sf2) : LabelUnitClassMA.Font = New Font("Arial Black", 8 * sf2, LabelUnitClassMA.Font.Style)
+        LabelUnitClassSA.SetBounds(10 * sf2, 72 * sf2, 165 * sf2, 24 * sf2) : LabelUnitClassSA.Font = New Font("Arial Black", 8 * sf2, LabelUnitClassSA.Font.Style)
+        LabelUnitClassFD.SetBounds(10 * sf2, 97 * sf2, 165 * sf2, 24 * sf2) : LabelUnitClassFD.Font = New Font("Arial Black", 8 * sf2, LabelUnitClassFD.Font.Style)
+        LabelUnitClassMD.SetBounds(10 * sf2, 122 * sf2, 165 * sf2, 24 * sf2) : LabelUnitClassMD.Font = New Font("Arial Black", 8 * sf2, LabelUnitClassMD.Font.Style)
+        LabelUnitClassRD.SetBounds(10 * sf2, 147 * sf2, 165 * sf2, 24 * sf2) : LabelUnitClassRD.Font = New Font("Arial Black", 8 * sf2, LabelUnitClassRD.Font.Style)
+        LabelUnitClassT.SetBounds(10 * sf2, 172 * sf2, 165 * sf2, 24 * sf2) : LabelUnitClassT.Font = New Font("Arial Black", 8 * sf2, LabelUnitClassT.Font.Style)
         PictureBoxClose.SetBounds(180 * sf2, 4 * sf2, 15 * sf2, 15 * sf2)
 
         ' Only languages 0 to 3 are handled, as in FormStatus.

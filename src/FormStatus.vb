@@ -21,46 +21,46 @@ Public Class FormStatus
         ' Positions, sizes and font sizes are given on a 400-unit grid and multiplied by
         ' script.sf. These rows replace the designer's bounds and fonts, and the row offsets
         ' differ from the designer's.
-        LabelBlueBases.SetBounds(0, CInt(10 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelBlueBases.Font = New Font("Arial Black", 16 * script.sf)
-        LabelBases.SetBounds(CInt(100 * script.sf), CInt(10 * script.sf), CInt(200 * script.sf), CInt(24 * script.sf)) : LabelBases.Font = New Font("Arial Black", 8 * script.sf)
-        LabelRedBases.SetBounds(CInt(300 * script.sf), CInt(10 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelRedBases.Font = New Font("Arial Black", 16 * script.sf)
+        LabelBlueBases.SetBounds(0, CInt(10 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelBlueBases.Font = New Font("Arial Black", 16 * script.sf, LabelBlueBases.Font.Style)
+        LabelBases.SetBounds(CInt(100 * script.sf), CInt(10 * script.sf), CInt(200 * script.sf), CInt(24 * script.sf)) : LabelBases.Font = New Font("Arial Black", 8 * script.sf, LabelBases.Font.Style)
+        LabelRedBases.SetBounds(CInt(300 * script.sf), CInt(10 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelRedBases.Font = New Font("Arial Black", 16 * script.sf, LabelRedBases.Font.Style)
 
-        LabelBlueResources.SetBounds(0, CInt(47 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelBlueResources.Font = New Font("Arial Black", 16 * script.sf)
-        LabelResources.SetBounds(CInt(100 * script.sf), CInt(47 * script.sf), CInt(200 * script.sf), CInt(24 * script.sf)) : LabelResources.Font = New Font("Arial Black", 8 * script.sf)
-        LabelRedResources.SetBounds(CInt(300 * script.sf), CInt(47 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelRedResources.Font = New Font("Arial Black", 16 * script.sf)
+        LabelBlueResources.SetBounds(0, CInt(47 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelBlueResources.Font = New Font("Arial Black", 16 * script.sf, LabelBlueResources.Font.Style)
+        LabelResources.SetBounds(CInt(100 * script.sf), CInt(47 * script.sf), CInt(200 * script.sf), CInt(24 * script.sf)) : LabelResources.Font = New Font("Arial Black", 8 * script.sf, LabelResources.Font.Style)
+        LabelRedResources.SetBounds(CInt(300 * script.sf), CInt(47 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelRedResources.Font = New Font("Arial Black", 16 * script.sf, LabelRedResources.Font.Style)
 
-        LabelBlueSupplyRate.SetBounds(0, CInt(84 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelBlueSupplyRate.Font = New Font("Arial Black", 16 * script.sf)
-        LabelResourceIncrease.SetBounds(CInt(100 * script.sf), CInt(84 * script.sf), CInt(200 * script.sf), CInt(24 * script.sf)) : LabelResourceIncrease.Font = New Font("Arial Black", 8 * script.sf)
-        LabelRedSupplyRate.SetBounds(CInt(300 * script.sf), CInt(84 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelRedSupplyRate.Font = New Font("Arial Black", 16 * script.sf)
+        LabelBlueSupplyRate.SetBounds(0, CInt(84 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelBlueSupplyRate.Font = New Font("Arial Black", 16 * script.sf, LabelBlueSupplyRate.Font.Style)
+        LabelResourceIncrease.SetBounds(CInt(100 * script.sf), CInt(84 * script.sf), CInt(200 * script.sf), CInt(24 * script.sf)) : LabelResourceIncrease.Font = New Font("Arial Black", 8 * script.sf, LabelResourceIncrease.Font.Style)
+        LabelRedSupplyRate.SetBounds(CInt(300 * script.sf), CInt(84 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelRedSupplyRate.Font = New Font("Arial Black", 16 * script.sf, LabelRedSupplyRate.Font.Style)
 
-        LabelBlueUnits.SetBounds(0, CInt(126 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelBlueUnits.Font = New Font("Arial Black", 16 * script.sf)
-        LabelUnits.SetBounds(CInt(100 * script.sf), CInt(126 * script.sf), CInt(200 * script.sf), CInt(24 * script.sf)) : LabelUnits.Font = New Font("Arial Black", 8 * script.sf)
-        LabelRedUnits.SetBounds(CInt(300 * script.sf), CInt(126 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelRedUnits.Font = New Font("Arial Black", 16 * script.sf)
+        LabelBlueUnits.SetBounds(0, CInt(126 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelBlueUnits.Font = New Font("Arial Black", 16 * script.sf, LabelBlueUnits.Font.Style)
+        LabelUnits.SetBounds(CInt(100 * script.sf), CInt(126 * script.sf), CInt(200 * script.sf), CInt(24 * script.sf)) : LabelUnits.Font = New Font("Arial Black", 8 * script.sf, LabelUnits.Font.Style)
+        LabelRedUnits.SetBounds(CInt(300 * script.sf), CInt(126 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelRedUnits.Font = New Font("Arial Black", 16 * script.sf, LabelRedUnits.Font.Style)
 
-        LabelBlueAttackersDefenders.SetBounds(0, CInt(163 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelBlueAttackersDefenders.Font = New Font("Arial Black", 16 * script.sf)
-        LabelAttackersDefenders.SetBounds(CInt(100 * script.sf), CInt(163 * script.sf), CInt(200 * script.sf), CInt(24 * script.sf)) : LabelAttackersDefenders.Font = New Font("Arial Black", 8 * script.sf)
-        LabelRedAttackersDefenders.SetBounds(CInt(300 * script.sf), CInt(163 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelRedAttackersDefenders.Font = New Font("Arial Black", 16 * script.sf)
+        LabelBlueAttackersDefenders.SetBounds(0, CInt(163 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelBlueAttackersDefenders.Font = New Font("Arial Black", 16 * script.sf, LabelBlueAttackersDefenders.Font.Style)
+        LabelAttackersDefenders.SetBounds(CInt(100 * script.sf), CInt(163 * script.sf), CInt(200 * script.sf), CInt(24 * script.sf)) : LabelAttackersDefenders.Font = New Font("Arial Black", 8 * script.sf, LabelAttackersDefenders.Font.Style)
+        LabelRedAttackersDefenders.SetBounds(CInt(300 * script.sf), CInt(163 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelRedAttackersDefenders.Font = New Font("Arial Black", 16 * script.sf, LabelRedAttackersDefenders.Font.Style)
 
-        LabelBlueOffensivePotential.SetBounds(0, CInt(205 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelBlueOffensivePotential.Font = New Font("Arial Black", 16 * script.sf)
-        LabelOffensivePotential.SetBounds(CInt(100 * script.sf), CInt(205 * script.sf), CInt(200 * script.sf), CInt(24 * script.sf)) : LabelOffensivePotential.Font = New Font("Arial Black", 8 * script.sf)
-        LabelRedOffensivePotential.SetBounds(CInt(300 * script.sf), CInt(205 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelRedOffensivePotential.Font = New Font("Arial Black", 16 * script.sf)
+        LabelBlueOffensivePotential.SetBounds(0, CInt(205 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelBlueOffensivePotential.Font = New Font("Arial Black", 16 * script.sf, LabelBlueOffensivePotential.Font.Style)
+        LabelOffensivePotential.SetBounds(CInt(100 * script.sf), CInt(205 * script.sf), CInt(200 * script.sf), CInt(24 * script.sf)) : LabelOffensivePotential.Font = New Font("Arial Black", 8 * script.sf, LabelOffensivePotential.Font.Style)
+        LabelRedOffensivePotential.SetBounds(CInt(300 * script.sf), CInt(205 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelRedOffensivePotential.Font = New Font("Arial Black", 16 * script.sf, LabelRedOffensivePotential.Font.Style)
 
-        LabelBlueDefensivePotential.SetBounds(0, CInt(242 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelBlueDefensivePotential.Font = New Font("Arial Black", 16 * script.sf)
-        LabelDefensivePotential.SetBounds(CInt(100 * script.sf), CInt(242 * script.sf), CInt(200 * script.sf), CInt(24 * script.sf)) : LabelDefensivePotential.Font = New Font("Arial Black", 8 * script.sf)
-        LabelRedDefensivePotential.SetBounds(CInt(300 * script.sf), CInt(242 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelRedDefensivePotential.Font = New Font("Arial Black", 16 * script.sf)
+        LabelBlueDefensivePotential.SetBounds(0, CInt(242 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelBlueDefensivePotential.Font = New Font("Arial Black", 16 * script.sf, LabelBlueDefensivePotential.Font.Style)
+        LabelDefensivePotential.SetBounds(CInt(100 * script.sf), CInt(242 * script.sf), CInt(200 * script.sf), CInt(24 * script.sf)) : LabelDefensivePotential.Font = New Font("Arial Black", 8 * script.sf, LabelDefensivePotential.Font.Style)
+        LabelRedDefensivePotential.SetBounds(CInt(300 * script.sf), CInt(242 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelRedDefensivePotential.Font = New Font("Arial Black", 16 * script.sf, LabelRedDefensivePotential.Font.Style)
 
-        LabelBlueMobility.SetBounds(0, CInt(279 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelBlueMobility.Font = New Font("Arial Black", 16 * script.sf)
-        LabelMobility.SetBounds(CInt(100 * script.sf), CInt(279 * script.sf), CInt(200 * script.sf), CInt(24 * script.sf)) : LabelMobility.Font = New Font("Arial Black", 8 * script.sf)
-        LabelRedMobility.SetBounds(CInt(300 * script.sf), CInt(279 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelRedMobility.Font = New Font("Arial Black", 16 * script.sf)
+        LabelBlueMobility.SetBounds(0, CInt(279 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelBlueMobility.Font = New Font("Arial Black", 16 * script.sf, LabelBlueMobility.Font.Style)
+        LabelMobility.SetBounds(CInt(100 * script.sf), CInt(279 * script.sf), CInt(200 * script.sf), CInt(24 * script.sf)) : LabelMobility.Font = New Font("Arial Black", 8 * script.sf, LabelMobility.Font.Style)
+        LabelRedMobility.SetBounds(CInt(300 * script.sf), CInt(279 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelRedMobility.Font = New Font("Arial Black", 16 * script.sf, LabelRedMobility.Font.Style)
 
-        LabelBlueEnergy.SetBounds(0, CInt(316 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelBlueEnergy.Font = New Font("Arial Black", 16 * script.sf)
-        LabelEnergy.SetBounds(CInt(100 * script.sf), CInt(316 * script.sf), CInt(200 * script.sf), CInt(24 * script.sf)) : LabelEnergy.Font = New Font("Arial Black", 8 * script.sf)
-        LabelRedEnergy.SetBounds(CInt(300 * script.sf), CInt(316 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelRedEnergy.Font = New Font("Arial Black", 16 * script.sf)
+        LabelBlueEnergy.SetBounds(0, CInt(316 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelBlueEnergy.Font = New Font("Arial Black", 16 * script.sf, LabelBlueEnergy.Font.Style)
+        LabelEnergy.SetBounds(CInt(100 * script.sf), CInt(316 * script.sf), CInt(200 * script.sf), CInt(24 * script.sf)) : LabelEnergy.Font = New Font("Arial Black", 8 * script.sf, LabelEnergy.Font.Style)
+        LabelRedEnergy.SetBounds(CInt(300 * script.sf), CInt(316 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelRedEnergy.Font = New Font("Arial Black", 16 * script.sf, LabelRedEnergy.Font.Style)
 
         ' The advantage values use a larger font (20) than the other rows (16).
-        LabelBlueAdvantage.SetBounds(0, CInt(358 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelBlueAdvantage.Font = New Font("Arial Black", 20 * script.sf)
-        LabelAdvantage.SetBounds(CInt(100 * script.sf), CInt(358 * script.sf), CInt(200 * script.sf), CInt(24 * script.sf)) : LabelAdvantage.Font = New Font("Arial Black", 8 * script.sf)
-        LabelRedAdvantage.SetBounds(CInt(300 * script.sf), CInt(358 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelRedAdvantage.Font = New Font("Arial Black", 20 * script.sf)
+        LabelBlueAdvantage.SetBounds(0, CInt(358 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelBlueAdvantage.Font = New Font("Arial Black", 20 * script.sf, LabelBlueAdvantage.Font.Style)
+        LabelAdvantage.SetBounds(CInt(100 * script.sf), CInt(358 * script.sf), CInt(200 * script.sf), CInt(24 * script.sf)) : LabelAdvantage.Font = New Font("Arial Black", 8 * script.sf, LabelAdvantage.Font.Style)
+        LabelRedAdvantage.SetBounds(CInt(300 * script.sf), CInt(358 * script.sf), CInt(100 * script.sf), CInt(32 * script.sf)) : LabelRedAdvantage.Font = New Font("Arial Black", 20 * script.sf, LabelRedAdvantage.Font.Style)
 
 
         PictureBoxClose.SetBounds(CInt(380 * script.sf), CInt(5 * script.sf), CInt(15 * script.sf), CInt(15 * script.sf))

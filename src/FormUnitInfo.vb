@@ -1,7 +1,7 @@
 Public Class FormUnitInfo
     Private Sub FormUnitInfo_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         LabelUnitName.SetBounds(0, 0, 200 * sf2, 16 * sf2)
-        LabelUnitName.Font = New Font("Arial Black", 8 * sf2)
+        LabelUnitName.Font = New Font("Arial Black", 8 * sf2, LabelUnitName.Font.Style)
         PictureBoxEnergy.SetBounds(0, 16 * sf2, 200 * sf2, 16 * sf2)
         ' Energy was added to Controls before EnergyLost, so it lies on top in the same rectangle;
         ' narrowing Energy reveals the maroon lost part.
