@@ -1,4 +1,4 @@
-' Issue 8: the computer plays red through script.ComputerChecksForAction, which calls ComputerAction.
+' The computer plays red through script.ComputerChecksForAction, which calls ComputerAction.
 <TestFixture>
 Public Class ComputerTests
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 6: FormSetUnit, FormGameOver and FormExitGame, reached through script's own calls and
+''' FormSetUnit, FormGameOver and FormExitGame, reached through script's own calls and
 ''' the board's handlers. The dialogs are modal, so a timer started before the call acts inside
 ''' their modal loop.
 ''' </summary>

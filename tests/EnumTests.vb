@@ -1,4 +1,4 @@
-' Issue 4: the enums of the board's paint handlers and of script's unit info.
+' The enums of the board's paint handlers and of script's unit info.
 <TestFixture>
 Public Class EnumTests
 

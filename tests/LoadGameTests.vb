@@ -1,4 +1,4 @@
-' Issue 7: a saved game is continued through FormGame's load, which calls script.LoadAndSetValues.
+' A saved game is continued through FormGame's load, which calls script.LoadAndSetValues.
 <TestFixture>
 Public Class LoadGameTests
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 5: the menu's jobs through FormMenu's own handlers, raised on its controls. Each test
+''' The menu's jobs through FormMenu's own handlers, raised on its controls. Each test
 ''' starts in a working folder without language and saved games, with a new menu.
 ''' </summary>
 <TestFixture>

@@ -1,4 +1,4 @@
-' Issue 3: the texts, pictures and sounds that the program and its forms read from resources.
+' The texts, pictures and sounds that the program and its forms read from resources.
 <TestFixture>
 Public Class ResourceTests
 
