@@ -11,210 +11,196 @@
 ''' blue base cell (3, 4, 5, 17) and red for a red one (9, 10, 11, 19).
 ''' </summary>
 Public Enum UnitState
-    InCapture = 3
-    SuppliesRequestCanceled = 9
-    OnTheWayK = 1
-    OnTheWayKD = 2
-    InCaptureK = 4
-    InCaptureKD = 5
-    InSearchK = 7
-    InSearchKD = 8
-    WaitRadioResponse = 10
-    InDestructionC = 11
-    Refueled = 16
-    InDestruction = 17
-    Charged = 18
-    InDestructionCD = 19
-    ' rider attacker, warship defender, walker transporter; A blue, D blue on a base, C red, P red
-    ' on a base.
-    A_rider = 1
-    A_warship = 2
-    D_rider = 4
-    D_warship = 5
-    C_rider = 7
-    C_warship = 8
-    P_rider = 10
-    P_warship = 11
-    A_walker = 16
-    D_walker = 17
-    C_walker = 18
-    P_walker = 19
+    BlueBase = 3
+    RedBase = 9
+    BlueAttacker = 1
+    BlueDefender = 2
+    BlueAttackerOnBase = 4
+    BlueDefenderOnBase = 5
+    RedAttacker = 7
+    RedDefender = 8
+    RedAttackerOnBase = 10
+    RedDefenderOnBase = 11
+    BlueTransporter = 16
+    BlueTransporterOnBase = 17
+    RedTransporter = 18
+    RedTransporterOnBase = 19
 End Enum
 
 ''' <summary>
-''' FormGame.24: the base cell of a block. FIELD_nn is FieldState nn - 1.
+''' FormGame.24: the base cell of a block.
 ''' </summary>
 Public Enum eState
-    FIELD_04_BUILDING_CHURCH = 3
-    FIELD_05_BUILDING_LIGHTHOUSE = 4
-    FIELD_06_BUILDING_RAILROADCROSSING = 5
-    FIELD_18_BUILDING_CHURCHTOWER = 17
-    FIELD_10_BUILDING_RAILROADSTATION = 9
-    FIELD_11_BUILDING_FIRESTATION = 10
-    FIELD_12_BUILDING_POLICESTATION = 11
-    FIELD_20_BUILDING_PETSHOP = 19
+    BlueBase = 3
+    BlueAttackerOnBase = 4
+    BlueDefenderOnBase = 5
+    BlueTransporterOnBase = 17
+    RedBase = 9
+    RedAttackerOnBase = 10
+    RedDefenderOnBase = 11
+    RedTransporterOnBase = 19
 End Enum
 
 ''' <summary>FormGame.40.</summary>
 Public Enum eUnit
-    Lizard = 1
-    Crocodile = 2
-    Hunter = 4
-    IndianElephant = 5
-    SkeletonWarrior = 7
-    Archer = 8
-    Javelinman = 10
-    Ridraug = 11
-    Necromancer = 16
-    Zombie = 17
-    Marksman = 18
-    Thug = 19
+    BlueAttacker = 1
+    BlueDefender = 2
+    BlueAttackerOnBase = 4
+    BlueDefenderOnBase = 5
+    RedAttacker = 7
+    RedDefender = 8
+    RedAttackerOnBase = 10
+    RedDefenderOnBase = 11
+    BlueTransporter = 16
+    BlueTransporterOnBase = 17
+    RedTransporter = 18
+    RedTransporterOnBase = 19
 End Enum
 
 ''' <summary>FormGame.59.</summary>
 Public Enum FieldStates
-    Nehar_Thurex = 1
-    Nehar_Shade = 2
-    Zephyr_Lithop = 4
-    Zephyr_Ataka = 5
-    Mobius_Eku = 7
-    Mobius_Kago = 8
-    Abraxas_Paako = 10
-    Abraxas_Kia = 11
-    Rommel_Harrier = 16
-    Rommel_Firefox = 17
-    Medusa_Marty = 18
-    Medusa_Bosconovitch = 19
+    BlueAttacker = 1
+    BlueDefender = 2
+    BlueAttackerOnBase = 4
+    BlueDefenderOnBase = 5
+    RedAttacker = 7
+    RedDefender = 8
+    RedAttackerOnBase = 10
+    RedDefenderOnBase = 11
+    BlueTransporter = 16
+    BlueTransporterOnBase = 17
+    RedTransporter = 18
+    RedTransporterOnBase = 19
 End Enum
 
 ''' <summary>FormGame.66.</summary>
 Public Enum FieldStateCode
-    HaveSmallallJapaneseUnit = 1
-    HaveLittleJapaneseUnit = 2
-    HaveAlliesUnit = 4
-    HaveChineseUnit = 5
-    HaveSmallallGermanUnit = 7
-    HaveLittleGermanUnit = 8
-    HaveASBAUSUnit = 10
-    HaveUSUnit = 11
-    HaveSeaEnemyUnit = 16
-    HaveEnemyUnit = 17
-    HaveSeaEnemyAirUnit = 18
-    HaveEnemyAirUnit = 19
+    BlueAttacker = 1
+    BlueDefender = 2
+    BlueAttackerOnBase = 4
+    BlueDefenderOnBase = 5
+    RedAttacker = 7
+    RedDefender = 8
+    RedAttackerOnBase = 10
+    RedDefenderOnBase = 11
+    BlueTransporter = 16
+    BlueTransporterOnBase = 17
+    RedTransporter = 18
+    RedTransporterOnBase = 19
 End Enum
 
 ''' <summary>FormGame.67.</summary>
 Public Enum UnitTypeEnum
-    Lancer = 1
-    Railgunner = 2
-    DoubleTurret = 4
-    MagnetLauncher = 5
-    Tank = 7
-    ArmoredCar = 8
-    Cannon = 10
-    GatlingGun = 11
-    ArtilleryTower = 16
-    LaserTower = 17
-    SamTower = 18
-    RailgunTower = 19
+    BlueAttacker = 1
+    BlueDefender = 2
+    BlueAttackerOnBase = 4
+    BlueDefenderOnBase = 5
+    RedAttacker = 7
+    RedDefender = 8
+    RedAttackerOnBase = 10
+    RedDefenderOnBase = 11
+    BlueTransporter = 16
+    BlueTransporterOnBase = 17
+    RedTransporter = 18
+    RedTransporterOnBase = 19
 End Enum
 
 ''' <summary>FormGame.68.</summary>
 Public Enum eFightState
-    Alive = 1
-    InDanger = 2
-    Move = 4
-    MoveInDanger = 5
-    Attack = 7
-    AttackInDanger = 8
-    StealthMove = 10
-    StealthMoveInDanger = 11
-    Blocked = 16
-    BlockedInDanger = 17
-    Acted = 18
-    ActedInDanger = 19
+    BlueAttacker = 1
+    BlueDefender = 2
+    BlueAttackerOnBase = 4
+    BlueDefenderOnBase = 5
+    RedAttacker = 7
+    RedDefender = 8
+    RedAttackerOnBase = 10
+    RedDefenderOnBase = 11
+    BlueTransporter = 16
+    BlueTransporterOnBase = 17
+    RedTransporter = 18
+    RedTransporterOnBase = 19
 End Enum
 
 ''' <summary>FormGame.71.</summary>
 Public Enum UnitType
-    WellCommander = 1
-    Reporter = 2
-    EarthStriker = 4
-    HeavyTank = 5
-    Ranger = 7
-    Battery = 8
-    AirStriker = 10
-    Bomber = 11
-    ClayMan = 16
-    EngineerMan = 17
-    Scout = 18
-    Bike = 19
+    BlueAttacker = 1
+    BlueDefender = 2
+    BlueAttackerOnBase = 4
+    BlueDefenderOnBase = 5
+    RedAttacker = 7
+    RedDefender = 8
+    RedAttackerOnBase = 10
+    RedDefenderOnBase = 11
+    BlueTransporter = 16
+    BlueTransporterOnBase = 17
+    RedTransporter = 18
+    RedTransporterOnBase = 19
 End Enum
 
 ''' <summary>FormGame.72.</summary>
 Public Enum EnumSpiritTypes
-    Owl = 1
-    Rabbit = 2
-    Squirrel = 4
-    Skunk = 5
-    PigeonLight = 7
-    SnakeBlue = 8
-    PanteraPink = 10
-    HorseGreen = 11
-    Deer = 16
-    Unicorn = 17
-    Pegasus = 18
-    Tengu = 19
+    BlueAttacker = 1
+    BlueDefender = 2
+    BlueAttackerOnBase = 4
+    BlueDefenderOnBase = 5
+    RedAttacker = 7
+    RedDefender = 8
+    RedAttackerOnBase = 10
+    RedDefenderOnBase = 11
+    BlueTransporter = 16
+    BlueTransporterOnBase = 17
+    RedTransporter = 18
+    RedTransporterOnBase = 19
 End Enum
 
 ''' <summary>FormGame.87.</summary>
 Public Class IDs
     Public Enum State
-        Heal = 1
-        UnHeal = 2
-        SpellOrder = 4
-        UnSpell = 5
-        Move = 7
-        UnMove = 8
-        Occupy = 10
-        UnOccupy = 11
-        Attack = 16
-        UnAttack = 17
-        [Throw] = 18
-        UnThrow = 19
+        BlueAttacker = 1
+        BlueDefender = 2
+        BlueAttackerOnBase = 4
+        BlueDefenderOnBase = 5
+        RedAttacker = 7
+        RedDefender = 8
+        RedAttackerOnBase = 10
+        RedDefenderOnBase = 11
+        BlueTransporter = 16
+        BlueTransporterOnBase = 17
+        RedTransporter = 18
+        RedTransporterOnBase = 19
     End Enum
 End Class
 
 ''' <summary>FormGame.89.</summary>
 Public Enum TileState
-    Sand = 1
-    Multigrain = 2
-    Candyland = 4
-    Rhine = 5
-    Girlpower = 7
-    Jungle = 8
-    Arctic = 10
-    Ice = 11
-    Scorched = 16
-    Desert = 17
-    Moorland = 18
-    City = 19
+    BlueAttacker = 1
+    BlueDefender = 2
+    BlueAttackerOnBase = 4
+    BlueDefenderOnBase = 5
+    RedAttacker = 7
+    RedDefender = 8
+    RedAttackerOnBase = 10
+    RedDefenderOnBase = 11
+    BlueTransporter = 16
+    BlueTransporterOnBase = 17
+    RedTransporter = 18
+    RedTransporterOnBase = 19
 End Enum
 
 ''' <summary>FormGame.101.</summary>
 Public Enum eGround
-    Armor = 1
-    AutomaticGun = 2
-    QuickCannon = 4
-    MegaCannon = 5
-    SlowFly = 7
-    QuickFly = 8
-    SlowFire = 10
-    QuickFire = 11
-    SlowStorm = 16
-    QuickStorm = 17
-    SlowCold = 18
-    QuickCold = 19
+    BlueAttacker = 1
+    BlueDefender = 2
+    BlueAttackerOnBase = 4
+    BlueDefenderOnBase = 5
+    RedAttacker = 7
+    RedDefender = 8
+    RedAttackerOnBase = 10
+    RedDefenderOnBase = 11
+    BlueTransporter = 16
+    BlueTransporterOnBase = 17
+    RedTransporter = 18
+    RedTransporterOnBase = 19
 End Enum
 
 ''' <summary>

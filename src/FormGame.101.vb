@@ -17,7 +17,7 @@ Partial Public Class FormGame
                 ' Only these unit kinds get bars. Any other FieldState value, including an empty
                 ' or terrain tile, matches no Case, and because there is no Case Else nothing is
                 ' drawn. A new unit kind needs adding to this list in every handler to get bars.
-                Case eGround.Armor, eGround.AutomaticGun, eGround.QuickCannon, eGround.MegaCannon, eGround.SlowFly, eGround.QuickFly, eGround.SlowFire, eGround.QuickFire, eGround.SlowStorm, eGround.QuickStorm, eGround.SlowCold, eGround.QuickCold
+                Case eGround.BlueAttacker, eGround.BlueDefender, eGround.BlueAttackerOnBase, eGround.BlueDefenderOnBase, eGround.RedAttacker, eGround.RedDefender, eGround.RedAttackerOnBase, eGround.RedDefenderOnBase, eGround.BlueTransporter, eGround.BlueTransporterOnBase, eGround.RedTransporter, eGround.RedTransporterOnBase
                     ' Layout for a side of S px: both bars start at x = 1 and the background spans
                     ' S − 2, leaving a one-pixel margin on each side. The energy bar covers rows S
                     ' − 8 to S − 6, row S − 5 stays empty as a gap, and the ammo bar covers rows S
@@ -59,7 +59,7 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn Then
             ' This index pair must match the one used in the Energy and Ammo calls below.
             Select Case script.FieldState(55, 19)
-                Case eGround.Armor, eGround.AutomaticGun, eGround.QuickCannon, eGround.MegaCannon, eGround.SlowFly, eGround.QuickFly, eGround.SlowFire, eGround.QuickFire, eGround.SlowStorm, eGround.QuickStorm, eGround.SlowCold, eGround.QuickCold
+                Case eGround.BlueAttacker, eGround.BlueDefender, eGround.BlueAttackerOnBase, eGround.BlueDefenderOnBase, eGround.RedAttacker, eGround.RedDefender, eGround.RedAttackerOnBase, eGround.RedDefenderOnBase, eGround.BlueTransporter, eGround.BlueTransporterOnBase, eGround.RedTransporter, eGround.RedTransporterOnBase
                     Dim Rect0A As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim Rect0B As New Rectangle(1, script.FieldSideLength - 8, script.Energy(55, 19) / 200 * (script.FieldSideLength - 2), 3)
                     Dim Rect0C As New Rectangle(1, script.FieldSideLength - 4, script.Ammo(55, 19) / 8 * (script.FieldSideLength - 2), 3)
@@ -75,7 +75,7 @@ Partial Public Class FormGame
 
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(55, 20)
-                Case eGround.Armor, eGround.AutomaticGun, eGround.QuickCannon, eGround.MegaCannon, eGround.SlowFly, eGround.QuickFly, eGround.SlowFire, eGround.QuickFire, eGround.SlowStorm, eGround.QuickStorm, eGround.SlowCold, eGround.QuickCold
+                Case eGround.BlueAttacker, eGround.BlueDefender, eGround.BlueAttackerOnBase, eGround.BlueDefenderOnBase, eGround.RedAttacker, eGround.RedDefender, eGround.RedAttackerOnBase, eGround.RedDefenderOnBase, eGround.BlueTransporter, eGround.BlueTransporterOnBase, eGround.RedTransporter, eGround.RedTransporterOnBase
                     Dim Rect0A As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim Rect0B As New Rectangle(1, script.FieldSideLength - 8, script.Energy(55, 20) / 200 * (script.FieldSideLength - 2), 3)
                     Dim Rect0C As New Rectangle(1, script.FieldSideLength - 4, script.Ammo(55, 20) / 8 * (script.FieldSideLength - 2), 3)
@@ -91,7 +91,7 @@ Partial Public Class FormGame
 
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(55, 21)
-                Case eGround.Armor, eGround.AutomaticGun, eGround.QuickCannon, eGround.MegaCannon, eGround.SlowFly, eGround.QuickFly, eGround.SlowFire, eGround.QuickFire, eGround.SlowStorm, eGround.QuickStorm, eGround.SlowCold, eGround.QuickCold
+                Case eGround.BlueAttacker, eGround.BlueDefender, eGround.BlueAttackerOnBase, eGround.BlueDefenderOnBase, eGround.RedAttacker, eGround.RedDefender, eGround.RedAttackerOnBase, eGround.RedDefenderOnBase, eGround.BlueTransporter, eGround.BlueTransporterOnBase, eGround.RedTransporter, eGround.RedTransporterOnBase
                     Dim Rect0A As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim Rect0B As New Rectangle(1, script.FieldSideLength - 8, script.Energy(55, 21) / 200 * (script.FieldSideLength - 2), 3)
                     Dim Rect0C As New Rectangle(1, script.FieldSideLength - 4, script.Ammo(55, 21) / 8 * (script.FieldSideLength - 2), 3)
@@ -110,7 +110,7 @@ Partial Public Class FormGame
 
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(55, 22)
-                Case eGround.Armor, eGround.AutomaticGun, eGround.QuickCannon, eGround.MegaCannon, eGround.SlowFly, eGround.QuickFly, eGround.SlowFire, eGround.QuickFire, eGround.SlowStorm, eGround.QuickStorm, eGround.SlowCold, eGround.QuickCold
+                Case eGround.BlueAttacker, eGround.BlueDefender, eGround.BlueAttackerOnBase, eGround.BlueDefenderOnBase, eGround.RedAttacker, eGround.RedDefender, eGround.RedAttackerOnBase, eGround.RedDefenderOnBase, eGround.BlueTransporter, eGround.BlueTransporterOnBase, eGround.RedTransporter, eGround.RedTransporterOnBase
                     Dim Rect0A As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim Rect0B As New Rectangle(1, script.FieldSideLength - 8, script.Energy(55, 22) / 200 * (script.FieldSideLength - 2), 3)
                     Dim Rect0C As New Rectangle(1, script.FieldSideLength - 4, script.Ammo(55, 22) / 8 * (script.FieldSideLength - 2), 3)
@@ -126,7 +126,7 @@ Partial Public Class FormGame
 
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(55, 23)
-                Case eGround.Armor, eGround.AutomaticGun, eGround.QuickCannon, eGround.MegaCannon, eGround.SlowFly, eGround.QuickFly, eGround.SlowFire, eGround.QuickFire, eGround.SlowStorm, eGround.QuickStorm, eGround.SlowCold, eGround.QuickCold
+                Case eGround.BlueAttacker, eGround.BlueDefender, eGround.BlueAttackerOnBase, eGround.BlueDefenderOnBase, eGround.RedAttacker, eGround.RedDefender, eGround.RedAttackerOnBase, eGround.RedDefenderOnBase, eGround.BlueTransporter, eGround.BlueTransporterOnBase, eGround.RedTransporter, eGround.RedTransporterOnBase
                     Dim Rect0A As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim Rect0B As New Rectangle(1, script.FieldSideLength - 8, script.Energy(55, 23) / 200 * (script.FieldSideLength - 2), 3)
                     Dim Rect0C As New Rectangle(1, script.FieldSideLength - 4, script.Ammo(55, 23) / 8 * (script.FieldSideLength - 2), 3)
@@ -142,7 +142,7 @@ Partial Public Class FormGame
 
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(55, 24)
-                Case eGround.Armor, eGround.AutomaticGun, eGround.QuickCannon, eGround.MegaCannon, eGround.SlowFly, eGround.QuickFly, eGround.SlowFire, eGround.QuickFire, eGround.SlowStorm, eGround.QuickStorm, eGround.SlowCold, eGround.QuickCold
+                Case eGround.BlueAttacker, eGround.BlueDefender, eGround.BlueAttackerOnBase, eGround.BlueDefenderOnBase, eGround.RedAttacker, eGround.RedDefender, eGround.RedAttackerOnBase, eGround.RedDefenderOnBase, eGround.BlueTransporter, eGround.BlueTransporterOnBase, eGround.RedTransporter, eGround.RedTransporterOnBase
                     Dim Rect0A As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim Rect0B As New Rectangle(1, script.FieldSideLength - 8, script.Energy(55, 24) / 200 * (script.FieldSideLength - 2), 3)
                     Dim Rect0C As New Rectangle(1, script.FieldSideLength - 4, script.Ammo(55, 24) / 8 * (script.FieldSideLength - 2), 3)
@@ -158,7 +158,7 @@ Partial Public Class FormGame
 
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(55, 25)
-                Case eGround.Armor, eGround.AutomaticGun, eGround.QuickCannon, eGround.MegaCannon, eGround.SlowFly, eGround.QuickFly, eGround.SlowFire, eGround.QuickFire, eGround.SlowStorm, eGround.QuickStorm, eGround.SlowCold, eGround.QuickCold
+                Case eGround.BlueAttacker, eGround.BlueDefender, eGround.BlueAttackerOnBase, eGround.BlueDefenderOnBase, eGround.RedAttacker, eGround.RedDefender, eGround.RedAttackerOnBase, eGround.RedDefenderOnBase, eGround.BlueTransporter, eGround.BlueTransporterOnBase, eGround.RedTransporter, eGround.RedTransporterOnBase
                     Dim Rect0A As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim Rect0B As New Rectangle(1, script.FieldSideLength - 8, script.Energy(55, 25) / 200 * (script.FieldSideLength - 2), 3)
                     Dim Rect0C As New Rectangle(1, script.FieldSideLength - 4, script.Ammo(55, 25) / 8 * (script.FieldSideLength - 2), 3)
@@ -174,7 +174,7 @@ Partial Public Class FormGame
 
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(55, 26)
-                Case eGround.Armor, eGround.AutomaticGun, eGround.QuickCannon, eGround.MegaCannon, eGround.SlowFly, eGround.QuickFly, eGround.SlowFire, eGround.QuickFire, eGround.SlowStorm, eGround.QuickStorm, eGround.SlowCold, eGround.QuickCold
+                Case eGround.BlueAttacker, eGround.BlueDefender, eGround.BlueAttackerOnBase, eGround.BlueDefenderOnBase, eGround.RedAttacker, eGround.RedDefender, eGround.RedAttackerOnBase, eGround.RedDefenderOnBase, eGround.BlueTransporter, eGround.BlueTransporterOnBase, eGround.RedTransporter, eGround.RedTransporterOnBase
                     Dim Rect0A As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim Rect0B As New Rectangle(1, script.FieldSideLength - 8, script.Energy(55, 26) / 200 * (script.FieldSideLength - 2), 3)
                     Dim Rect0C As New Rectangle(1, script.FieldSideLength - 4, script.Ammo(55, 26) / 8 * (script.FieldSideLength - 2), 3)
@@ -190,7 +190,7 @@ Partial Public Class FormGame
 
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(55, 27)
-                Case eGround.Armor, eGround.AutomaticGun, eGround.QuickCannon, eGround.MegaCannon, eGround.SlowFly, eGround.QuickFly, eGround.SlowFire, eGround.QuickFire, eGround.SlowStorm, eGround.QuickStorm, eGround.SlowCold, eGround.QuickCold
+                Case eGround.BlueAttacker, eGround.BlueDefender, eGround.BlueAttackerOnBase, eGround.BlueDefenderOnBase, eGround.RedAttacker, eGround.RedDefender, eGround.RedAttackerOnBase, eGround.RedDefenderOnBase, eGround.BlueTransporter, eGround.BlueTransporterOnBase, eGround.RedTransporter, eGround.RedTransporterOnBase
                     Dim Rect0A As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim Rect0B As New Rectangle(1, script.FieldSideLength - 8, script.Energy(55, 27) / 200 * (script.FieldSideLength - 2), 3)
                     Dim Rect0C As New Rectangle(1, script.FieldSideLength - 4, script.Ammo(55, 27) / 8 * (script.FieldSideLength - 2), 3)
@@ -206,7 +206,7 @@ Partial Public Class FormGame
 
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(55, 28)
-                Case eGround.Armor, eGround.AutomaticGun, eGround.QuickCannon, eGround.MegaCannon, eGround.SlowFly, eGround.QuickFly, eGround.SlowFire, eGround.QuickFire, eGround.SlowStorm, eGround.QuickStorm, eGround.SlowCold, eGround.QuickCold
+                Case eGround.BlueAttacker, eGround.BlueDefender, eGround.BlueAttackerOnBase, eGround.BlueDefenderOnBase, eGround.RedAttacker, eGround.RedDefender, eGround.RedAttackerOnBase, eGround.RedDefenderOnBase, eGround.BlueTransporter, eGround.BlueTransporterOnBase, eGround.RedTransporter, eGround.RedTransporterOnBase
                     Dim Rect0A As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim Rect0B As New Rectangle(1, script.FieldSideLength - 8, script.Energy(55, 28) / 200 * (script.FieldSideLength - 2), 3)
                     Dim Rect0C As New Rectangle(1, script.FieldSideLength - 4, script.Ammo(55, 28) / 8 * (script.FieldSideLength - 2), 3)
@@ -226,7 +226,7 @@ Partial Public Class FormGame
 
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(55, 29)
-                Case eGround.Armor, eGround.AutomaticGun, eGround.QuickCannon, eGround.MegaCannon, eGround.SlowFly, eGround.QuickFly, eGround.SlowFire, eGround.QuickFire, eGround.SlowStorm, eGround.QuickStorm, eGround.SlowCold, eGround.QuickCold
+                Case eGround.BlueAttacker, eGround.BlueDefender, eGround.BlueAttackerOnBase, eGround.BlueDefenderOnBase, eGround.RedAttacker, eGround.RedDefender, eGround.RedAttackerOnBase, eGround.RedDefenderOnBase, eGround.BlueTransporter, eGround.BlueTransporterOnBase, eGround.RedTransporter, eGround.RedTransporterOnBase
                     Dim Rect0A As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim Rect0B As New Rectangle(1, script.FieldSideLength - 8, script.Energy(55, 29) / 200 * (script.FieldSideLength - 2), 3)
                     Dim Rect0C As New Rectangle(1, script.FieldSideLength - 4, script.Ammo(55, 29) / 8 * (script.FieldSideLength - 2), 3)
@@ -249,7 +249,7 @@ Partial Public Class FormGame
             ' The first index changes here from 55 to 56. The Energy and Ammo calls below have to
             ' follow the same pair.
             Select Case script.FieldState(56, 0)
-                Case eGround.Armor, eGround.AutomaticGun, eGround.QuickCannon, eGround.MegaCannon, eGround.SlowFly, eGround.QuickFly, eGround.SlowFire, eGround.QuickFire, eGround.SlowStorm, eGround.QuickStorm, eGround.SlowCold, eGround.QuickCold
+                Case eGround.BlueAttacker, eGround.BlueDefender, eGround.BlueAttackerOnBase, eGround.BlueDefenderOnBase, eGround.RedAttacker, eGround.RedDefender, eGround.RedAttackerOnBase, eGround.RedDefenderOnBase, eGround.BlueTransporter, eGround.BlueTransporterOnBase, eGround.RedTransporter, eGround.RedTransporterOnBase
                     Dim Rect0A As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim Rect0B As New Rectangle(1, script.FieldSideLength - 8, script.Energy(56, 0) / 200 * (script.FieldSideLength - 2), 3)
                     Dim Rect0C As New Rectangle(1, script.FieldSideLength - 4, script.Ammo(56, 0) / 8 * (script.FieldSideLength - 2), 3)
@@ -268,7 +268,7 @@ Partial Public Class FormGame
 
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(56, 1)
-                Case eGround.Armor, eGround.AutomaticGun, eGround.QuickCannon, eGround.MegaCannon, eGround.SlowFly, eGround.QuickFly, eGround.SlowFire, eGround.QuickFire, eGround.SlowStorm, eGround.QuickStorm, eGround.SlowCold, eGround.QuickCold
+                Case eGround.BlueAttacker, eGround.BlueDefender, eGround.BlueAttackerOnBase, eGround.BlueDefenderOnBase, eGround.RedAttacker, eGround.RedDefender, eGround.RedAttackerOnBase, eGround.RedDefenderOnBase, eGround.BlueTransporter, eGround.BlueTransporterOnBase, eGround.RedTransporter, eGround.RedTransporterOnBase
                     Dim Rect0A As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim Rect0B As New Rectangle(1, script.FieldSideLength - 8, script.Energy(56, 1) / 200 * (script.FieldSideLength - 2), 3)
                     Dim Rect0C As New Rectangle(1, script.FieldSideLength - 4, script.Ammo(56, 1) / 8 * (script.FieldSideLength - 2), 3)
@@ -284,7 +284,7 @@ Partial Public Class FormGame
 
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(56, 2)
-                Case eGround.Armor, eGround.AutomaticGun, eGround.QuickCannon, eGround.MegaCannon, eGround.SlowFly, eGround.QuickFly, eGround.SlowFire, eGround.QuickFire, eGround.SlowStorm, eGround.QuickStorm, eGround.SlowCold, eGround.QuickCold
+                Case eGround.BlueAttacker, eGround.BlueDefender, eGround.BlueAttackerOnBase, eGround.BlueDefenderOnBase, eGround.RedAttacker, eGround.RedDefender, eGround.RedAttackerOnBase, eGround.RedDefenderOnBase, eGround.BlueTransporter, eGround.BlueTransporterOnBase, eGround.RedTransporter, eGround.RedTransporterOnBase
                     Dim Rect0A As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim Rect0B As New Rectangle(1, script.FieldSideLength - 8, script.Energy(56, 2) / 200 * (script.FieldSideLength - 2), 3)
                     Dim Rect0C As New Rectangle(1, script.FieldSideLength - 4, script.Ammo(56, 2) / 8 * (script.FieldSideLength - 2), 3)
@@ -300,7 +300,7 @@ Partial Public Class FormGame
 
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(56, 3)
-                Case eGround.Armor, eGround.AutomaticGun, eGround.QuickCannon, eGround.MegaCannon, eGround.SlowFly, eGround.QuickFly, eGround.SlowFire, eGround.QuickFire, eGround.SlowStorm, eGround.QuickStorm, eGround.SlowCold, eGround.QuickCold
+                Case eGround.BlueAttacker, eGround.BlueDefender, eGround.BlueAttackerOnBase, eGround.BlueDefenderOnBase, eGround.RedAttacker, eGround.RedDefender, eGround.RedAttackerOnBase, eGround.RedDefenderOnBase, eGround.BlueTransporter, eGround.BlueTransporterOnBase, eGround.RedTransporter, eGround.RedTransporterOnBase
                     Dim Rect0A As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim Rect0B As New Rectangle(1, script.FieldSideLength - 8, script.Energy(56, 3) / 200 * (script.FieldSideLength - 2), 3)
                     Dim Rect0C As New Rectangle(1, script.FieldSideLength - 4, script.Ammo(56, 3) / 8 * (script.FieldSideLength - 2), 3)
@@ -316,7 +316,7 @@ Partial Public Class FormGame
 
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(56, 4)
-                Case eGround.Armor, eGround.AutomaticGun, eGround.QuickCannon, eGround.MegaCannon, eGround.SlowFly, eGround.QuickFly, eGround.SlowFire, eGround.QuickFire, eGround.SlowStorm, eGround.QuickStorm, eGround.SlowCold, eGround.QuickCold
+                Case eGround.BlueAttacker, eGround.BlueDefender, eGround.BlueAttackerOnBase, eGround.BlueDefenderOnBase, eGround.RedAttacker, eGround.RedDefender, eGround.RedAttackerOnBase, eGround.RedDefenderOnBase, eGround.BlueTransporter, eGround.BlueTransporterOnBase, eGround.RedTransporter, eGround.RedTransporterOnBase
                     Dim Rect0A As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim Rect0B As New Rectangle(1, script.FieldSideLength - 8, script.Energy(56, 4) / 200 * (script.FieldSideLength - 2), 3)
                     Dim Rect0C As New Rectangle(1, script.FieldSideLength - 4, script.Ammo(56, 4) / 8 * (script.FieldSideLength - 2), 3)
@@ -332,7 +332,7 @@ Partial Public Class FormGame
 
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(56, 5)
-                Case eGround.Armor, eGround.AutomaticGun, eGround.QuickCannon, eGround.MegaCannon, eGround.SlowFly, eGround.QuickFly, eGround.SlowFire, eGround.QuickFire, eGround.SlowStorm, eGround.QuickStorm, eGround.SlowCold, eGround.QuickCold
+                Case eGround.BlueAttacker, eGround.BlueDefender, eGround.BlueAttackerOnBase, eGround.BlueDefenderOnBase, eGround.RedAttacker, eGround.RedDefender, eGround.RedAttackerOnBase, eGround.RedDefenderOnBase, eGround.BlueTransporter, eGround.BlueTransporterOnBase, eGround.RedTransporter, eGround.RedTransporterOnBase
                     Dim Rect0A As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim Rect0B As New Rectangle(1, script.FieldSideLength - 8, script.Energy(56, 5) / 200 * (script.FieldSideLength - 2), 3)
                     Dim Rect0C As New Rectangle(1, script.FieldSideLength - 4, script.Ammo(56, 5) / 8 * (script.FieldSideLength - 2), 3)
@@ -348,7 +348,7 @@ Partial Public Class FormGame
 
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(56, 6)
-                Case eGround.Armor, eGround.AutomaticGun, eGround.QuickCannon, eGround.MegaCannon, eGround.SlowFly, eGround.QuickFly, eGround.SlowFire, eGround.QuickFire, eGround.SlowStorm, eGround.QuickStorm, eGround.SlowCold, eGround.QuickCold
+                Case eGround.BlueAttacker, eGround.BlueDefender, eGround.BlueAttackerOnBase, eGround.BlueDefenderOnBase, eGround.RedAttacker, eGround.RedDefender, eGround.RedAttackerOnBase, eGround.RedDefenderOnBase, eGround.BlueTransporter, eGround.BlueTransporterOnBase, eGround.RedTransporter, eGround.RedTransporterOnBase
                     Dim Rect0A As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim Rect0B As New Rectangle(1, script.FieldSideLength - 8, script.Energy(56, 6) / 200 * (script.FieldSideLength - 2), 3)
                     Dim Rect0C As New Rectangle(1, script.FieldSideLength - 4, script.Ammo(56, 6) / 8 * (script.FieldSideLength - 2), 3)
@@ -364,7 +364,7 @@ Partial Public Class FormGame
 
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(56, 7)
-                Case eGround.Armor, eGround.AutomaticGun, eGround.QuickCannon, eGround.MegaCannon, eGround.SlowFly, eGround.QuickFly, eGround.SlowFire, eGround.QuickFire, eGround.SlowStorm, eGround.QuickStorm, eGround.SlowCold, eGround.QuickCold
+                Case eGround.BlueAttacker, eGround.BlueDefender, eGround.BlueAttackerOnBase, eGround.BlueDefenderOnBase, eGround.RedAttacker, eGround.RedDefender, eGround.RedAttackerOnBase, eGround.RedDefenderOnBase, eGround.BlueTransporter, eGround.BlueTransporterOnBase, eGround.RedTransporter, eGround.RedTransporterOnBase
                     Dim Rect0A As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim Rect0B As New Rectangle(1, script.FieldSideLength - 8, script.Energy(56, 7) / 200 * (script.FieldSideLength - 2), 3)
                     Dim Rect0C As New Rectangle(1, script.FieldSideLength - 4, script.Ammo(56, 7) / 8 * (script.FieldSideLength - 2), 3)
@@ -380,7 +380,7 @@ Partial Public Class FormGame
 
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(56, 8)
-                Case eGround.Armor, eGround.AutomaticGun, eGround.QuickCannon, eGround.MegaCannon, eGround.SlowFly, eGround.QuickFly, eGround.SlowFire, eGround.QuickFire, eGround.SlowStorm, eGround.QuickStorm, eGround.SlowCold, eGround.QuickCold
+                Case eGround.BlueAttacker, eGround.BlueDefender, eGround.BlueAttackerOnBase, eGround.BlueDefenderOnBase, eGround.RedAttacker, eGround.RedDefender, eGround.RedAttackerOnBase, eGround.RedDefenderOnBase, eGround.BlueTransporter, eGround.BlueTransporterOnBase, eGround.RedTransporter, eGround.RedTransporterOnBase
                     Dim Rect0A As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim Rect0B As New Rectangle(1, script.FieldSideLength - 8, script.Energy(56, 8) / 200 * (script.FieldSideLength - 2), 3)
                     Dim Rect0C As New Rectangle(1, script.FieldSideLength - 4, script.Ammo(56, 8) / 8 * (script.FieldSideLength - 2), 3)
@@ -400,7 +400,7 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn Then
             ' This index pair must match the one used in the Energy and Ammo calls below.
             Select Case script.FieldState(56, 9)
-                Case eGround.Armor, eGround.AutomaticGun, eGround.QuickCannon, eGround.MegaCannon, eGround.SlowFly, eGround.QuickFly, eGround.SlowFire, eGround.QuickFire, eGround.SlowStorm, eGround.QuickStorm, eGround.SlowCold, eGround.QuickCold
+                Case eGround.BlueAttacker, eGround.BlueDefender, eGround.BlueAttackerOnBase, eGround.BlueDefenderOnBase, eGround.RedAttacker, eGround.RedDefender, eGround.RedAttackerOnBase, eGround.RedDefenderOnBase, eGround.BlueTransporter, eGround.BlueTransporterOnBase, eGround.RedTransporter, eGround.RedTransporterOnBase
                     Dim Rect0A As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim Rect0B As New Rectangle(1, script.FieldSideLength - 8, script.Energy(56, 9) / 200 * (script.FieldSideLength - 2), 3)
                     Dim Rect0C As New Rectangle(1, script.FieldSideLength - 4, script.Ammo(56, 9) / 8 * (script.FieldSideLength - 2), 3)

@@ -19,7 +19,7 @@ Partial Public Class FormGame
             ' not stored. After the center cell changes, this tile must be invalidated before its
             ' mark changes.
             Select Case script.FieldState(22, 22)
-                Case eState.FIELD_04_BUILDING_CHURCH, eState.FIELD_06_BUILDING_RAILROADCROSSING, eState.FIELD_05_BUILDING_LIGHTHOUSE, eState.FIELD_18_BUILDING_CHURCHTOWER
+                Case eState.BlueBase, eState.BlueDefenderOnBase, eState.BlueAttackerOnBase, eState.BlueTransporterOnBase
                     ' Two nested L shapes, each arm 8 pixels long end to end, make a mark two
                     ' pixels thick set one pixel in from the corner. Right-side x values mirror
                     ' the left-side ones through x' = FieldSideLength - 1 - x: 1 becomes
@@ -32,8 +32,8 @@ Partial Public Class FormGame
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 3, 2, script.FieldSideLength - 3, 9)
                 ' The geometry is the same as in the blue branch and only the pen differs, so a
                 ' change to the shape has to be made in both branches.
-                Case eState.FIELD_10_BUILDING_RAILROADSTATION, eState.FIELD_11_BUILDING_FIRESTATION,
-                    eState.FIELD_12_BUILDING_POLICESTATION, eState.FIELD_20_BUILDING_PETSHOP
+                Case eState.RedBase, eState.RedAttackerOnBase,
+                    eState.RedDefenderOnBase, eState.RedTransporterOnBase
                     ' Pens.Red and Pens.Blue are shared stock pens, so nothing here creates or
                     ' disposes a pen.
                     e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 9, 1, script.FieldSideLength - 2, 1)
@@ -51,15 +51,15 @@ Partial Public Class FormGame
         If script.FieldState(29, 29) <> 14 And
             script.FieldState(29, 29) <> 15 Then
             Select Case script.FieldState(22, 22)
-                Case eState.FIELD_04_BUILDING_CHURCH, eState.FIELD_06_BUILDING_RAILROADCROSSING, eState.FIELD_05_BUILDING_LIGHTHOUSE, eState.FIELD_18_BUILDING_CHURCHTOWER
+                Case eState.BlueBase, eState.BlueDefenderOnBase, eState.BlueAttackerOnBase, eState.BlueTransporterOnBase
                     ' Here both x and y use the mirror rule, so every coordinate carries a
                     ' FieldSideLength term and the L sits in the bottom-right corner.
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 9, script.FieldSideLength - 2, script.FieldSideLength - 2, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 2, script.FieldSideLength - 9, script.FieldSideLength - 2, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 10, script.FieldSideLength - 3, script.FieldSideLength - 3, script.FieldSideLength - 3)
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 3, script.FieldSideLength - 10, script.FieldSideLength - 3, script.FieldSideLength - 3)
-                Case eState.FIELD_10_BUILDING_RAILROADSTATION, eState.FIELD_11_BUILDING_FIRESTATION,
-                    eState.FIELD_12_BUILDING_POLICESTATION, eState.FIELD_20_BUILDING_PETSHOP
+                Case eState.RedBase, eState.RedAttackerOnBase,
+                    eState.RedDefenderOnBase, eState.RedTransporterOnBase
                     e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 9, script.FieldSideLength - 2, script.FieldSideLength - 2, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 2, script.FieldSideLength - 9, script.FieldSideLength - 2, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 10, script.FieldSideLength - 3, script.FieldSideLength - 3, script.FieldSideLength - 3)
@@ -75,7 +75,7 @@ Partial Public Class FormGame
         If script.FieldState(30, 0) <> 14 And
             script.FieldState(30, 0) <> 15 Then
             Select Case script.FieldState(37, 7)
-                Case eState.FIELD_04_BUILDING_CHURCH, eState.FIELD_06_BUILDING_RAILROADCROSSING, eState.FIELD_05_BUILDING_LIGHTHOUSE, eState.FIELD_18_BUILDING_CHURCHTOWER
+                Case eState.BlueBase, eState.BlueDefenderOnBase, eState.BlueAttackerOnBase, eState.BlueTransporterOnBase
                     ' Top-left marks need no FieldSideLength term, because both arms start at
                     ' fixed offsets 1 and 2 from the origin. These are the unmirrored values the
                     ' other corners are derived from.
@@ -83,8 +83,8 @@ Partial Public Class FormGame
                     e.Graphics.DrawLine(Pens.Blue, 1, 1, 8, 1)
                     e.Graphics.DrawLine(Pens.Blue, 2, 9, 2, 2)
                     e.Graphics.DrawLine(Pens.Blue, 2, 2, 9, 2)
-                Case eState.FIELD_10_BUILDING_RAILROADSTATION, eState.FIELD_11_BUILDING_FIRESTATION,
-                    eState.FIELD_12_BUILDING_POLICESTATION, eState.FIELD_20_BUILDING_PETSHOP
+                Case eState.RedBase, eState.RedAttackerOnBase,
+                    eState.RedDefenderOnBase, eState.RedTransporterOnBase
                     e.Graphics.DrawLine(Pens.Red, 1, 8, 1, 1)
                     e.Graphics.DrawLine(Pens.Red, 1, 1, 8, 1)
                     e.Graphics.DrawLine(Pens.Red, 2, 9, 2, 2)
@@ -100,13 +100,13 @@ Partial Public Class FormGame
         If script.FieldState(30, 14) <> 14 And
             script.FieldState(30, 14) <> 15 Then
             Select Case script.FieldState(37, 7)
-                Case eState.FIELD_04_BUILDING_CHURCH, eState.FIELD_06_BUILDING_RAILROADCROSSING, eState.FIELD_05_BUILDING_LIGHTHOUSE, eState.FIELD_18_BUILDING_CHURCHTOWER
+                Case eState.BlueBase, eState.BlueDefenderOnBase, eState.BlueAttackerOnBase, eState.BlueTransporterOnBase
                     e.Graphics.DrawLine(Pens.Blue, 1, script.FieldSideLength - 9, 1, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Blue, 1, script.FieldSideLength - 2, 8, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Blue, 2, script.FieldSideLength - 10, 2, script.FieldSideLength - 3)
                     e.Graphics.DrawLine(Pens.Blue, 2, script.FieldSideLength - 3, 9, script.FieldSideLength - 3)
-                Case eState.FIELD_10_BUILDING_RAILROADSTATION, eState.FIELD_11_BUILDING_FIRESTATION,
-                    eState.FIELD_12_BUILDING_POLICESTATION, eState.FIELD_20_BUILDING_PETSHOP
+                Case eState.RedBase, eState.RedAttackerOnBase,
+                    eState.RedDefenderOnBase, eState.RedTransporterOnBase
                     e.Graphics.DrawLine(Pens.Red, 1, script.FieldSideLength - 9, 1, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Red, 1, script.FieldSideLength - 2, 8, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Red, 2, script.FieldSideLength - 10, 2, script.FieldSideLength - 3)
@@ -122,13 +122,13 @@ Partial Public Class FormGame
         If script.FieldState(30, 15) <> 14 And
             script.FieldState(30, 15) <> 15 Then
             Select Case script.FieldState(37, 22)
-                Case eState.FIELD_04_BUILDING_CHURCH, eState.FIELD_06_BUILDING_RAILROADCROSSING, eState.FIELD_05_BUILDING_LIGHTHOUSE, eState.FIELD_18_BUILDING_CHURCHTOWER
+                Case eState.BlueBase, eState.BlueDefenderOnBase, eState.BlueAttackerOnBase, eState.BlueTransporterOnBase
                     e.Graphics.DrawLine(Pens.Blue, 1, 8, 1, 1)
                     e.Graphics.DrawLine(Pens.Blue, 1, 1, 8, 1)
                     e.Graphics.DrawLine(Pens.Blue, 2, 9, 2, 2)
                     e.Graphics.DrawLine(Pens.Blue, 2, 2, 9, 2)
-                Case eState.FIELD_10_BUILDING_RAILROADSTATION, eState.FIELD_11_BUILDING_FIRESTATION,
-                    eState.FIELD_12_BUILDING_POLICESTATION, eState.FIELD_20_BUILDING_PETSHOP
+                Case eState.RedBase, eState.RedAttackerOnBase,
+                    eState.RedDefenderOnBase, eState.RedTransporterOnBase
                     e.Graphics.DrawLine(Pens.Red, 1, 8, 1, 1)
                     e.Graphics.DrawLine(Pens.Red, 1, 1, 8, 1)
                     e.Graphics.DrawLine(Pens.Red, 2, 9, 2, 2)
@@ -143,13 +143,13 @@ Partial Public Class FormGame
         If script.FieldState(30, 29) <> 14 And
             script.FieldState(30, 29) <> 15 Then
             Select Case script.FieldState(37, 22)
-                Case eState.FIELD_04_BUILDING_CHURCH, eState.FIELD_06_BUILDING_RAILROADCROSSING, eState.FIELD_05_BUILDING_LIGHTHOUSE, eState.FIELD_18_BUILDING_CHURCHTOWER
+                Case eState.BlueBase, eState.BlueDefenderOnBase, eState.BlueAttackerOnBase, eState.BlueTransporterOnBase
                     e.Graphics.DrawLine(Pens.Blue, 1, script.FieldSideLength - 9, 1, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Blue, 1, script.FieldSideLength - 2, 8, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Blue, 2, script.FieldSideLength - 10, 2, script.FieldSideLength - 3)
                     e.Graphics.DrawLine(Pens.Blue, 2, script.FieldSideLength - 3, 9, script.FieldSideLength - 3)
-                Case eState.FIELD_10_BUILDING_RAILROADSTATION, eState.FIELD_11_BUILDING_FIRESTATION,
-                    eState.FIELD_12_BUILDING_POLICESTATION, eState.FIELD_20_BUILDING_PETSHOP
+                Case eState.RedBase, eState.RedAttackerOnBase,
+                    eState.RedDefenderOnBase, eState.RedTransporterOnBase
                     e.Graphics.DrawLine(Pens.Red, 1, script.FieldSideLength - 9, 1, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Red, 1, script.FieldSideLength - 2, 8, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Red, 2, script.FieldSideLength - 10, 2, script.FieldSideLength - 3)
@@ -165,13 +165,13 @@ Partial Public Class FormGame
         If script.FieldState(44, 0) <> 14 And
             script.FieldState(44, 0) <> 15 Then
             Select Case script.FieldState(37, 7)
-                Case eState.FIELD_04_BUILDING_CHURCH, eState.FIELD_06_BUILDING_RAILROADCROSSING, eState.FIELD_05_BUILDING_LIGHTHOUSE, eState.FIELD_18_BUILDING_CHURCHTOWER
+                Case eState.BlueBase, eState.BlueDefenderOnBase, eState.BlueAttackerOnBase, eState.BlueTransporterOnBase
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 9, 1, script.FieldSideLength - 2, 1)
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 2, 1, script.FieldSideLength - 2, 8)
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 10, 2, script.FieldSideLength - 3, 2)
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 3, 2, script.FieldSideLength - 3, 9)
-                Case eState.FIELD_10_BUILDING_RAILROADSTATION, eState.FIELD_11_BUILDING_FIRESTATION,
-                    eState.FIELD_12_BUILDING_POLICESTATION, eState.FIELD_20_BUILDING_PETSHOP
+                Case eState.RedBase, eState.RedAttackerOnBase,
+                    eState.RedDefenderOnBase, eState.RedTransporterOnBase
                     e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 9, 1, script.FieldSideLength - 2, 1)
                     e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 2, 1, script.FieldSideLength - 2, 8)
                     e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 10, 2, script.FieldSideLength - 3, 2)
@@ -186,13 +186,13 @@ Partial Public Class FormGame
         If script.FieldState(44, 14) <> 14 And
             script.FieldState(44, 14) <> 15 Then
             Select Case script.FieldState(37, 7)
-                Case eState.FIELD_04_BUILDING_CHURCH, eState.FIELD_06_BUILDING_RAILROADCROSSING, eState.FIELD_05_BUILDING_LIGHTHOUSE, eState.FIELD_18_BUILDING_CHURCHTOWER
+                Case eState.BlueBase, eState.BlueDefenderOnBase, eState.BlueAttackerOnBase, eState.BlueTransporterOnBase
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 9, script.FieldSideLength - 2, script.FieldSideLength - 2, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 2, script.FieldSideLength - 9, script.FieldSideLength - 2, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 10, script.FieldSideLength - 3, script.FieldSideLength - 3, script.FieldSideLength - 3)
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 3, script.FieldSideLength - 10, script.FieldSideLength - 3, script.FieldSideLength - 3)
-                Case eState.FIELD_10_BUILDING_RAILROADSTATION, eState.FIELD_11_BUILDING_FIRESTATION,
-                    eState.FIELD_12_BUILDING_POLICESTATION, eState.FIELD_20_BUILDING_PETSHOP
+                Case eState.RedBase, eState.RedAttackerOnBase,
+                    eState.RedDefenderOnBase, eState.RedTransporterOnBase
                     e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 9, script.FieldSideLength - 2, script.FieldSideLength - 2, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 2, script.FieldSideLength - 9, script.FieldSideLength - 2, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 10, script.FieldSideLength - 3, script.FieldSideLength - 3, script.FieldSideLength - 3)
@@ -207,13 +207,13 @@ Partial Public Class FormGame
         If script.FieldState(44, 15) <> 14 And
             script.FieldState(44, 15) <> 15 Then
             Select Case script.FieldState(37, 22)
-                Case eState.FIELD_04_BUILDING_CHURCH, eState.FIELD_06_BUILDING_RAILROADCROSSING, eState.FIELD_05_BUILDING_LIGHTHOUSE, eState.FIELD_18_BUILDING_CHURCHTOWER
+                Case eState.BlueBase, eState.BlueDefenderOnBase, eState.BlueAttackerOnBase, eState.BlueTransporterOnBase
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 9, 1, script.FieldSideLength - 2, 1)
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 2, 1, script.FieldSideLength - 2, 8)
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 10, 2, script.FieldSideLength - 3, 2)
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 3, 2, script.FieldSideLength - 3, 9)
-                Case eState.FIELD_10_BUILDING_RAILROADSTATION, eState.FIELD_11_BUILDING_FIRESTATION,
-                    eState.FIELD_12_BUILDING_POLICESTATION, eState.FIELD_20_BUILDING_PETSHOP
+                Case eState.RedBase, eState.RedAttackerOnBase,
+                    eState.RedDefenderOnBase, eState.RedTransporterOnBase
                     e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 9, 1, script.FieldSideLength - 2, 1)
                     e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 2, 1, script.FieldSideLength - 2, 8)
                     e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 10, 2, script.FieldSideLength - 3, 2)
@@ -228,13 +228,13 @@ Partial Public Class FormGame
         If script.FieldState(44, 29) <> 14 And
             script.FieldState(44, 29) <> 15 Then
             Select Case script.FieldState(37, 22)
-                Case eState.FIELD_04_BUILDING_CHURCH, eState.FIELD_06_BUILDING_RAILROADCROSSING, eState.FIELD_05_BUILDING_LIGHTHOUSE, eState.FIELD_18_BUILDING_CHURCHTOWER
+                Case eState.BlueBase, eState.BlueDefenderOnBase, eState.BlueAttackerOnBase, eState.BlueTransporterOnBase
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 9, script.FieldSideLength - 2, script.FieldSideLength - 2, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 2, script.FieldSideLength - 9, script.FieldSideLength - 2, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 10, script.FieldSideLength - 3, script.FieldSideLength - 3, script.FieldSideLength - 3)
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 3, script.FieldSideLength - 10, script.FieldSideLength - 3, script.FieldSideLength - 3)
-                Case eState.FIELD_10_BUILDING_RAILROADSTATION, eState.FIELD_11_BUILDING_FIRESTATION,
-                    eState.FIELD_12_BUILDING_POLICESTATION, eState.FIELD_20_BUILDING_PETSHOP
+                Case eState.RedBase, eState.RedAttackerOnBase,
+                    eState.RedDefenderOnBase, eState.RedTransporterOnBase
                     e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 9, script.FieldSideLength - 2, script.FieldSideLength - 2, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 2, script.FieldSideLength - 9, script.FieldSideLength - 2, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 10, script.FieldSideLength - 3, script.FieldSideLength - 3, script.FieldSideLength - 3)
@@ -250,13 +250,13 @@ Partial Public Class FormGame
         If script.FieldState(45, 0) <> 14 And
             script.FieldState(45, 0) <> 15 Then
             Select Case script.FieldState(52, 7)
-                Case eState.FIELD_04_BUILDING_CHURCH, eState.FIELD_06_BUILDING_RAILROADCROSSING, eState.FIELD_05_BUILDING_LIGHTHOUSE, eState.FIELD_18_BUILDING_CHURCHTOWER
+                Case eState.BlueBase, eState.BlueDefenderOnBase, eState.BlueAttackerOnBase, eState.BlueTransporterOnBase
                     e.Graphics.DrawLine(Pens.Blue, 1, 8, 1, 1)
                     e.Graphics.DrawLine(Pens.Blue, 1, 1, 8, 1)
                     e.Graphics.DrawLine(Pens.Blue, 2, 9, 2, 2)
                     e.Graphics.DrawLine(Pens.Blue, 2, 2, 9, 2)
-                Case eState.FIELD_10_BUILDING_RAILROADSTATION, eState.FIELD_11_BUILDING_FIRESTATION,
-                    eState.FIELD_12_BUILDING_POLICESTATION, eState.FIELD_20_BUILDING_PETSHOP
+                Case eState.RedBase, eState.RedAttackerOnBase,
+                    eState.RedDefenderOnBase, eState.RedTransporterOnBase
                     e.Graphics.DrawLine(Pens.Red, 1, 8, 1, 1)
                     e.Graphics.DrawLine(Pens.Red, 1, 1, 8, 1)
                     e.Graphics.DrawLine(Pens.Red, 2, 9, 2, 2)
@@ -271,13 +271,13 @@ Partial Public Class FormGame
         If script.FieldState(45, 14) <> 14 And
             script.FieldState(45, 14) <> 15 Then
             Select Case script.FieldState(52, 7)
-                Case eState.FIELD_04_BUILDING_CHURCH, eState.FIELD_06_BUILDING_RAILROADCROSSING, eState.FIELD_05_BUILDING_LIGHTHOUSE, eState.FIELD_18_BUILDING_CHURCHTOWER
+                Case eState.BlueBase, eState.BlueDefenderOnBase, eState.BlueAttackerOnBase, eState.BlueTransporterOnBase
                     e.Graphics.DrawLine(Pens.Blue, 1, script.FieldSideLength - 9, 1, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Blue, 1, script.FieldSideLength - 2, 8, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Blue, 2, script.FieldSideLength - 10, 2, script.FieldSideLength - 3)
                     e.Graphics.DrawLine(Pens.Blue, 2, script.FieldSideLength - 3, 9, script.FieldSideLength - 3)
-                Case eState.FIELD_10_BUILDING_RAILROADSTATION, eState.FIELD_11_BUILDING_FIRESTATION,
-                    eState.FIELD_12_BUILDING_POLICESTATION, eState.FIELD_20_BUILDING_PETSHOP
+                Case eState.RedBase, eState.RedAttackerOnBase,
+                    eState.RedDefenderOnBase, eState.RedTransporterOnBase
                     e.Graphics.DrawLine(Pens.Red, 1, script.FieldSideLength - 9, 1, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Red, 1, script.FieldSideLength - 2, 8, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Red, 2, script.FieldSideLength - 10, 2, script.FieldSideLength - 3)
@@ -293,13 +293,13 @@ Partial Public Class FormGame
         If script.FieldState(45, 15) <> 14 And
             script.FieldState(45, 15) <> 15 Then
             Select Case script.FieldState(52, 22)
-                Case eState.FIELD_04_BUILDING_CHURCH, eState.FIELD_06_BUILDING_RAILROADCROSSING, eState.FIELD_05_BUILDING_LIGHTHOUSE, eState.FIELD_18_BUILDING_CHURCHTOWER
+                Case eState.BlueBase, eState.BlueDefenderOnBase, eState.BlueAttackerOnBase, eState.BlueTransporterOnBase
                     e.Graphics.DrawLine(Pens.Blue, 1, 8, 1, 1)
                     e.Graphics.DrawLine(Pens.Blue, 1, 1, 8, 1)
                     e.Graphics.DrawLine(Pens.Blue, 2, 9, 2, 2)
                     e.Graphics.DrawLine(Pens.Blue, 2, 2, 9, 2)
-                Case eState.FIELD_10_BUILDING_RAILROADSTATION, eState.FIELD_11_BUILDING_FIRESTATION,
-                    eState.FIELD_12_BUILDING_POLICESTATION, eState.FIELD_20_BUILDING_PETSHOP
+                Case eState.RedBase, eState.RedAttackerOnBase,
+                    eState.RedDefenderOnBase, eState.RedTransporterOnBase
                     e.Graphics.DrawLine(Pens.Red, 1, 8, 1, 1)
                     e.Graphics.DrawLine(Pens.Red, 1, 1, 8, 1)
                     e.Graphics.DrawLine(Pens.Red, 2, 9, 2, 2)
@@ -314,13 +314,13 @@ Partial Public Class FormGame
         If script.FieldState(45, 29) <> 14 And
             script.FieldState(45, 29) <> 15 Then
             Select Case script.FieldState(52, 22)
-                Case eState.FIELD_04_BUILDING_CHURCH, eState.FIELD_06_BUILDING_RAILROADCROSSING, eState.FIELD_05_BUILDING_LIGHTHOUSE, eState.FIELD_18_BUILDING_CHURCHTOWER
+                Case eState.BlueBase, eState.BlueDefenderOnBase, eState.BlueAttackerOnBase, eState.BlueTransporterOnBase
                     e.Graphics.DrawLine(Pens.Blue, 1, script.FieldSideLength - 9, 1, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Blue, 1, script.FieldSideLength - 2, 8, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Blue, 2, script.FieldSideLength - 10, 2, script.FieldSideLength - 3)
                     e.Graphics.DrawLine(Pens.Blue, 2, script.FieldSideLength - 3, 9, script.FieldSideLength - 3)
-                Case eState.FIELD_10_BUILDING_RAILROADSTATION, eState.FIELD_11_BUILDING_FIRESTATION,
-                    eState.FIELD_12_BUILDING_POLICESTATION, eState.FIELD_20_BUILDING_PETSHOP
+                Case eState.RedBase, eState.RedAttackerOnBase,
+                    eState.RedDefenderOnBase, eState.RedTransporterOnBase
                     e.Graphics.DrawLine(Pens.Red, 1, script.FieldSideLength - 9, 1, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Red, 1, script.FieldSideLength - 2, 8, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Red, 2, script.FieldSideLength - 10, 2, script.FieldSideLength - 3)
@@ -336,13 +336,13 @@ Partial Public Class FormGame
         If script.FieldState(59, 0) <> 14 And
             script.FieldState(59, 0) <> 15 Then
             Select Case script.FieldState(52, 7)
-                Case eState.FIELD_04_BUILDING_CHURCH, eState.FIELD_06_BUILDING_RAILROADCROSSING, eState.FIELD_05_BUILDING_LIGHTHOUSE, eState.FIELD_18_BUILDING_CHURCHTOWER
+                Case eState.BlueBase, eState.BlueDefenderOnBase, eState.BlueAttackerOnBase, eState.BlueTransporterOnBase
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 9, 1, script.FieldSideLength - 2, 1)
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 2, 1, script.FieldSideLength - 2, 8)
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 10, 2, script.FieldSideLength - 3, 2)
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 3, 2, script.FieldSideLength - 3, 9)
-                Case eState.FIELD_10_BUILDING_RAILROADSTATION, eState.FIELD_11_BUILDING_FIRESTATION,
-                    eState.FIELD_12_BUILDING_POLICESTATION, eState.FIELD_20_BUILDING_PETSHOP
+                Case eState.RedBase, eState.RedAttackerOnBase,
+                    eState.RedDefenderOnBase, eState.RedTransporterOnBase
                     e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 9, 1, script.FieldSideLength - 2, 1)
                     e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 2, 1, script.FieldSideLength - 2, 8)
                     e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 10, 2, script.FieldSideLength - 3, 2)
@@ -357,13 +357,13 @@ Partial Public Class FormGame
         If script.FieldState(59, 14) <> 14 And
             script.FieldState(59, 14) <> 15 Then
             Select Case script.FieldState(52, 7)
-                Case eState.FIELD_04_BUILDING_CHURCH, eState.FIELD_06_BUILDING_RAILROADCROSSING, eState.FIELD_05_BUILDING_LIGHTHOUSE, eState.FIELD_18_BUILDING_CHURCHTOWER
+                Case eState.BlueBase, eState.BlueDefenderOnBase, eState.BlueAttackerOnBase, eState.BlueTransporterOnBase
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 9, script.FieldSideLength - 2, script.FieldSideLength - 2, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 2, script.FieldSideLength - 9, script.FieldSideLength - 2, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 10, script.FieldSideLength - 3, script.FieldSideLength - 3, script.FieldSideLength - 3)
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 3, script.FieldSideLength - 10, script.FieldSideLength - 3, script.FieldSideLength - 3)
-                Case eState.FIELD_10_BUILDING_RAILROADSTATION, eState.FIELD_11_BUILDING_FIRESTATION,
-                    eState.FIELD_12_BUILDING_POLICESTATION, eState.FIELD_20_BUILDING_PETSHOP
+                Case eState.RedBase, eState.RedAttackerOnBase,
+                    eState.RedDefenderOnBase, eState.RedTransporterOnBase
                     e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 9, script.FieldSideLength - 2, script.FieldSideLength - 2, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 2, script.FieldSideLength - 9, script.FieldSideLength - 2, script.FieldSideLength - 2)
                     e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 10, script.FieldSideLength - 3, script.FieldSideLength - 3, script.FieldSideLength - 3)
@@ -378,13 +378,13 @@ Partial Public Class FormGame
         If script.FieldState(59, 15) <> 14 And
             script.FieldState(59, 15) <> 15 Then
             Select Case script.FieldState(52, 22)
-                Case eState.FIELD_04_BUILDING_CHURCH, eState.FIELD_06_BUILDING_RAILROADCROSSING, eState.FIELD_05_BUILDING_LIGHTHOUSE, eState.FIELD_18_BUILDING_CHURCHTOWER
+                Case eState.BlueBase, eState.BlueDefenderOnBase, eState.BlueAttackerOnBase, eState.BlueTransporterOnBase
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 9, 1, script.FieldSideLength - 2, 1)
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 2, 1, script.FieldSideLength - 2, 8)
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 10, 2, script.FieldSideLength - 3, 2)
                     e.Graphics.DrawLine(Pens.Blue, script.FieldSideLength - 3, 2, script.FieldSideLength - 3, 9)
-                Case eState.FIELD_10_BUILDING_RAILROADSTATION, eState.FIELD_11_BUILDING_FIRESTATION,
-                    eState.FIELD_12_BUILDING_POLICESTATION, eState.FIELD_20_BUILDING_PETSHOP
+                Case eState.RedBase, eState.RedAttackerOnBase,
+                    eState.RedDefenderOnBase, eState.RedTransporterOnBase
                     e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 9, 1, script.FieldSideLength - 2, 1)
                     e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 2, 1, script.FieldSideLength - 2, 8)
                     e.Graphics.DrawLine(Pens.Red, script.FieldSideLength - 10, 2, script.FieldSideLength - 3, 2)

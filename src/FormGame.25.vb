@@ -10,7 +10,7 @@ Partial Public Class FormGame
         ' Select Case runs only the first Case that matches, so a state added to both lists would
         ' draw in blue only. States in neither list leave the tile without a mark.
         Select Case FieldState(52, 22)
-            Case UnitState.InCapture, UnitState.InCaptureK, UnitState.InCaptureKD, UnitState.InDestruction
+            Case UnitState.BlueBase, UnitState.BlueAttackerOnBase, UnitState.BlueDefenderOnBase, UnitState.BlueTransporterOnBase
                 ' Each arm is eight pixels long and ends two pixels inside the edge. With
                 ' FieldSideLength 40 the outer horizontal arm runs from x 31 to 38 at y 38.
                 e.Graphics.DrawLine(Pens.Blue, FieldSideLength - 9, FieldSideLength - 2, FieldSideLength - 2, FieldSideLength - 2)
@@ -21,7 +21,7 @@ Partial Public Class FormGame
                 e.Graphics.DrawLine(Pens.Blue, FieldSideLength - 3, FieldSideLength - 10, FieldSideLength - 3, FieldSideLength - 3)
             ' The red lines use the same coordinates as the blue ones, so both colours give the
             ' same shape.
-            Case UnitState.SuppliesRequestCanceled, UnitState.WaitRadioResponse, UnitState.InDestructionC, UnitState.InDestructionCD
+            Case UnitState.RedBase, UnitState.RedAttackerOnBase, UnitState.RedDefenderOnBase, UnitState.RedTransporterOnBase
                 e.Graphics.DrawLine(Pens.Red, FieldSideLength - 9, FieldSideLength - 2, FieldSideLength - 2, FieldSideLength - 2)
                 e.Graphics.DrawLine(Pens.Red, FieldSideLength - 2, FieldSideLength - 9, FieldSideLength - 2, FieldSideLength - 2)
                 e.Graphics.DrawLine(Pens.Red, FieldSideLength - 10, FieldSideLength - 3, FieldSideLength - 3, FieldSideLength - 3)
@@ -70,10 +70,10 @@ Partial Public Class FormGame
         ' When this switch is off, no bars are drawn for any state.
         If MiniUnitInfoOn Then
             Select Case FieldState(0, 0)
-                ' This list is not the same as the corner mark's lists. It adds Refueled, Charged,
-                ' and the OnTheWay and InSearch states. It leaves out InCapture and
-                ' SuppliesRequestCanceled. Any other state draws no bars.
-                Case UnitState.OnTheWayK, UnitState.OnTheWayKD, UnitState.InCaptureK, UnitState.InCaptureKD, UnitState.InSearchK, UnitState.InSearchKD, UnitState.WaitRadioResponse, UnitState.InDestructionC, UnitState.Refueled, UnitState.InDestruction, UnitState.Charged, UnitState.InDestructionCD
+                ' This list is not the same as the corner mark's lists. It adds the units that
+                ' stand off a base, and it leaves out the empty BlueBase and RedBase. Any other
+                ' state draws no bars.
+                Case UnitState.BlueAttacker, UnitState.BlueDefender, UnitState.BlueAttackerOnBase, UnitState.BlueDefenderOnBase, UnitState.RedAttacker, UnitState.RedDefender, UnitState.RedAttackerOnBase, UnitState.RedDefenderOnBase, UnitState.BlueTransporter, UnitState.BlueTransporterOnBase, UnitState.RedTransporter, UnitState.RedTransporterOnBase
                     Dim rectangleMaxEnergy, rectangleEnergy As Rectangle
                     Dim rectangleAmmo As Rectangle
                     ' The maroon track starts at x 1 and is FieldSideLength - 2 wide, leaving one
@@ -102,7 +102,7 @@ Partial Public Class FormGame
     Private Sub PictureBoxField2_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField2.Paint
         If MiniUnitInfoOn Then
             Select Case FieldState(0, 1)
-                Case UnitState.OnTheWayK, UnitState.OnTheWayKD, UnitState.InCaptureK, UnitState.InCaptureKD, UnitState.InSearchK, UnitState.InSearchKD, UnitState.WaitRadioResponse, UnitState.InDestructionC, UnitState.Refueled, UnitState.InDestruction, UnitState.Charged, UnitState.InDestructionCD
+                Case UnitState.BlueAttacker, UnitState.BlueDefender, UnitState.BlueAttackerOnBase, UnitState.BlueDefenderOnBase, UnitState.RedAttacker, UnitState.RedDefender, UnitState.RedAttackerOnBase, UnitState.RedDefenderOnBase, UnitState.BlueTransporter, UnitState.BlueTransporterOnBase, UnitState.RedTransporter, UnitState.RedTransporterOnBase
                     Dim rectangleMaxEnergy, rectangleEnergy As Rectangle
                     Dim rectangleAmmo As Rectangle
                     rectangleMaxEnergy = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
@@ -120,7 +120,7 @@ Partial Public Class FormGame
     Private Sub PictureBoxField3_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField3.Paint
         If MiniUnitInfoOn Then
             Select Case FieldState(0, 2)
-                Case UnitState.OnTheWayK, UnitState.OnTheWayKD, UnitState.InCaptureK, UnitState.InCaptureKD, UnitState.InSearchK, UnitState.InSearchKD, UnitState.WaitRadioResponse, UnitState.InDestructionC, UnitState.Refueled, UnitState.InDestruction, UnitState.Charged, UnitState.InDestructionCD
+                Case UnitState.BlueAttacker, UnitState.BlueDefender, UnitState.BlueAttackerOnBase, UnitState.BlueDefenderOnBase, UnitState.RedAttacker, UnitState.RedDefender, UnitState.RedAttackerOnBase, UnitState.RedDefenderOnBase, UnitState.BlueTransporter, UnitState.BlueTransporterOnBase, UnitState.RedTransporter, UnitState.RedTransporterOnBase
                     Dim rectangleMaxEnergy, rectangleEnergy As Rectangle
                     Dim rectangleAmmo As Rectangle
                     rectangleMaxEnergy = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
@@ -138,7 +138,7 @@ Partial Public Class FormGame
     Private Sub PictureBoxField4_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField4.Paint
         If MiniUnitInfoOn Then
             Select Case FieldState(0, 3)
-                Case UnitState.OnTheWayK, UnitState.OnTheWayKD, UnitState.InCaptureK, UnitState.InCaptureKD, UnitState.InSearchK, UnitState.InSearchKD, UnitState.WaitRadioResponse, UnitState.InDestructionC, UnitState.Refueled, UnitState.InDestruction, UnitState.Charged, UnitState.InDestructionCD
+                Case UnitState.BlueAttacker, UnitState.BlueDefender, UnitState.BlueAttackerOnBase, UnitState.BlueDefenderOnBase, UnitState.RedAttacker, UnitState.RedDefender, UnitState.RedAttackerOnBase, UnitState.RedDefenderOnBase, UnitState.BlueTransporter, UnitState.BlueTransporterOnBase, UnitState.RedTransporter, UnitState.RedTransporterOnBase
                     Dim rectangleMaxEnergy, rectangleEnergy As Rectangle
                     Dim rectangleAmmo As Rectangle
                     rectangleMaxEnergy = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
@@ -156,7 +156,7 @@ Partial Public Class FormGame
     Private Sub PictureBoxField5_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField5.Paint
         If MiniUnitInfoOn Then
             Select Case FieldState(0, 4)
-                Case UnitState.OnTheWayK, UnitState.OnTheWayKD, UnitState.InCaptureK, UnitState.InCaptureKD, UnitState.InSearchK, UnitState.InSearchKD, UnitState.WaitRadioResponse, UnitState.InDestructionC, UnitState.Refueled, UnitState.InDestruction, UnitState.Charged, UnitState.InDestructionCD
+                Case UnitState.BlueAttacker, UnitState.BlueDefender, UnitState.BlueAttackerOnBase, UnitState.BlueDefenderOnBase, UnitState.RedAttacker, UnitState.RedDefender, UnitState.RedAttackerOnBase, UnitState.RedDefenderOnBase, UnitState.BlueTransporter, UnitState.BlueTransporterOnBase, UnitState.RedTransporter, UnitState.RedTransporterOnBase
                     Dim rectangleMaxEnergy, rectangleEnergy As Rectangle
                     Dim rectangleAmmo As Rectangle
                     rectangleMaxEnergy = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
@@ -174,7 +174,7 @@ Partial Public Class FormGame
     Private Sub PictureBoxField6_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField6.Paint
         If MiniUnitInfoOn Then
             Select Case FieldState(0, 5)
-                Case UnitState.OnTheWayK, UnitState.OnTheWayKD, UnitState.InCaptureK, UnitState.InCaptureKD, UnitState.InSearchK, UnitState.InSearchKD, UnitState.WaitRadioResponse, UnitState.InDestructionC, UnitState.Refueled, UnitState.InDestruction, UnitState.Charged, UnitState.InDestructionCD
+                Case UnitState.BlueAttacker, UnitState.BlueDefender, UnitState.BlueAttackerOnBase, UnitState.BlueDefenderOnBase, UnitState.RedAttacker, UnitState.RedDefender, UnitState.RedAttackerOnBase, UnitState.RedDefenderOnBase, UnitState.BlueTransporter, UnitState.BlueTransporterOnBase, UnitState.RedTransporter, UnitState.RedTransporterOnBase
                     Dim rectangleMaxEnergy, rectangleEnergy As Rectangle
                     Dim rectangleAmmo As Rectangle
                     rectangleMaxEnergy = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
@@ -192,7 +192,7 @@ Partial Public Class FormGame
     Private Sub PictureBoxField7_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField7.Paint
         If MiniUnitInfoOn Then
             Select Case FieldState(0, 6)
-                Case UnitState.OnTheWayK, UnitState.OnTheWayKD, UnitState.InCaptureK, UnitState.InCaptureKD, UnitState.InSearchK, UnitState.InSearchKD, UnitState.WaitRadioResponse, UnitState.InDestructionC, UnitState.Refueled, UnitState.InDestruction, UnitState.Charged, UnitState.InDestructionCD
+                Case UnitState.BlueAttacker, UnitState.BlueDefender, UnitState.BlueAttackerOnBase, UnitState.BlueDefenderOnBase, UnitState.RedAttacker, UnitState.RedDefender, UnitState.RedAttackerOnBase, UnitState.RedDefenderOnBase, UnitState.BlueTransporter, UnitState.BlueTransporterOnBase, UnitState.RedTransporter, UnitState.RedTransporterOnBase
                     Dim rectangleMaxEnergy, rectangleEnergy As Rectangle
                     Dim rectangleAmmo As Rectangle
                     rectangleMaxEnergy = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
@@ -210,7 +210,7 @@ Partial Public Class FormGame
     Private Sub PictureBoxField8_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField8.Paint
         If MiniUnitInfoOn Then
             Select Case FieldState(0, 7)
-                Case UnitState.OnTheWayK, UnitState.OnTheWayKD, UnitState.InCaptureK, UnitState.InCaptureKD, UnitState.InSearchK, UnitState.InSearchKD, UnitState.WaitRadioResponse, UnitState.InDestructionC, UnitState.Refueled, UnitState.InDestruction, UnitState.Charged, UnitState.InDestructionCD
+                Case UnitState.BlueAttacker, UnitState.BlueDefender, UnitState.BlueAttackerOnBase, UnitState.BlueDefenderOnBase, UnitState.RedAttacker, UnitState.RedDefender, UnitState.RedAttackerOnBase, UnitState.RedDefenderOnBase, UnitState.BlueTransporter, UnitState.BlueTransporterOnBase, UnitState.RedTransporter, UnitState.RedTransporterOnBase
                     Dim rectangleMaxEnergy, rectangleEnergy As Rectangle
                     Dim rectangleAmmo As Rectangle
                     rectangleMaxEnergy = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
@@ -228,7 +228,7 @@ Partial Public Class FormGame
     Private Sub PictureBoxField9_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField9.Paint
         If MiniUnitInfoOn Then
             Select Case FieldState(0, 8)
-                Case UnitState.OnTheWayK, UnitState.OnTheWayKD, UnitState.InCaptureK, UnitState.InCaptureKD, UnitState.InSearchK, UnitState.InSearchKD, UnitState.WaitRadioResponse, UnitState.InDestructionC, UnitState.Refueled, UnitState.InDestruction, UnitState.Charged, UnitState.InDestructionCD
+                Case UnitState.BlueAttacker, UnitState.BlueDefender, UnitState.BlueAttackerOnBase, UnitState.BlueDefenderOnBase, UnitState.RedAttacker, UnitState.RedDefender, UnitState.RedAttackerOnBase, UnitState.RedDefenderOnBase, UnitState.BlueTransporter, UnitState.BlueTransporterOnBase, UnitState.RedTransporter, UnitState.RedTransporterOnBase
                     Dim rectangleMaxEnergy, rectangleEnergy As Rectangle
                     Dim rectangleAmmo As Rectangle
                     rectangleMaxEnergy = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
@@ -246,7 +246,7 @@ Partial Public Class FormGame
     Private Sub PictureBoxField10_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField10.Paint
         If MiniUnitInfoOn Then
             Select Case FieldState(0, 9)
-                Case UnitState.OnTheWayK, UnitState.OnTheWayKD, UnitState.InCaptureK, UnitState.InCaptureKD, UnitState.InSearchK, UnitState.InSearchKD, UnitState.WaitRadioResponse, UnitState.InDestructionC, UnitState.Refueled, UnitState.InDestruction, UnitState.Charged, UnitState.InDestructionCD
+                Case UnitState.BlueAttacker, UnitState.BlueDefender, UnitState.BlueAttackerOnBase, UnitState.BlueDefenderOnBase, UnitState.RedAttacker, UnitState.RedDefender, UnitState.RedAttackerOnBase, UnitState.RedDefenderOnBase, UnitState.BlueTransporter, UnitState.BlueTransporterOnBase, UnitState.RedTransporter, UnitState.RedTransporterOnBase
                     Dim rectangleMaxEnergy, rectangleEnergy As Rectangle
                     Dim rectangleAmmo As Rectangle
                     rectangleMaxEnergy = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
@@ -264,7 +264,7 @@ Partial Public Class FormGame
     Private Sub PictureBoxField11_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField11.Paint
         If MiniUnitInfoOn Then
             Select Case FieldState(0, 10)
-                Case UnitState.OnTheWayK, UnitState.OnTheWayKD, UnitState.InCaptureK, UnitState.InCaptureKD, UnitState.InSearchK, UnitState.InSearchKD, UnitState.WaitRadioResponse, UnitState.InDestructionC, UnitState.Refueled, UnitState.InDestruction, UnitState.Charged, UnitState.InDestructionCD
+                Case UnitState.BlueAttacker, UnitState.BlueDefender, UnitState.BlueAttackerOnBase, UnitState.BlueDefenderOnBase, UnitState.RedAttacker, UnitState.RedDefender, UnitState.RedAttackerOnBase, UnitState.RedDefenderOnBase, UnitState.BlueTransporter, UnitState.BlueTransporterOnBase, UnitState.RedTransporter, UnitState.RedTransporterOnBase
                     Dim rectangleMaxEnergy, rectangleEnergy As Rectangle
                     Dim rectangleAmmo As Rectangle
                     rectangleMaxEnergy = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
@@ -282,7 +282,7 @@ Partial Public Class FormGame
     Private Sub PictureBoxField12_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField12.Paint
         If MiniUnitInfoOn Then
             Select Case FieldState(0, 11)
-                Case UnitState.OnTheWayK, UnitState.OnTheWayKD, UnitState.InCaptureK, UnitState.InCaptureKD, UnitState.InSearchK, UnitState.InSearchKD, UnitState.WaitRadioResponse, UnitState.InDestructionC, UnitState.Refueled, UnitState.InDestruction, UnitState.Charged, UnitState.InDestructionCD
+                Case UnitState.BlueAttacker, UnitState.BlueDefender, UnitState.BlueAttackerOnBase, UnitState.BlueDefenderOnBase, UnitState.RedAttacker, UnitState.RedDefender, UnitState.RedAttackerOnBase, UnitState.RedDefenderOnBase, UnitState.BlueTransporter, UnitState.BlueTransporterOnBase, UnitState.RedTransporter, UnitState.RedTransporterOnBase
                     Dim rectangleMaxEnergy, rectangleEnergy As Rectangle
                     Dim rectangleAmmo As Rectangle
                     rectangleMaxEnergy = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
@@ -300,7 +300,7 @@ Partial Public Class FormGame
     Private Sub PictureBoxField13_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField13.Paint
         If MiniUnitInfoOn Then
             Select Case FieldState(0, 12)
-                Case UnitState.OnTheWayK, UnitState.OnTheWayKD, UnitState.InCaptureK, UnitState.InCaptureKD, UnitState.InSearchK, UnitState.InSearchKD, UnitState.WaitRadioResponse, UnitState.InDestructionC, UnitState.Refueled, UnitState.InDestruction, UnitState.Charged, UnitState.InDestructionCD
+                Case UnitState.BlueAttacker, UnitState.BlueDefender, UnitState.BlueAttackerOnBase, UnitState.BlueDefenderOnBase, UnitState.RedAttacker, UnitState.RedDefender, UnitState.RedAttackerOnBase, UnitState.RedDefenderOnBase, UnitState.BlueTransporter, UnitState.BlueTransporterOnBase, UnitState.RedTransporter, UnitState.RedTransporterOnBase
                     Dim rectangleMaxEnergy, rectangleEnergy As Rectangle
                     Dim rectangleAmmo As Rectangle
                     rectangleMaxEnergy = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
@@ -318,7 +318,7 @@ Partial Public Class FormGame
     Private Sub PictureBoxField14_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField14.Paint
         If MiniUnitInfoOn Then
             Select Case FieldState(0, 13)
-                Case UnitState.OnTheWayK, UnitState.OnTheWayKD, UnitState.InCaptureK, UnitState.InCaptureKD, UnitState.InSearchK, UnitState.InSearchKD, UnitState.WaitRadioResponse, UnitState.InDestructionC, UnitState.Refueled, UnitState.InDestruction, UnitState.Charged, UnitState.InDestructionCD
+                Case UnitState.BlueAttacker, UnitState.BlueDefender, UnitState.BlueAttackerOnBase, UnitState.BlueDefenderOnBase, UnitState.RedAttacker, UnitState.RedDefender, UnitState.RedAttackerOnBase, UnitState.RedDefenderOnBase, UnitState.BlueTransporter, UnitState.BlueTransporterOnBase, UnitState.RedTransporter, UnitState.RedTransporterOnBase
                     Dim rectangleMaxEnergy, rectangleEnergy As Rectangle
                     Dim rectangleAmmo As Rectangle
                     rectangleMaxEnergy = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
@@ -336,7 +336,7 @@ Partial Public Class FormGame
     Private Sub PictureBoxField15_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField15.Paint
         If MiniUnitInfoOn Then
             Select Case FieldState(0, 14)
-                Case UnitState.OnTheWayK, UnitState.OnTheWayKD, UnitState.InCaptureK, UnitState.InCaptureKD, UnitState.InSearchK, UnitState.InSearchKD, UnitState.WaitRadioResponse, UnitState.InDestructionC, UnitState.Refueled, UnitState.InDestruction, UnitState.Charged, UnitState.InDestructionCD
+                Case UnitState.BlueAttacker, UnitState.BlueDefender, UnitState.BlueAttackerOnBase, UnitState.BlueDefenderOnBase, UnitState.RedAttacker, UnitState.RedDefender, UnitState.RedAttackerOnBase, UnitState.RedDefenderOnBase, UnitState.BlueTransporter, UnitState.BlueTransporterOnBase, UnitState.RedTransporter, UnitState.RedTransporterOnBase
                     Dim rectangleMaxEnergy, rectangleEnergy As Rectangle
                     Dim rectangleAmmo As Rectangle
                     rectangleMaxEnergy = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
@@ -354,7 +354,7 @@ Partial Public Class FormGame
     Private Sub PictureBoxField16_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField16.Paint
         If MiniUnitInfoOn Then
             Select Case FieldState(0, 15)
-                Case UnitState.OnTheWayK, UnitState.OnTheWayKD, UnitState.InCaptureK, UnitState.InCaptureKD, UnitState.InSearchK, UnitState.InSearchKD, UnitState.WaitRadioResponse, UnitState.InDestructionC, UnitState.Refueled, UnitState.InDestruction, UnitState.Charged, UnitState.InDestructionCD
+                Case UnitState.BlueAttacker, UnitState.BlueDefender, UnitState.BlueAttackerOnBase, UnitState.BlueDefenderOnBase, UnitState.RedAttacker, UnitState.RedDefender, UnitState.RedAttackerOnBase, UnitState.RedDefenderOnBase, UnitState.BlueTransporter, UnitState.BlueTransporterOnBase, UnitState.RedTransporter, UnitState.RedTransporterOnBase
                     Dim rectangleMaxEnergy, rectangleEnergy As Rectangle
                     Dim rectangleAmmo As Rectangle
                     rectangleMaxEnergy = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
@@ -372,7 +372,7 @@ Partial Public Class FormGame
     Private Sub PictureBoxField17_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField17.Paint
         If MiniUnitInfoOn Then
             Select Case FieldState(0, 16)
-                Case UnitState.OnTheWayK, UnitState.OnTheWayKD, UnitState.InCaptureK, UnitState.InCaptureKD, UnitState.InSearchK, UnitState.InSearchKD, UnitState.WaitRadioResponse, UnitState.InDestructionC, UnitState.Refueled, UnitState.InDestruction, UnitState.Charged, UnitState.InDestructionCD
+                Case UnitState.BlueAttacker, UnitState.BlueDefender, UnitState.BlueAttackerOnBase, UnitState.BlueDefenderOnBase, UnitState.RedAttacker, UnitState.RedDefender, UnitState.RedAttackerOnBase, UnitState.RedDefenderOnBase, UnitState.BlueTransporter, UnitState.BlueTransporterOnBase, UnitState.RedTransporter, UnitState.RedTransporterOnBase
                     Dim rectangleMaxEnergy, rectangleEnergy As Rectangle
                     Dim rectangleAmmo As Rectangle
                     rectangleMaxEnergy = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
@@ -390,7 +390,7 @@ Partial Public Class FormGame
     Private Sub PictureBoxField18_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField18.Paint
         If MiniUnitInfoOn Then
             Select Case FieldState(0, 17)
-                Case UnitState.OnTheWayK, UnitState.OnTheWayKD, UnitState.InCaptureK, UnitState.InCaptureKD, UnitState.InSearchK, UnitState.InSearchKD, UnitState.WaitRadioResponse, UnitState.InDestructionC, UnitState.Refueled, UnitState.InDestruction, UnitState.Charged, UnitState.InDestructionCD
+                Case UnitState.BlueAttacker, UnitState.BlueDefender, UnitState.BlueAttackerOnBase, UnitState.BlueDefenderOnBase, UnitState.RedAttacker, UnitState.RedDefender, UnitState.RedAttackerOnBase, UnitState.RedDefenderOnBase, UnitState.BlueTransporter, UnitState.BlueTransporterOnBase, UnitState.RedTransporter, UnitState.RedTransporterOnBase
                     Dim rectangleMaxEnergy, rectangleEnergy As Rectangle
                     Dim rectangleAmmo As Rectangle
                     rectangleMaxEnergy = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)

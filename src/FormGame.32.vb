@@ -23,18 +23,18 @@ Partial Public Class FormGame
             ' value of FieldState draws nothing. A new unit state has to be added to this list in
             ' every handler, or its bars never appear.
             Select Case script.FieldState(5, 0)
-                Case UnitState.A_rider, _
-                     UnitState.A_warship, _
-                     UnitState.D_rider, _
-                     UnitState.D_warship, _
-                     UnitState.C_rider, _
-                     UnitState.C_warship, _
-                     UnitState.P_rider, _
-                     UnitState.P_warship, _
-                     UnitState.A_walker, _
-                     UnitState.D_walker, _
-                     UnitState.C_walker, _
-                     UnitState.P_walker
+                Case UnitState.BlueAttacker, _
+                     UnitState.BlueDefender, _
+                     UnitState.BlueAttackerOnBase, _
+                     UnitState.BlueDefenderOnBase, _
+                     UnitState.RedAttacker, _
+                     UnitState.RedDefender, _
+                     UnitState.RedAttackerOnBase, _
+                     UnitState.RedDefenderOnBase, _
+                     UnitState.BlueTransporter, _
+                     UnitState.BlueTransporterOnBase, _
+                     UnitState.RedTransporter, _
+                     UnitState.RedTransporterOnBase
 
                     ' All three rectangles are in pixels relative to the box's top-left corner.
                     ' Their size comes from script.FieldSideLength, not from the box's own Width
@@ -91,18 +91,18 @@ Partial Public Class FormGame
             Handles PictureBoxField152.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(5, 1)
-                Case UnitState.A_rider, _
-                     UnitState.A_warship, _
-                     UnitState.D_rider, _
-                     UnitState.D_warship, _
-                     UnitState.C_rider, _
-                     UnitState.C_warship, _
-                     UnitState.P_rider, _
-                     UnitState.P_warship, _
-                     UnitState.A_walker, _
-                     UnitState.D_walker, _
-                     UnitState.C_walker, _
-                     UnitState.P_walker
+                Case UnitState.BlueAttacker, _
+                     UnitState.BlueDefender, _
+                     UnitState.BlueAttackerOnBase, _
+                     UnitState.BlueDefenderOnBase, _
+                     UnitState.RedAttacker, _
+                     UnitState.RedDefender, _
+                     UnitState.RedAttackerOnBase, _
+                     UnitState.RedDefenderOnBase, _
+                     UnitState.BlueTransporter, _
+                     UnitState.BlueTransporterOnBase, _
+                     UnitState.RedTransporter, _
+                     UnitState.RedTransporterOnBase
 
                     Dim rectting, rectEnergy, rectBullet As Rectangle
 
@@ -135,18 +135,18 @@ Partial Public Class FormGame
             Handles PictureBoxField153.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(5, 2)
-                Case UnitState.A_rider, _
-                     UnitState.A_warship, _
-                     UnitState.D_rider, _
-                     UnitState.D_warship, _
-                     UnitState.C_rider, _
-                     UnitState.C_warship, _
-                     UnitState.P_rider, _
-                     UnitState.P_warship, _
-                     UnitState.A_walker, _
-                     UnitState.D_walker, _
-                     UnitState.C_walker, _
-                     UnitState.P_walker
+                Case UnitState.BlueAttacker, _
+                     UnitState.BlueDefender, _
+                     UnitState.BlueAttackerOnBase, _
+                     UnitState.BlueDefenderOnBase, _
+                     UnitState.RedAttacker, _
+                     UnitState.RedDefender, _
+                     UnitState.RedAttackerOnBase, _
+                     UnitState.RedDefenderOnBase, _
+                     UnitState.BlueTransporter, _
+                     UnitState.BlueTransporterOnBase, _
+                     UnitState.RedTransporter, _
+                     UnitState.RedTransporterOnBase
 
                     Dim rectting, rectEnergy, rectBullet As Rectangle
 
@@ -178,18 +178,18 @@ Partial Public Class FormGame
             Handles PictureBoxField154.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(5, 3)
-                Case UnitState.A_rider, _
-                     UnitState.A_warship, _
-                     UnitState.D_rider, _
-                     UnitState.D_warship, _
-                     UnitState.C_rider, _
-                     UnitState.C_warship, _
-                     UnitState.P_rider, _
-                     UnitState.P_warship, _
-                     UnitState.A_walker, _
-                     UnitState.D_walker, _
-                     UnitState.C_walker, _
-                     UnitState.P_walker
+                Case UnitState.BlueAttacker, _
+                     UnitState.BlueDefender, _
+                     UnitState.BlueAttackerOnBase, _
+                     UnitState.BlueDefenderOnBase, _
+                     UnitState.RedAttacker, _
+                     UnitState.RedDefender, _
+                     UnitState.RedAttackerOnBase, _
+                     UnitState.RedDefenderOnBase, _
+                     UnitState.BlueTransporter, _
+                     UnitState.BlueTransporterOnBase, _
+                     UnitState.RedTransporter, _
+                     UnitState.RedTransporterOnBase
 
                     Dim rectting, rectEnergy, rectBullet As Rectangle
 
@@ -221,18 +221,18 @@ Partial Public Class FormGame
             Handles PictureBoxField155.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(5, 4)
-                Case UnitState.A_rider, _
-                     UnitState.A_warship, _
-                     UnitState.D_rider, _
-                     UnitState.D_warship, _
-                     UnitState.C_rider, _
-                     UnitState.C_warship, _
-                     UnitState.P_rider, _
-                     UnitState.P_warship, _
-                     UnitState.A_walker, _
-                     UnitState.D_walker, _
-                     UnitState.C_walker, _
-                     UnitState.P_walker
+                Case UnitState.BlueAttacker, _
+                     UnitState.BlueDefender, _
+                     UnitState.BlueAttackerOnBase, _
+                     UnitState.BlueDefenderOnBase, _
+                     UnitState.RedAttacker, _
+                     UnitState.RedDefender, _
+                     UnitState.RedAttackerOnBase, _
+                     UnitState.RedDefenderOnBase, _
+                     UnitState.BlueTransporter, _
+                     UnitState.BlueTransporterOnBase, _
+                     UnitState.RedTransporter, _
+                     UnitState.RedTransporterOnBase
 
                     Dim rectting, rectEnergy, rectBullet As Rectangle
 
@@ -264,18 +264,18 @@ Partial Public Class FormGame
             Handles PictureBoxField156.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(5, 5)
-                Case UnitState.A_rider, _
-                     UnitState.A_warship, _
-                     UnitState.D_rider, _
-                     UnitState.D_warship, _
-                     UnitState.C_rider, _
-                     UnitState.C_warship, _
-                     UnitState.P_rider, _
-                     UnitState.P_warship, _
-                     UnitState.A_walker, _
-                     UnitState.D_walker, _
-                     UnitState.C_walker, _
-                     UnitState.P_walker
+                Case UnitState.BlueAttacker, _
+                     UnitState.BlueDefender, _
+                     UnitState.BlueAttackerOnBase, _
+                     UnitState.BlueDefenderOnBase, _
+                     UnitState.RedAttacker, _
+                     UnitState.RedDefender, _
+                     UnitState.RedAttackerOnBase, _
+                     UnitState.RedDefenderOnBase, _
+                     UnitState.BlueTransporter, _
+                     UnitState.BlueTransporterOnBase, _
+                     UnitState.RedTransporter, _
+                     UnitState.RedTransporterOnBase
 
                     Dim rectting, rectEnergy, rectBullet As Rectangle
 
@@ -307,18 +307,18 @@ Partial Public Class FormGame
             Handles PictureBoxField157.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(5, 6)
-                Case UnitState.A_rider, _
-                     UnitState.A_warship, _
-                     UnitState.D_rider, _
-                     UnitState.D_warship, _
-                     UnitState.C_rider, _
-                     UnitState.C_warship, _
-                     UnitState.P_rider, _
-                     UnitState.P_warship, _
-                     UnitState.A_walker, _
-                     UnitState.D_walker, _
-                     UnitState.C_walker, _
-                     UnitState.P_walker
+                Case UnitState.BlueAttacker, _
+                     UnitState.BlueDefender, _
+                     UnitState.BlueAttackerOnBase, _
+                     UnitState.BlueDefenderOnBase, _
+                     UnitState.RedAttacker, _
+                     UnitState.RedDefender, _
+                     UnitState.RedAttackerOnBase, _
+                     UnitState.RedDefenderOnBase, _
+                     UnitState.BlueTransporter, _
+                     UnitState.BlueTransporterOnBase, _
+                     UnitState.RedTransporter, _
+                     UnitState.RedTransporterOnBase
 
                     Dim rectting, rectEnergy, rectBullet As Rectangle
 
@@ -348,18 +348,18 @@ Partial Public Class FormGame
             Handles PictureBoxField158.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(5, 7)
-                Case UnitState.A_rider, _
-                     UnitState.A_warship, _
-                     UnitState.D_rider, _
-                     UnitState.D_warship, _
-                     UnitState.C_rider, _
-                     UnitState.C_warship, _
-                     UnitState.P_rider, _
-                     UnitState.P_warship, _
-                     UnitState.A_walker, _
-                     UnitState.D_walker, _
-                     UnitState.C_walker, _
-                     UnitState.P_walker
+                Case UnitState.BlueAttacker, _
+                     UnitState.BlueDefender, _
+                     UnitState.BlueAttackerOnBase, _
+                     UnitState.BlueDefenderOnBase, _
+                     UnitState.RedAttacker, _
+                     UnitState.RedDefender, _
+                     UnitState.RedAttackerOnBase, _
+                     UnitState.RedDefenderOnBase, _
+                     UnitState.BlueTransporter, _
+                     UnitState.BlueTransporterOnBase, _
+                     UnitState.RedTransporter, _
+                     UnitState.RedTransporterOnBase
 
                     Dim rectting, rectEnergy, rectBullet As Rectangle
 
@@ -391,18 +391,18 @@ Partial Public Class FormGame
             Handles PictureBoxField159.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(5, 8)
-                Case UnitState.A_rider, _
-                     UnitState.A_warship, _
-                     UnitState.D_rider, _
-                     UnitState.D_warship, _
-                     UnitState.C_rider, _
-                     UnitState.C_warship, _
-                     UnitState.P_rider, _
-                     UnitState.P_warship, _
-                     UnitState.A_walker, _
-                     UnitState.D_walker, _
-                     UnitState.C_walker, _
-                     UnitState.P_walker
+                Case UnitState.BlueAttacker, _
+                     UnitState.BlueDefender, _
+                     UnitState.BlueAttackerOnBase, _
+                     UnitState.BlueDefenderOnBase, _
+                     UnitState.RedAttacker, _
+                     UnitState.RedDefender, _
+                     UnitState.RedAttackerOnBase, _
+                     UnitState.RedDefenderOnBase, _
+                     UnitState.BlueTransporter, _
+                     UnitState.BlueTransporterOnBase, _
+                     UnitState.RedTransporter, _
+                     UnitState.RedTransporterOnBase
 
                     Dim rectting, rectEnergy, rectBullet As Rectangle
 
@@ -434,18 +434,18 @@ Partial Public Class FormGame
             Handles PictureBoxField160.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(5, 9)
-                Case UnitState.A_rider, _
-                     UnitState.A_warship, _
-                     UnitState.D_rider, _
-                     UnitState.D_warship, _
-                     UnitState.C_rider, _
-                     UnitState.C_warship, _
-                     UnitState.P_rider, _
-                     UnitState.P_warship, _
-                     UnitState.A_walker, _
-                     UnitState.D_walker, _
-                     UnitState.C_walker, _
-                     UnitState.P_walker
+                Case UnitState.BlueAttacker, _
+                     UnitState.BlueDefender, _
+                     UnitState.BlueAttackerOnBase, _
+                     UnitState.BlueDefenderOnBase, _
+                     UnitState.RedAttacker, _
+                     UnitState.RedDefender, _
+                     UnitState.RedAttackerOnBase, _
+                     UnitState.RedDefenderOnBase, _
+                     UnitState.BlueTransporter, _
+                     UnitState.BlueTransporterOnBase, _
+                     UnitState.RedTransporter, _
+                     UnitState.RedTransporterOnBase
 
                     Dim rectting, rectEnergy, rectBullet As Rectangle
 
@@ -474,18 +474,18 @@ Partial Public Class FormGame
             Handles PictureBoxField161.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(5, 10)
-                Case UnitState.A_rider, _
-                     UnitState.A_warship, _
-                     UnitState.D_rider, _
-                     UnitState.D_warship, _
-                     UnitState.C_rider, _
-                     UnitState.C_warship, _
-                     UnitState.P_rider, _
-                     UnitState.P_warship, _
-                     UnitState.A_walker, _
-                     UnitState.D_walker, _
-                     UnitState.C_walker, _
-                     UnitState.P_walker
+                Case UnitState.BlueAttacker, _
+                     UnitState.BlueDefender, _
+                     UnitState.BlueAttackerOnBase, _
+                     UnitState.BlueDefenderOnBase, _
+                     UnitState.RedAttacker, _
+                     UnitState.RedDefender, _
+                     UnitState.RedAttackerOnBase, _
+                     UnitState.RedDefenderOnBase, _
+                     UnitState.BlueTransporter, _
+                     UnitState.BlueTransporterOnBase, _
+                     UnitState.RedTransporter, _
+                     UnitState.RedTransporterOnBase
 
                     Dim rectting, rectEnergy, rectBullet As Rectangle
 
@@ -514,18 +514,18 @@ Partial Public Class FormGame
             Handles PictureBoxField162.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(5, 11)
-                Case UnitState.A_rider, _
-                     UnitState.A_warship, _
-                     UnitState.D_rider, _
-                     UnitState.D_warship, _
-                     UnitState.C_rider, _
-                     UnitState.C_warship, _
-                     UnitState.P_rider, _
-                     UnitState.P_warship, _
-                     UnitState.A_walker, _
-                     UnitState.D_walker, _
-                     UnitState.C_walker, _
-                     UnitState.P_walker
+                Case UnitState.BlueAttacker, _
+                     UnitState.BlueDefender, _
+                     UnitState.BlueAttackerOnBase, _
+                     UnitState.BlueDefenderOnBase, _
+                     UnitState.RedAttacker, _
+                     UnitState.RedDefender, _
+                     UnitState.RedAttackerOnBase, _
+                     UnitState.RedDefenderOnBase, _
+                     UnitState.BlueTransporter, _
+                     UnitState.BlueTransporterOnBase, _
+                     UnitState.RedTransporter, _
+                     UnitState.RedTransporterOnBase
 
                     Dim rectting, rectEnergy, rectBullet As Rectangle
 
@@ -554,18 +554,18 @@ Partial Public Class FormGame
             Handles PictureBoxField163.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(5, 12)
-                Case UnitState.A_rider, _
-                     UnitState.A_warship, _
-                     UnitState.D_rider, _
-                     UnitState.D_warship, _
-                     UnitState.C_rider, _
-                     UnitState.C_warship, _
-                     UnitState.P_rider, _
-                     UnitState.P_warship, _
-                     UnitState.A_walker, _
-                     UnitState.D_walker, _
-                     UnitState.C_walker, _
-                     UnitState.P_walker
+                Case UnitState.BlueAttacker, _
+                     UnitState.BlueDefender, _
+                     UnitState.BlueAttackerOnBase, _
+                     UnitState.BlueDefenderOnBase, _
+                     UnitState.RedAttacker, _
+                     UnitState.RedDefender, _
+                     UnitState.RedAttackerOnBase, _
+                     UnitState.RedDefenderOnBase, _
+                     UnitState.BlueTransporter, _
+                     UnitState.BlueTransporterOnBase, _
+                     UnitState.RedTransporter, _
+                     UnitState.RedTransporterOnBase
 
                     Dim rectting, rectEnergy, rectBullet As Rectangle
 
@@ -594,18 +594,18 @@ Partial Public Class FormGame
             Handles PictureBoxField164.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(5, 13)
-                Case UnitState.A_rider, _
-                     UnitState.A_warship, _
-                     UnitState.D_rider, _
-                     UnitState.D_warship, _
-                     UnitState.C_rider, _
-                     UnitState.C_warship, _
-                     UnitState.P_rider, _
-                     UnitState.P_warship, _
-                     UnitState.A_walker, _
-                     UnitState.D_walker, _
-                     UnitState.C_walker, _
-                     UnitState.P_walker
+                Case UnitState.BlueAttacker, _
+                     UnitState.BlueDefender, _
+                     UnitState.BlueAttackerOnBase, _
+                     UnitState.BlueDefenderOnBase, _
+                     UnitState.RedAttacker, _
+                     UnitState.RedDefender, _
+                     UnitState.RedAttackerOnBase, _
+                     UnitState.RedDefenderOnBase, _
+                     UnitState.BlueTransporter, _
+                     UnitState.BlueTransporterOnBase, _
+                     UnitState.RedTransporter, _
+                     UnitState.RedTransporterOnBase
 
                     Dim rectting, rectEnergy, rectBullet As Rectangle
 
@@ -634,18 +634,18 @@ Partial Public Class FormGame
             Handles PictureBoxField165.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(5, 14)
-                Case UnitState.A_rider, _
-                     UnitState.A_warship, _
-                     UnitState.D_rider, _
-                     UnitState.D_warship, _
-                     UnitState.C_rider, _
-                     UnitState.C_warship, _
-                     UnitState.P_rider, _
-                     UnitState.P_warship, _
-                     UnitState.A_walker, _
-                     UnitState.D_walker, _
-                     UnitState.C_walker, _
-                     UnitState.P_walker
+                Case UnitState.BlueAttacker, _
+                     UnitState.BlueDefender, _
+                     UnitState.BlueAttackerOnBase, _
+                     UnitState.BlueDefenderOnBase, _
+                     UnitState.RedAttacker, _
+                     UnitState.RedDefender, _
+                     UnitState.RedAttackerOnBase, _
+                     UnitState.RedDefenderOnBase, _
+                     UnitState.BlueTransporter, _
+                     UnitState.BlueTransporterOnBase, _
+                     UnitState.RedTransporter, _
+                     UnitState.RedTransporterOnBase
 
                     Dim rectting, rectEnergy, rectBullet As Rectangle
 
@@ -674,18 +674,18 @@ Partial Public Class FormGame
             Handles PictureBoxField166.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(5, 15)
-                Case UnitState.A_rider, _
-                     UnitState.A_warship, _
-                     UnitState.D_rider, _
-                     UnitState.D_warship, _
-                     UnitState.C_rider, _
-                     UnitState.C_warship, _
-                     UnitState.P_rider, _
-                     UnitState.P_warship, _
-                     UnitState.A_walker, _
-                     UnitState.D_walker, _
-                     UnitState.C_walker, _
-                     UnitState.P_walker
+                Case UnitState.BlueAttacker, _
+                     UnitState.BlueDefender, _
+                     UnitState.BlueAttackerOnBase, _
+                     UnitState.BlueDefenderOnBase, _
+                     UnitState.RedAttacker, _
+                     UnitState.RedDefender, _
+                     UnitState.RedAttackerOnBase, _
+                     UnitState.RedDefenderOnBase, _
+                     UnitState.BlueTransporter, _
+                     UnitState.BlueTransporterOnBase, _
+                     UnitState.RedTransporter, _
+                     UnitState.RedTransporterOnBase
 
                     Dim rectting, rectEnergy, rectBullet As Rectangle
 
@@ -714,18 +714,18 @@ Partial Public Class FormGame
             Handles PictureBoxField167.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(5, 16)
-                Case UnitState.A_rider, _
-                     UnitState.A_warship, _
-                     UnitState.D_rider, _
-                     UnitState.D_warship, _
-                     UnitState.C_rider, _
-                     UnitState.C_warship, _
-                     UnitState.P_rider, _
-                     UnitState.P_warship, _
-                     UnitState.A_walker, _
-                     UnitState.D_walker, _
-                     UnitState.C_walker, _
-                     UnitState.P_walker
+                Case UnitState.BlueAttacker, _
+                     UnitState.BlueDefender, _
+                     UnitState.BlueAttackerOnBase, _
+                     UnitState.BlueDefenderOnBase, _
+                     UnitState.RedAttacker, _
+                     UnitState.RedDefender, _
+                     UnitState.RedAttackerOnBase, _
+                     UnitState.RedDefenderOnBase, _
+                     UnitState.BlueTransporter, _
+                     UnitState.BlueTransporterOnBase, _
+                     UnitState.RedTransporter, _
+                     UnitState.RedTransporterOnBase
 
                     Dim rectting, rectEnergy, rectBullet As Rectangle
 
@@ -754,18 +754,18 @@ Partial Public Class FormGame
             Handles PictureBoxField168.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(5, 17)
-                Case UnitState.A_rider, _
-                     UnitState.A_warship, _
-                     UnitState.D_rider, _
-                     UnitState.D_warship, _
-                     UnitState.C_rider, _
-                     UnitState.C_warship, _
-                     UnitState.P_rider, _
-                     UnitState.P_warship, _
-                     UnitState.A_walker, _
-                     UnitState.D_walker, _
-                     UnitState.C_walker, _
-                     UnitState.P_walker
+                Case UnitState.BlueAttacker, _
+                     UnitState.BlueDefender, _
+                     UnitState.BlueAttackerOnBase, _
+                     UnitState.BlueDefenderOnBase, _
+                     UnitState.RedAttacker, _
+                     UnitState.RedDefender, _
+                     UnitState.RedAttackerOnBase, _
+                     UnitState.RedDefenderOnBase, _
+                     UnitState.BlueTransporter, _
+                     UnitState.BlueTransporterOnBase, _
+                     UnitState.RedTransporter, _
+                     UnitState.RedTransporterOnBase
 
                     Dim rectting, rectEnergy, rectBullet As Rectangle
 
@@ -794,18 +794,18 @@ Partial Public Class FormGame
             Handles PictureBoxField169.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(5, 18)
-                Case UnitState.A_rider, _
-                     UnitState.A_warship, _
-                     UnitState.D_rider, _
-                     UnitState.D_warship, _
-                     UnitState.C_rider, _
-                     UnitState.C_warship, _
-                     UnitState.P_rider, _
-                     UnitState.P_warship, _
-                     UnitState.A_walker, _
-                     UnitState.D_walker, _
-                     UnitState.C_walker, _
-                     UnitState.P_walker
+                Case UnitState.BlueAttacker, _
+                     UnitState.BlueDefender, _
+                     UnitState.BlueAttackerOnBase, _
+                     UnitState.BlueDefenderOnBase, _
+                     UnitState.RedAttacker, _
+                     UnitState.RedDefender, _
+                     UnitState.RedAttackerOnBase, _
+                     UnitState.RedDefenderOnBase, _
+                     UnitState.BlueTransporter, _
+                     UnitState.BlueTransporterOnBase, _
+                     UnitState.RedTransporter, _
+                     UnitState.RedTransporterOnBase
 
                     Dim rectting, rectEnergy, rectBullet As Rectangle
 
@@ -834,18 +834,18 @@ Partial Public Class FormGame
             Handles PictureBoxField170.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(5, 19)
-                Case UnitState.A_rider, _
-                     UnitState.A_warship, _
-                     UnitState.D_rider, _
-                     UnitState.D_warship, _
-                     UnitState.C_rider, _
-                     UnitState.C_warship, _
-                     UnitState.P_rider, _
-                     UnitState.P_warship, _
-                     UnitState.A_walker, _
-                     UnitState.D_walker, _
-                     UnitState.C_walker, _
-                     UnitState.P_walker
+                Case UnitState.BlueAttacker, _
+                     UnitState.BlueDefender, _
+                     UnitState.BlueAttackerOnBase, _
+                     UnitState.BlueDefenderOnBase, _
+                     UnitState.RedAttacker, _
+                     UnitState.RedDefender, _
+                     UnitState.RedAttackerOnBase, _
+                     UnitState.RedDefenderOnBase, _
+                     UnitState.BlueTransporter, _
+                     UnitState.BlueTransporterOnBase, _
+                     UnitState.RedTransporter, _
+                     UnitState.RedTransporterOnBase
 
                     Dim rectting, rectEnergy, rectBullet As Rectangle
 
@@ -874,18 +874,18 @@ Partial Public Class FormGame
             Handles PictureBoxField171.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(5, 20)
-                Case UnitState.A_rider, _
-                     UnitState.A_warship, _
-                     UnitState.D_rider, _
-                     UnitState.D_warship, _
-                     UnitState.C_rider, _
-                     UnitState.C_warship, _
-                     UnitState.P_rider, _
-                     UnitState.P_warship, _
-                     UnitState.A_walker, _
-                     UnitState.D_walker, _
-                     UnitState.C_walker, _
-                     UnitState.P_walker
+                Case UnitState.BlueAttacker, _
+                     UnitState.BlueDefender, _
+                     UnitState.BlueAttackerOnBase, _
+                     UnitState.BlueDefenderOnBase, _
+                     UnitState.RedAttacker, _
+                     UnitState.RedDefender, _
+                     UnitState.RedAttackerOnBase, _
+                     UnitState.RedDefenderOnBase, _
+                     UnitState.BlueTransporter, _
+                     UnitState.BlueTransporterOnBase, _
+                     UnitState.RedTransporter, _
+                     UnitState.RedTransporterOnBase
 
                     Dim rectting, rectEnergy, rectBullet As Rectangle
 
@@ -915,18 +915,18 @@ Partial Public Class FormGame
             Handles PictureBoxField172.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(5, 21)
-                Case UnitState.A_rider, _
-                     UnitState.A_warship, _
-                     UnitState.D_rider, _
-                     UnitState.D_warship, _
-                     UnitState.C_rider, _
-                     UnitState.C_warship, _
-                     UnitState.P_rider, _
-                     UnitState.P_warship, _
-                     UnitState.A_walker, _
-                     UnitState.D_walker, _
-                     UnitState.C_walker, _
-                     UnitState.P_walker
+                Case UnitState.BlueAttacker, _
+                     UnitState.BlueDefender, _
+                     UnitState.BlueAttackerOnBase, _
+                     UnitState.BlueDefenderOnBase, _
+                     UnitState.RedAttacker, _
+                     UnitState.RedDefender, _
+                     UnitState.RedAttackerOnBase, _
+                     UnitState.RedDefenderOnBase, _
+                     UnitState.BlueTransporter, _
+                     UnitState.BlueTransporterOnBase, _
+                     UnitState.RedTransporter, _
+                     UnitState.RedTransporterOnBase
 
                     Dim rectting, rectEnergy, rectBullet As Rectangle
 

@@ -21,10 +21,10 @@ Partial Public Class FormGame
             Select Case script.FieldState(10, 26)
                 ' Only these unit kinds get bars. Any other field state, including an empty cell,
                 ' falls through and draws nothing.
-                Case eUnit.Lizard, eUnit.Crocodile, eUnit.Hunter, _
-                     eUnit.IndianElephant, eUnit.SkeletonWarrior, eUnit.Archer, _
-                     eUnit.Javelinman, eUnit.Ridraug, eUnit.Necromancer, _
-                     eUnit.Zombie, eUnit.Marksman, eUnit.Thug
+                Case eUnit.BlueAttacker, eUnit.BlueDefender, eUnit.BlueAttackerOnBase, _
+                     eUnit.BlueDefenderOnBase, eUnit.RedAttacker, eUnit.RedDefender, _
+                     eUnit.RedAttackerOnBase, eUnit.RedDefenderOnBase, eUnit.BlueTransporter, _
+                     eUnit.BlueTransporterOnBase, eUnit.RedTransporter, eUnit.RedTransporterOnBase
                     'Miniunit infobars
                     Dim MiniHealthBackground As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     ' Health scales energy against 200 across side - 2 pixels. That is the width
@@ -59,10 +59,10 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn Then
 
             Select Case script.FieldState(10, 27)
-                Case eUnit.Lizard, eUnit.Crocodile, eUnit.Hunter, _
-                     eUnit.IndianElephant, eUnit.SkeletonWarrior, eUnit.Archer, _
-                     eUnit.Javelinman, eUnit.Ridraug, eUnit.Necromancer, _
-                     eUnit.Zombie, eUnit.Marksman, eUnit.Thug
+                Case eUnit.BlueAttacker, eUnit.BlueDefender, eUnit.BlueAttackerOnBase, _
+                     eUnit.BlueDefenderOnBase, eUnit.RedAttacker, eUnit.RedDefender, _
+                     eUnit.RedAttackerOnBase, eUnit.RedDefenderOnBase, eUnit.BlueTransporter, _
+                     eUnit.BlueTransporterOnBase, eUnit.RedTransporter, eUnit.RedTransporterOnBase
                     'Miniunit infobars
                     Dim MiniHealthBackground As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim MiniHealth As New Rectangle(1, script.FieldSideLength - 8, script.Energy(10, 27) / 200 * (script.FieldSideLength - 2), 3)
@@ -83,10 +83,10 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn Then
 
             Select Case script.FieldState(10, 28)
-                Case eUnit.Lizard, eUnit.Crocodile, eUnit.Hunter, _
-                     eUnit.IndianElephant, eUnit.SkeletonWarrior, eUnit.Archer, _
-                     eUnit.Javelinman, eUnit.Ridraug, eUnit.Necromancer, _
-                     eUnit.Zombie, eUnit.Marksman, eUnit.Thug
+                Case eUnit.BlueAttacker, eUnit.BlueDefender, eUnit.BlueAttackerOnBase, _
+                     eUnit.BlueDefenderOnBase, eUnit.RedAttacker, eUnit.RedDefender, _
+                     eUnit.RedAttackerOnBase, eUnit.RedDefenderOnBase, eUnit.BlueTransporter, _
+                     eUnit.BlueTransporterOnBase, eUnit.RedTransporter, eUnit.RedTransporterOnBase
                     'Miniunit infobars
                     Dim MiniHealthBackground As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim MiniHealth As New Rectangle(1, script.FieldSideLength - 8, script.Energy(10, 28) / 200 * (script.FieldSideLength - 2), 3)
@@ -108,10 +108,10 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn Then
 
             Select Case script.FieldState(10, 29)
-                Case eUnit.Lizard, eUnit.Crocodile, eUnit.Hunter, _
-                     eUnit.IndianElephant, eUnit.SkeletonWarrior, eUnit.Archer, _
-                     eUnit.Javelinman, eUnit.Ridraug, eUnit.Necromancer, _
-                     eUnit.Zombie, eUnit.Marksman, eUnit.Thug
+                Case eUnit.BlueAttacker, eUnit.BlueDefender, eUnit.BlueAttackerOnBase, _
+                     eUnit.BlueDefenderOnBase, eUnit.RedAttacker, eUnit.RedDefender, _
+                     eUnit.RedAttackerOnBase, eUnit.RedDefenderOnBase, eUnit.BlueTransporter, _
+                     eUnit.BlueTransporterOnBase, eUnit.RedTransporter, eUnit.RedTransporterOnBase
                     'Miniunit infobars
                     Dim MiniHealthBackground As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim MiniHealth As New Rectangle(1, script.FieldSideLength - 8, script.Energy(10, 29) / 200 * (script.FieldSideLength - 2), 3)
@@ -132,10 +132,10 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn Then
 
             Select Case script.FieldState(11, 0)
-                Case eUnit.Lizard, eUnit.Crocodile, eUnit.Hunter, _
-                     eUnit.IndianElephant, eUnit.SkeletonWarrior, eUnit.Archer, _
-                     eUnit.Javelinman, eUnit.Ridraug, eUnit.Necromancer, _
-                     eUnit.Zombie, eUnit.Marksman, eUnit.Thug
+                Case eUnit.BlueAttacker, eUnit.BlueDefender, eUnit.BlueAttackerOnBase, _
+                     eUnit.BlueDefenderOnBase, eUnit.RedAttacker, eUnit.RedDefender, _
+                     eUnit.RedAttackerOnBase, eUnit.RedDefenderOnBase, eUnit.BlueTransporter, _
+                     eUnit.BlueTransporterOnBase, eUnit.RedTransporter, eUnit.RedTransporterOnBase
                     'Miniunit infobars
                     Dim MiniHealthBackground As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim MiniHealth As New Rectangle(1, script.FieldSideLength - 8, script.Energy(11, 0) / 200 * (script.FieldSideLength - 2), 3)
@@ -155,10 +155,10 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn Then
 
             Select Case script.FieldState(11, 1)
-                Case eUnit.Lizard, eUnit.Crocodile, eUnit.Hunter, _
-                     eUnit.IndianElephant, eUnit.SkeletonWarrior, eUnit.Archer, _
-                     eUnit.Javelinman, eUnit.Ridraug, eUnit.Necromancer, _
-                     eUnit.Zombie, eUnit.Marksman, eUnit.Thug
+                Case eUnit.BlueAttacker, eUnit.BlueDefender, eUnit.BlueAttackerOnBase, _
+                     eUnit.BlueDefenderOnBase, eUnit.RedAttacker, eUnit.RedDefender, _
+                     eUnit.RedAttackerOnBase, eUnit.RedDefenderOnBase, eUnit.BlueTransporter, _
+                     eUnit.BlueTransporterOnBase, eUnit.RedTransporter, eUnit.RedTransporterOnBase
                     'Miniunit infobars
                     Dim MiniHealthBackground As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim MiniHealth As New Rectangle(1, script.FieldSideLength - 8, script.Energy(11, 1) / 200 * (script.FieldSideLength - 2), 3)
@@ -178,10 +178,10 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn Then
 
             Select Case script.FieldState(11, 2)
-                Case eUnit.Lizard, eUnit.Crocodile, eUnit.Hunter, _
-                     eUnit.IndianElephant, eUnit.SkeletonWarrior, eUnit.Archer, _
-                     eUnit.Javelinman, eUnit.Ridraug, eUnit.Necromancer, _
-                     eUnit.Zombie, eUnit.Marksman, eUnit.Thug
+                Case eUnit.BlueAttacker, eUnit.BlueDefender, eUnit.BlueAttackerOnBase, _
+                     eUnit.BlueDefenderOnBase, eUnit.RedAttacker, eUnit.RedDefender, _
+                     eUnit.RedAttackerOnBase, eUnit.RedDefenderOnBase, eUnit.BlueTransporter, _
+                     eUnit.BlueTransporterOnBase, eUnit.RedTransporter, eUnit.RedTransporterOnBase
                     'Miniunit infobars
                     Dim MiniHealthBackground As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim MiniHealth As New Rectangle(1, script.FieldSideLength - 8, script.Energy(11, 2) / 200 * (script.FieldSideLength - 2), 3)
@@ -201,10 +201,10 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn Then
 
             Select Case script.FieldState(11, 3)
-                Case eUnit.Lizard, eUnit.Crocodile, eUnit.Hunter, _
-                     eUnit.IndianElephant, eUnit.SkeletonWarrior, eUnit.Archer, _
-                     eUnit.Javelinman, eUnit.Ridraug, eUnit.Necromancer, _
-                     eUnit.Zombie, eUnit.Marksman, eUnit.Thug
+                Case eUnit.BlueAttacker, eUnit.BlueDefender, eUnit.BlueAttackerOnBase, _
+                     eUnit.BlueDefenderOnBase, eUnit.RedAttacker, eUnit.RedDefender, _
+                     eUnit.RedAttackerOnBase, eUnit.RedDefenderOnBase, eUnit.BlueTransporter, _
+                     eUnit.BlueTransporterOnBase, eUnit.RedTransporter, eUnit.RedTransporterOnBase
                     'Miniunit infobars
                     Dim MiniHealthBackground As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim MiniHealth As New Rectangle(1, script.FieldSideLength - 8, script.Energy(11, 3) / 200 * (script.FieldSideLength - 2), 3)
@@ -224,10 +224,10 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn Then
 
             Select Case script.FieldState(11, 4)
-                Case eUnit.Lizard, eUnit.Crocodile, eUnit.Hunter, _
-                     eUnit.IndianElephant, eUnit.SkeletonWarrior, eUnit.Archer, _
-                     eUnit.Javelinman, eUnit.Ridraug, eUnit.Necromancer, _
-                     eUnit.Zombie, eUnit.Marksman, eUnit.Thug
+                Case eUnit.BlueAttacker, eUnit.BlueDefender, eUnit.BlueAttackerOnBase, _
+                     eUnit.BlueDefenderOnBase, eUnit.RedAttacker, eUnit.RedDefender, _
+                     eUnit.RedAttackerOnBase, eUnit.RedDefenderOnBase, eUnit.BlueTransporter, _
+                     eUnit.BlueTransporterOnBase, eUnit.RedTransporter, eUnit.RedTransporterOnBase
                     'Miniunit infobars
                     Dim MiniHealthBackground As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim MiniHealth As New Rectangle(1, script.FieldSideLength - 8, script.Energy(11, 4) / 200 * (script.FieldSideLength - 2), 3)
@@ -247,10 +247,10 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn Then
 
             Select Case script.FieldState(11, 5)
-                Case eUnit.Lizard, eUnit.Crocodile, eUnit.Hunter, _
-                     eUnit.IndianElephant, eUnit.SkeletonWarrior, eUnit.Archer, _
-                     eUnit.Javelinman, eUnit.Ridraug, eUnit.Necromancer, _
-                     eUnit.Zombie, eUnit.Marksman, eUnit.Thug
+                Case eUnit.BlueAttacker, eUnit.BlueDefender, eUnit.BlueAttackerOnBase, _
+                     eUnit.BlueDefenderOnBase, eUnit.RedAttacker, eUnit.RedDefender, _
+                     eUnit.RedAttackerOnBase, eUnit.RedDefenderOnBase, eUnit.BlueTransporter, _
+                     eUnit.BlueTransporterOnBase, eUnit.RedTransporter, eUnit.RedTransporterOnBase
                     'Miniunit infobars
                     Dim MiniHealthBackground As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim MiniHealth As New Rectangle(1, script.FieldSideLength - 8, script.Energy(11, 5) / 200 * (script.FieldSideLength - 2), 3)
@@ -270,10 +270,10 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn Then
 
             Select Case script.FieldState(11, 6)
-                Case eUnit.Lizard, eUnit.Crocodile, eUnit.Hunter, _
-                     eUnit.IndianElephant, eUnit.SkeletonWarrior, eUnit.Archer, _
-                     eUnit.Javelinman, eUnit.Ridraug, eUnit.Necromancer, _
-                     eUnit.Zombie, eUnit.Marksman, eUnit.Thug
+                Case eUnit.BlueAttacker, eUnit.BlueDefender, eUnit.BlueAttackerOnBase, _
+                     eUnit.BlueDefenderOnBase, eUnit.RedAttacker, eUnit.RedDefender, _
+                     eUnit.RedAttackerOnBase, eUnit.RedDefenderOnBase, eUnit.BlueTransporter, _
+                     eUnit.BlueTransporterOnBase, eUnit.RedTransporter, eUnit.RedTransporterOnBase
                     'Miniunit infobars
                     Dim MiniHealthBackground As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim MiniHealth As New Rectangle(1, script.FieldSideLength - 8, script.Energy(11, 6) / 200 * (script.FieldSideLength - 2), 3)
@@ -293,10 +293,10 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn Then
 
             Select Case script.FieldState(11, 7)
-                Case eUnit.Lizard, eUnit.Crocodile, eUnit.Hunter, _
-                     eUnit.IndianElephant, eUnit.SkeletonWarrior, eUnit.Archer, _
-                     eUnit.Javelinman, eUnit.Ridraug, eUnit.Necromancer, _
-                     eUnit.Zombie, eUnit.Marksman, eUnit.Thug
+                Case eUnit.BlueAttacker, eUnit.BlueDefender, eUnit.BlueAttackerOnBase, _
+                     eUnit.BlueDefenderOnBase, eUnit.RedAttacker, eUnit.RedDefender, _
+                     eUnit.RedAttackerOnBase, eUnit.RedDefenderOnBase, eUnit.BlueTransporter, _
+                     eUnit.BlueTransporterOnBase, eUnit.RedTransporter, eUnit.RedTransporterOnBase
                     'Miniunit infobars
                     Dim MiniHealthBackground As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim MiniHealth As New Rectangle(1, script.FieldSideLength - 8, script.Energy(11, 7) / 200 * (script.FieldSideLength - 2), 3)
@@ -316,10 +316,10 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn Then
 
             Select Case script.FieldState(11, 8)
-                Case eUnit.Lizard, eUnit.Crocodile, eUnit.Hunter, _
-                     eUnit.IndianElephant, eUnit.SkeletonWarrior, eUnit.Archer, _
-                     eUnit.Javelinman, eUnit.Ridraug, eUnit.Necromancer, _
-                     eUnit.Zombie, eUnit.Marksman, eUnit.Thug
+                Case eUnit.BlueAttacker, eUnit.BlueDefender, eUnit.BlueAttackerOnBase, _
+                     eUnit.BlueDefenderOnBase, eUnit.RedAttacker, eUnit.RedDefender, _
+                     eUnit.RedAttackerOnBase, eUnit.RedDefenderOnBase, eUnit.BlueTransporter, _
+                     eUnit.BlueTransporterOnBase, eUnit.RedTransporter, eUnit.RedTransporterOnBase
                     'Miniunit infobars
                     Dim MiniHealthBackground As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim MiniHealth As New Rectangle(1, script.FieldSideLength - 8, script.Energy(11, 8) / 200 * (script.FieldSideLength - 2), 3)
@@ -339,10 +339,10 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn Then
 
             Select Case script.FieldState(11, 9)
-                Case eUnit.Lizard, eUnit.Crocodile, eUnit.Hunter, _
-                     eUnit.IndianElephant, eUnit.SkeletonWarrior, eUnit.Archer, _
-                     eUnit.Javelinman, eUnit.Ridraug, eUnit.Necromancer, _
-                     eUnit.Zombie, eUnit.Marksman, eUnit.Thug
+                Case eUnit.BlueAttacker, eUnit.BlueDefender, eUnit.BlueAttackerOnBase, _
+                     eUnit.BlueDefenderOnBase, eUnit.RedAttacker, eUnit.RedDefender, _
+                     eUnit.RedAttackerOnBase, eUnit.RedDefenderOnBase, eUnit.BlueTransporter, _
+                     eUnit.BlueTransporterOnBase, eUnit.RedTransporter, eUnit.RedTransporterOnBase
                     'Miniunit infobars
                     Dim MiniHealthBackground As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim MiniHealth As New Rectangle(1, script.FieldSideLength - 8, script.Energy(11, 9) / 200 * (script.FieldSideLength - 2), 3)
@@ -362,10 +362,10 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn Then
 
             Select Case script.FieldState(11, 10)
-                Case eUnit.Lizard, eUnit.Crocodile, eUnit.Hunter, _
-                     eUnit.IndianElephant, eUnit.SkeletonWarrior, eUnit.Archer, _
-                     eUnit.Javelinman, eUnit.Ridraug, eUnit.Necromancer, _
-                     eUnit.Zombie, eUnit.Marksman, eUnit.Thug
+                Case eUnit.BlueAttacker, eUnit.BlueDefender, eUnit.BlueAttackerOnBase, _
+                     eUnit.BlueDefenderOnBase, eUnit.RedAttacker, eUnit.RedDefender, _
+                     eUnit.RedAttackerOnBase, eUnit.RedDefenderOnBase, eUnit.BlueTransporter, _
+                     eUnit.BlueTransporterOnBase, eUnit.RedTransporter, eUnit.RedTransporterOnBase
                     'Miniunit infobars
                     Dim MiniHealthBackground As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim MiniHealth As New Rectangle(1, script.FieldSideLength - 8, script.Energy(11, 10) / 200 * (script.FieldSideLength - 2), 3)
@@ -385,10 +385,10 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn Then
 
             Select Case script.FieldState(11, 11)
-                Case eUnit.Lizard, eUnit.Crocodile, eUnit.Hunter, _
-                     eUnit.IndianElephant, eUnit.SkeletonWarrior, eUnit.Archer, _
-                     eUnit.Javelinman, eUnit.Ridraug, eUnit.Necromancer, _
-                     eUnit.Zombie, eUnit.Marksman, eUnit.Thug
+                Case eUnit.BlueAttacker, eUnit.BlueDefender, eUnit.BlueAttackerOnBase, _
+                     eUnit.BlueDefenderOnBase, eUnit.RedAttacker, eUnit.RedDefender, _
+                     eUnit.RedAttackerOnBase, eUnit.RedDefenderOnBase, eUnit.BlueTransporter, _
+                     eUnit.BlueTransporterOnBase, eUnit.RedTransporter, eUnit.RedTransporterOnBase
                     'Miniunit infobars
                     Dim MiniHealthBackground As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim MiniHealth As New Rectangle(1, script.FieldSideLength - 8, script.Energy(11, 11) / 200 * (script.FieldSideLength - 2), 3)
@@ -408,10 +408,10 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn Then
 
             Select Case script.FieldState(11, 12)
-                Case eUnit.Lizard, eUnit.Crocodile, eUnit.Hunter, _
-                     eUnit.IndianElephant, eUnit.SkeletonWarrior, eUnit.Archer, _
-                     eUnit.Javelinman, eUnit.Ridraug, eUnit.Necromancer, _
-                     eUnit.Zombie, eUnit.Marksman, eUnit.Thug
+                Case eUnit.BlueAttacker, eUnit.BlueDefender, eUnit.BlueAttackerOnBase, _
+                     eUnit.BlueDefenderOnBase, eUnit.RedAttacker, eUnit.RedDefender, _
+                     eUnit.RedAttackerOnBase, eUnit.RedDefenderOnBase, eUnit.BlueTransporter, _
+                     eUnit.BlueTransporterOnBase, eUnit.RedTransporter, eUnit.RedTransporterOnBase
                     'Miniunit infobars
                     Dim MiniHealthBackground As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim MiniHealth As New Rectangle(1, script.FieldSideLength - 8, script.Energy(11, 12) / 200 * (script.FieldSideLength - 2), 3)
@@ -431,10 +431,10 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn Then
 
             Select Case script.FieldState(11, 13)
-                Case eUnit.Lizard, eUnit.Crocodile, eUnit.Hunter, _
-                     eUnit.IndianElephant, eUnit.SkeletonWarrior, eUnit.Archer, _
-                     eUnit.Javelinman, eUnit.Ridraug, eUnit.Necromancer, _
-                     eUnit.Zombie, eUnit.Marksman, eUnit.Thug
+                Case eUnit.BlueAttacker, eUnit.BlueDefender, eUnit.BlueAttackerOnBase, _
+                     eUnit.BlueDefenderOnBase, eUnit.RedAttacker, eUnit.RedDefender, _
+                     eUnit.RedAttackerOnBase, eUnit.RedDefenderOnBase, eUnit.BlueTransporter, _
+                     eUnit.BlueTransporterOnBase, eUnit.RedTransporter, eUnit.RedTransporterOnBase
                     'Miniunit infobars
                     Dim MiniHealthBackground As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim MiniHealth As New Rectangle(1, script.FieldSideLength - 8, script.Energy(11, 13) / 200 * (script.FieldSideLength - 2), 3)
@@ -454,10 +454,10 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn Then
 
             Select Case script.FieldState(11, 14)
-                Case eUnit.Lizard, eUnit.Crocodile, eUnit.Hunter, _
-                     eUnit.IndianElephant, eUnit.SkeletonWarrior, eUnit.Archer, _
-                     eUnit.Javelinman, eUnit.Ridraug, eUnit.Necromancer, _
-                     eUnit.Zombie, eUnit.Marksman, eUnit.Thug
+                Case eUnit.BlueAttacker, eUnit.BlueDefender, eUnit.BlueAttackerOnBase, _
+                     eUnit.BlueDefenderOnBase, eUnit.RedAttacker, eUnit.RedDefender, _
+                     eUnit.RedAttackerOnBase, eUnit.RedDefenderOnBase, eUnit.BlueTransporter, _
+                     eUnit.BlueTransporterOnBase, eUnit.RedTransporter, eUnit.RedTransporterOnBase
                     'Miniunit infobars
                     Dim MiniHealthBackground As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim MiniHealth As New Rectangle(1, script.FieldSideLength - 8, script.Energy(11, 14) / 200 * (script.FieldSideLength - 2), 3)
@@ -477,10 +477,10 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn Then
 
             Select Case script.FieldState(11, 15)
-                Case eUnit.Lizard, eUnit.Crocodile, eUnit.Hunter, _
-                     eUnit.IndianElephant, eUnit.SkeletonWarrior, eUnit.Archer, _
-                     eUnit.Javelinman, eUnit.Ridraug, eUnit.Necromancer, _
-                     eUnit.Zombie, eUnit.Marksman, eUnit.Thug
+                Case eUnit.BlueAttacker, eUnit.BlueDefender, eUnit.BlueAttackerOnBase, _
+                     eUnit.BlueDefenderOnBase, eUnit.RedAttacker, eUnit.RedDefender, _
+                     eUnit.RedAttackerOnBase, eUnit.RedDefenderOnBase, eUnit.BlueTransporter, _
+                     eUnit.BlueTransporterOnBase, eUnit.RedTransporter, eUnit.RedTransporterOnBase
                     'Miniunit infobars
                     Dim MiniHealthBackground As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim MiniHealth As New Rectangle(1, script.FieldSideLength - 8, script.Energy(11, 15) / 200 * (script.FieldSideLength - 2), 3)
@@ -500,10 +500,10 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn Then
 
             Select Case script.FieldState(11, 16)
-                Case eUnit.Lizard, eUnit.Crocodile, eUnit.Hunter, _
-                     eUnit.IndianElephant, eUnit.SkeletonWarrior, eUnit.Archer, _
-                     eUnit.Javelinman, eUnit.Ridraug, eUnit.Necromancer, _
-                     eUnit.Zombie, eUnit.Marksman, eUnit.Thug
+                Case eUnit.BlueAttacker, eUnit.BlueDefender, eUnit.BlueAttackerOnBase, _
+                     eUnit.BlueDefenderOnBase, eUnit.RedAttacker, eUnit.RedDefender, _
+                     eUnit.RedAttackerOnBase, eUnit.RedDefenderOnBase, eUnit.BlueTransporter, _
+                     eUnit.BlueTransporterOnBase, eUnit.RedTransporter, eUnit.RedTransporterOnBase
                     'Miniunit infobars
                     Dim MiniHealthBackground As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim MiniHealth As New Rectangle(1, script.FieldSideLength - 8, script.Energy(11, 16) / 200 * (script.FieldSideLength - 2), 3)
@@ -525,10 +525,10 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn Then
 
             Select Case script.FieldState(11, 17)
-                Case eUnit.Lizard, eUnit.Crocodile, eUnit.Hunter, _
-                     eUnit.IndianElephant, eUnit.SkeletonWarrior, eUnit.Archer, _
-                     eUnit.Javelinman, eUnit.Ridraug, eUnit.Necromancer, _
-                     eUnit.Zombie, eUnit.Marksman, eUnit.Thug
+                Case eUnit.BlueAttacker, eUnit.BlueDefender, eUnit.BlueAttackerOnBase, _
+                     eUnit.BlueDefenderOnBase, eUnit.RedAttacker, eUnit.RedDefender, _
+                     eUnit.RedAttackerOnBase, eUnit.RedDefenderOnBase, eUnit.BlueTransporter, _
+                     eUnit.BlueTransporterOnBase, eUnit.RedTransporter, eUnit.RedTransporterOnBase
                     'Miniunit infobars
                     Dim MiniHealthBackground As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim MiniHealth As New Rectangle(1, script.FieldSideLength - 8, script.Energy(11, 17) / 200 * (script.FieldSideLength - 2), 3)

@@ -15,18 +15,18 @@ Partial Public Class FormGame
             ' unit state added to FieldStates gets no bars until it is listed here and in every
             ' other handler.
             Select Case script.FieldState(24, 24)
-                Case FieldStates.Nehar_Thurex
-                Case FieldStates.Nehar_Shade
-                Case FieldStates.Zephyr_Lithop
-                Case FieldStates.Zephyr_Ataka
-                Case FieldStates.Mobius_Eku
-                Case FieldStates.Mobius_Kago
-                Case FieldStates.Abraxas_Paako
-                Case FieldStates.Abraxas_Kia
-                Case FieldStates.Rommel_Harrier
-                Case FieldStates.Rommel_Firefox
-                Case FieldStates.Medusa_Marty
-                Case FieldStates.Medusa_Bosconovitch
+                Case FieldStates.BlueAttacker
+                Case FieldStates.BlueDefender
+                Case FieldStates.BlueAttackerOnBase
+                Case FieldStates.BlueDefenderOnBase
+                Case FieldStates.RedAttacker
+                Case FieldStates.RedDefender
+                Case FieldStates.RedAttackerOnBase
+                Case FieldStates.RedDefenderOnBase
+                Case FieldStates.BlueTransporter
+                Case FieldStates.BlueTransporterOnBase
+                Case FieldStates.RedTransporter
+                Case FieldStates.RedTransporterOnBase
                 ' Empty cells and every unlisted state leave before any rectangle is built.
                 Case Else
                     Exit Sub
@@ -60,18 +60,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField746_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField746.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(24, 25)
-                Case FieldStates.Nehar_Thurex
-                Case FieldStates.Nehar_Shade
-                Case FieldStates.Zephyr_Lithop
-                Case FieldStates.Zephyr_Ataka
-                Case FieldStates.Mobius_Eku
-                Case FieldStates.Mobius_Kago
-                Case FieldStates.Abraxas_Paako
-                Case FieldStates.Abraxas_Kia
-                Case FieldStates.Rommel_Harrier
-                Case FieldStates.Rommel_Firefox
-                Case FieldStates.Medusa_Marty
-                Case FieldStates.Medusa_Bosconovitch
+                Case FieldStates.BlueAttacker
+                Case FieldStates.BlueDefender
+                Case FieldStates.BlueAttackerOnBase
+                Case FieldStates.BlueDefenderOnBase
+                Case FieldStates.RedAttacker
+                Case FieldStates.RedDefender
+                Case FieldStates.RedAttackerOnBase
+                Case FieldStates.RedDefenderOnBase
+                Case FieldStates.BlueTransporter
+                Case FieldStates.BlueTransporterOnBase
+                Case FieldStates.RedTransporter
+                Case FieldStates.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -89,18 +89,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField747_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField747.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(24, 26)
-                Case FieldStates.Nehar_Thurex
-                Case FieldStates.Nehar_Shade
-                Case FieldStates.Zephyr_Lithop
-                Case FieldStates.Zephyr_Ataka
-                Case FieldStates.Mobius_Eku
-                Case FieldStates.Mobius_Kago
-                Case FieldStates.Abraxas_Paako
-                Case FieldStates.Abraxas_Kia
-                Case FieldStates.Rommel_Harrier
-                Case FieldStates.Rommel_Firefox
-                Case FieldStates.Medusa_Marty
-                Case FieldStates.Medusa_Bosconovitch
+                Case FieldStates.BlueAttacker
+                Case FieldStates.BlueDefender
+                Case FieldStates.BlueAttackerOnBase
+                Case FieldStates.BlueDefenderOnBase
+                Case FieldStates.RedAttacker
+                Case FieldStates.RedDefender
+                Case FieldStates.RedAttackerOnBase
+                Case FieldStates.RedDefenderOnBase
+                Case FieldStates.BlueTransporter
+                Case FieldStates.BlueTransporterOnBase
+                Case FieldStates.RedTransporter
+                Case FieldStates.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -118,18 +118,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField748_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField748.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(24, 27)
-                Case FieldStates.Nehar_Thurex
-                Case FieldStates.Nehar_Shade
-                Case FieldStates.Zephyr_Lithop
-                Case FieldStates.Zephyr_Ataka
-                Case FieldStates.Mobius_Eku
-                Case FieldStates.Mobius_Kago
-                Case FieldStates.Abraxas_Paako
-                Case FieldStates.Abraxas_Kia
-                Case FieldStates.Rommel_Harrier
-                Case FieldStates.Rommel_Firefox
-                Case FieldStates.Medusa_Marty
-                Case FieldStates.Medusa_Bosconovitch
+                Case FieldStates.BlueAttacker
+                Case FieldStates.BlueDefender
+                Case FieldStates.BlueAttackerOnBase
+                Case FieldStates.BlueDefenderOnBase
+                Case FieldStates.RedAttacker
+                Case FieldStates.RedDefender
+                Case FieldStates.RedAttackerOnBase
+                Case FieldStates.RedDefenderOnBase
+                Case FieldStates.BlueTransporter
+                Case FieldStates.BlueTransporterOnBase
+                Case FieldStates.RedTransporter
+                Case FieldStates.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -147,18 +147,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField749_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField749.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(24, 28)
-                Case FieldStates.Nehar_Thurex
-                Case FieldStates.Nehar_Shade
-                Case FieldStates.Zephyr_Lithop
-                Case FieldStates.Zephyr_Ataka
-                Case FieldStates.Mobius_Eku
-                Case FieldStates.Mobius_Kago
-                Case FieldStates.Abraxas_Paako
-                Case FieldStates.Abraxas_Kia
-                Case FieldStates.Rommel_Harrier
-                Case FieldStates.Rommel_Firefox
-                Case FieldStates.Medusa_Marty
-                Case FieldStates.Medusa_Bosconovitch
+                Case FieldStates.BlueAttacker
+                Case FieldStates.BlueDefender
+                Case FieldStates.BlueAttackerOnBase
+                Case FieldStates.BlueDefenderOnBase
+                Case FieldStates.RedAttacker
+                Case FieldStates.RedDefender
+                Case FieldStates.RedAttackerOnBase
+                Case FieldStates.RedDefenderOnBase
+                Case FieldStates.BlueTransporter
+                Case FieldStates.BlueTransporterOnBase
+                Case FieldStates.RedTransporter
+                Case FieldStates.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -176,18 +176,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField750_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField750.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(24, 29)
-                Case FieldStates.Nehar_Thurex
-                Case FieldStates.Nehar_Shade
-                Case FieldStates.Zephyr_Lithop
-                Case FieldStates.Zephyr_Ataka
-                Case FieldStates.Mobius_Eku
-                Case FieldStates.Mobius_Kago
-                Case FieldStates.Abraxas_Paako
-                Case FieldStates.Abraxas_Kia
-                Case FieldStates.Rommel_Harrier
-                Case FieldStates.Rommel_Firefox
-                Case FieldStates.Medusa_Marty
-                Case FieldStates.Medusa_Bosconovitch
+                Case FieldStates.BlueAttacker
+                Case FieldStates.BlueDefender
+                Case FieldStates.BlueAttackerOnBase
+                Case FieldStates.BlueDefenderOnBase
+                Case FieldStates.RedAttacker
+                Case FieldStates.RedDefender
+                Case FieldStates.RedAttackerOnBase
+                Case FieldStates.RedDefenderOnBase
+                Case FieldStates.BlueTransporter
+                Case FieldStates.BlueTransporterOnBase
+                Case FieldStates.RedTransporter
+                Case FieldStates.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -205,18 +205,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField751_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField751.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(25, 0)
-                Case FieldStates.Nehar_Thurex
-                Case FieldStates.Nehar_Shade
-                Case FieldStates.Zephyr_Lithop
-                Case FieldStates.Zephyr_Ataka
-                Case FieldStates.Mobius_Eku
-                Case FieldStates.Mobius_Kago
-                Case FieldStates.Abraxas_Paako
-                Case FieldStates.Abraxas_Kia
-                Case FieldStates.Rommel_Harrier
-                Case FieldStates.Rommel_Firefox
-                Case FieldStates.Medusa_Marty
-                Case FieldStates.Medusa_Bosconovitch
+                Case FieldStates.BlueAttacker
+                Case FieldStates.BlueDefender
+                Case FieldStates.BlueAttackerOnBase
+                Case FieldStates.BlueDefenderOnBase
+                Case FieldStates.RedAttacker
+                Case FieldStates.RedDefender
+                Case FieldStates.RedAttackerOnBase
+                Case FieldStates.RedDefenderOnBase
+                Case FieldStates.BlueTransporter
+                Case FieldStates.BlueTransporterOnBase
+                Case FieldStates.RedTransporter
+                Case FieldStates.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -234,18 +234,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField752_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField752.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(25, 1)
-                Case FieldStates.Nehar_Thurex
-                Case FieldStates.Nehar_Shade
-                Case FieldStates.Zephyr_Lithop
-                Case FieldStates.Zephyr_Ataka
-                Case FieldStates.Mobius_Eku
-                Case FieldStates.Mobius_Kago
-                Case FieldStates.Abraxas_Paako
-                Case FieldStates.Abraxas_Kia
-                Case FieldStates.Rommel_Harrier
-                Case FieldStates.Rommel_Firefox
-                Case FieldStates.Medusa_Marty
-                Case FieldStates.Medusa_Bosconovitch
+                Case FieldStates.BlueAttacker
+                Case FieldStates.BlueDefender
+                Case FieldStates.BlueAttackerOnBase
+                Case FieldStates.BlueDefenderOnBase
+                Case FieldStates.RedAttacker
+                Case FieldStates.RedDefender
+                Case FieldStates.RedAttackerOnBase
+                Case FieldStates.RedDefenderOnBase
+                Case FieldStates.BlueTransporter
+                Case FieldStates.BlueTransporterOnBase
+                Case FieldStates.RedTransporter
+                Case FieldStates.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -263,18 +263,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField753_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField753.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(25, 2)
-                Case FieldStates.Nehar_Thurex
-                Case FieldStates.Nehar_Shade
-                Case FieldStates.Zephyr_Lithop
-                Case FieldStates.Zephyr_Ataka
-                Case FieldStates.Mobius_Eku
-                Case FieldStates.Mobius_Kago
-                Case FieldStates.Abraxas_Paako
-                Case FieldStates.Abraxas_Kia
-                Case FieldStates.Rommel_Harrier
-                Case FieldStates.Rommel_Firefox
-                Case FieldStates.Medusa_Marty
-                Case FieldStates.Medusa_Bosconovitch
+                Case FieldStates.BlueAttacker
+                Case FieldStates.BlueDefender
+                Case FieldStates.BlueAttackerOnBase
+                Case FieldStates.BlueDefenderOnBase
+                Case FieldStates.RedAttacker
+                Case FieldStates.RedDefender
+                Case FieldStates.RedAttackerOnBase
+                Case FieldStates.RedDefenderOnBase
+                Case FieldStates.BlueTransporter
+                Case FieldStates.BlueTransporterOnBase
+                Case FieldStates.RedTransporter
+                Case FieldStates.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -292,18 +292,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField754_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField754.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(25, 3)
-                Case FieldStates.Nehar_Thurex
-                Case FieldStates.Nehar_Shade
-                Case FieldStates.Zephyr_Lithop
-                Case FieldStates.Zephyr_Ataka
-                Case FieldStates.Mobius_Eku
-                Case FieldStates.Mobius_Kago
-                Case FieldStates.Abraxas_Paako
-                Case FieldStates.Abraxas_Kia
-                Case FieldStates.Rommel_Harrier
-                Case FieldStates.Rommel_Firefox
-                Case FieldStates.Medusa_Marty
-                Case FieldStates.Medusa_Bosconovitch
+                Case FieldStates.BlueAttacker
+                Case FieldStates.BlueDefender
+                Case FieldStates.BlueAttackerOnBase
+                Case FieldStates.BlueDefenderOnBase
+                Case FieldStates.RedAttacker
+                Case FieldStates.RedDefender
+                Case FieldStates.RedAttackerOnBase
+                Case FieldStates.RedDefenderOnBase
+                Case FieldStates.BlueTransporter
+                Case FieldStates.BlueTransporterOnBase
+                Case FieldStates.RedTransporter
+                Case FieldStates.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -321,18 +321,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField755_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField755.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(25, 4)
-                Case FieldStates.Nehar_Thurex
-                Case FieldStates.Nehar_Shade
-                Case FieldStates.Zephyr_Lithop
-                Case FieldStates.Zephyr_Ataka
-                Case FieldStates.Mobius_Eku
-                Case FieldStates.Mobius_Kago
-                Case FieldStates.Abraxas_Paako
-                Case FieldStates.Abraxas_Kia
-                Case FieldStates.Rommel_Harrier
-                Case FieldStates.Rommel_Firefox
-                Case FieldStates.Medusa_Marty
-                Case FieldStates.Medusa_Bosconovitch
+                Case FieldStates.BlueAttacker
+                Case FieldStates.BlueDefender
+                Case FieldStates.BlueAttackerOnBase
+                Case FieldStates.BlueDefenderOnBase
+                Case FieldStates.RedAttacker
+                Case FieldStates.RedDefender
+                Case FieldStates.RedAttackerOnBase
+                Case FieldStates.RedDefenderOnBase
+                Case FieldStates.BlueTransporter
+                Case FieldStates.BlueTransporterOnBase
+                Case FieldStates.RedTransporter
+                Case FieldStates.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -350,18 +350,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField756_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField756.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(25, 5)
-                Case FieldStates.Nehar_Thurex
-                Case FieldStates.Nehar_Shade
-                Case FieldStates.Zephyr_Lithop
-                Case FieldStates.Zephyr_Ataka
-                Case FieldStates.Mobius_Eku
-                Case FieldStates.Mobius_Kago
-                Case FieldStates.Abraxas_Paako
-                Case FieldStates.Abraxas_Kia
-                Case FieldStates.Rommel_Harrier
-                Case FieldStates.Rommel_Firefox
-                Case FieldStates.Medusa_Marty
-                Case FieldStates.Medusa_Bosconovitch
+                Case FieldStates.BlueAttacker
+                Case FieldStates.BlueDefender
+                Case FieldStates.BlueAttackerOnBase
+                Case FieldStates.BlueDefenderOnBase
+                Case FieldStates.RedAttacker
+                Case FieldStates.RedDefender
+                Case FieldStates.RedAttackerOnBase
+                Case FieldStates.RedDefenderOnBase
+                Case FieldStates.BlueTransporter
+                Case FieldStates.BlueTransporterOnBase
+                Case FieldStates.RedTransporter
+                Case FieldStates.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -379,18 +379,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField757_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField757.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(25, 6)
-                Case FieldStates.Nehar_Thurex
-                Case FieldStates.Nehar_Shade
-                Case FieldStates.Zephyr_Lithop
-                Case FieldStates.Zephyr_Ataka
-                Case FieldStates.Mobius_Eku
-                Case FieldStates.Mobius_Kago
-                Case FieldStates.Abraxas_Paako
-                Case FieldStates.Abraxas_Kia
-                Case FieldStates.Rommel_Harrier
-                Case FieldStates.Rommel_Firefox
-                Case FieldStates.Medusa_Marty
-                Case FieldStates.Medusa_Bosconovitch
+                Case FieldStates.BlueAttacker
+                Case FieldStates.BlueDefender
+                Case FieldStates.BlueAttackerOnBase
+                Case FieldStates.BlueDefenderOnBase
+                Case FieldStates.RedAttacker
+                Case FieldStates.RedDefender
+                Case FieldStates.RedAttackerOnBase
+                Case FieldStates.RedDefenderOnBase
+                Case FieldStates.BlueTransporter
+                Case FieldStates.BlueTransporterOnBase
+                Case FieldStates.RedTransporter
+                Case FieldStates.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -408,18 +408,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField758_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField758.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(25, 7)
-                Case FieldStates.Nehar_Thurex
-                Case FieldStates.Nehar_Shade
-                Case FieldStates.Zephyr_Lithop
-                Case FieldStates.Zephyr_Ataka
-                Case FieldStates.Mobius_Eku
-                Case FieldStates.Mobius_Kago
-                Case FieldStates.Abraxas_Paako
-                Case FieldStates.Abraxas_Kia
-                Case FieldStates.Rommel_Harrier
-                Case FieldStates.Rommel_Firefox
-                Case FieldStates.Medusa_Marty
-                Case FieldStates.Medusa_Bosconovitch
+                Case FieldStates.BlueAttacker
+                Case FieldStates.BlueDefender
+                Case FieldStates.BlueAttackerOnBase
+                Case FieldStates.BlueDefenderOnBase
+                Case FieldStates.RedAttacker
+                Case FieldStates.RedDefender
+                Case FieldStates.RedAttackerOnBase
+                Case FieldStates.RedDefenderOnBase
+                Case FieldStates.BlueTransporter
+                Case FieldStates.BlueTransporterOnBase
+                Case FieldStates.RedTransporter
+                Case FieldStates.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -437,18 +437,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField759_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField759.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(25, 8)
-                Case FieldStates.Nehar_Thurex
-                Case FieldStates.Nehar_Shade
-                Case FieldStates.Zephyr_Lithop
-                Case FieldStates.Zephyr_Ataka
-                Case FieldStates.Mobius_Eku
-                Case FieldStates.Mobius_Kago
-                Case FieldStates.Abraxas_Paako
-                Case FieldStates.Abraxas_Kia
-                Case FieldStates.Rommel_Harrier
-                Case FieldStates.Rommel_Firefox
-                Case FieldStates.Medusa_Marty
-                Case FieldStates.Medusa_Bosconovitch
+                Case FieldStates.BlueAttacker
+                Case FieldStates.BlueDefender
+                Case FieldStates.BlueAttackerOnBase
+                Case FieldStates.BlueDefenderOnBase
+                Case FieldStates.RedAttacker
+                Case FieldStates.RedDefender
+                Case FieldStates.RedAttackerOnBase
+                Case FieldStates.RedDefenderOnBase
+                Case FieldStates.BlueTransporter
+                Case FieldStates.BlueTransporterOnBase
+                Case FieldStates.RedTransporter
+                Case FieldStates.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -466,18 +466,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField760_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField760.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(25, 9)
-                Case FieldStates.Nehar_Thurex
-                Case FieldStates.Nehar_Shade
-                Case FieldStates.Zephyr_Lithop
-                Case FieldStates.Zephyr_Ataka
-                Case FieldStates.Mobius_Eku
-                Case FieldStates.Mobius_Kago
-                Case FieldStates.Abraxas_Paako
-                Case FieldStates.Abraxas_Kia
-                Case FieldStates.Rommel_Harrier
-                Case FieldStates.Rommel_Firefox
-                Case FieldStates.Medusa_Marty
-                Case FieldStates.Medusa_Bosconovitch
+                Case FieldStates.BlueAttacker
+                Case FieldStates.BlueDefender
+                Case FieldStates.BlueAttackerOnBase
+                Case FieldStates.BlueDefenderOnBase
+                Case FieldStates.RedAttacker
+                Case FieldStates.RedDefender
+                Case FieldStates.RedAttackerOnBase
+                Case FieldStates.RedDefenderOnBase
+                Case FieldStates.BlueTransporter
+                Case FieldStates.BlueTransporterOnBase
+                Case FieldStates.RedTransporter
+                Case FieldStates.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -495,18 +495,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField761_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField761.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(25, 10)
-                Case FieldStates.Nehar_Thurex
-                Case FieldStates.Nehar_Shade
-                Case FieldStates.Zephyr_Lithop
-                Case FieldStates.Zephyr_Ataka
-                Case FieldStates.Mobius_Eku
-                Case FieldStates.Mobius_Kago
-                Case FieldStates.Abraxas_Paako
-                Case FieldStates.Abraxas_Kia
-                Case FieldStates.Rommel_Harrier
-                Case FieldStates.Rommel_Firefox
-                Case FieldStates.Medusa_Marty
-                Case FieldStates.Medusa_Bosconovitch
+                Case FieldStates.BlueAttacker
+                Case FieldStates.BlueDefender
+                Case FieldStates.BlueAttackerOnBase
+                Case FieldStates.BlueDefenderOnBase
+                Case FieldStates.RedAttacker
+                Case FieldStates.RedDefender
+                Case FieldStates.RedAttackerOnBase
+                Case FieldStates.RedDefenderOnBase
+                Case FieldStates.BlueTransporter
+                Case FieldStates.BlueTransporterOnBase
+                Case FieldStates.RedTransporter
+                Case FieldStates.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -524,18 +524,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField762_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField762.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(25, 11)
-                Case FieldStates.Nehar_Thurex
-                Case FieldStates.Nehar_Shade
-                Case FieldStates.Zephyr_Lithop
-                Case FieldStates.Zephyr_Ataka
-                Case FieldStates.Mobius_Eku
-                Case FieldStates.Mobius_Kago
-                Case FieldStates.Abraxas_Paako
-                Case FieldStates.Abraxas_Kia
-                Case FieldStates.Rommel_Harrier
-                Case FieldStates.Rommel_Firefox
-                Case FieldStates.Medusa_Marty
-                Case FieldStates.Medusa_Bosconovitch
+                Case FieldStates.BlueAttacker
+                Case FieldStates.BlueDefender
+                Case FieldStates.BlueAttackerOnBase
+                Case FieldStates.BlueDefenderOnBase
+                Case FieldStates.RedAttacker
+                Case FieldStates.RedDefender
+                Case FieldStates.RedAttackerOnBase
+                Case FieldStates.RedDefenderOnBase
+                Case FieldStates.BlueTransporter
+                Case FieldStates.BlueTransporterOnBase
+                Case FieldStates.RedTransporter
+                Case FieldStates.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -553,18 +553,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField763_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField763.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(25, 12)
-                Case FieldStates.Nehar_Thurex
-                Case FieldStates.Nehar_Shade
-                Case FieldStates.Zephyr_Lithop
-                Case FieldStates.Zephyr_Ataka
-                Case FieldStates.Mobius_Eku
-                Case FieldStates.Mobius_Kago
-                Case FieldStates.Abraxas_Paako
-                Case FieldStates.Abraxas_Kia
-                Case FieldStates.Rommel_Harrier
-                Case FieldStates.Rommel_Firefox
-                Case FieldStates.Medusa_Marty
-                Case FieldStates.Medusa_Bosconovitch
+                Case FieldStates.BlueAttacker
+                Case FieldStates.BlueDefender
+                Case FieldStates.BlueAttackerOnBase
+                Case FieldStates.BlueDefenderOnBase
+                Case FieldStates.RedAttacker
+                Case FieldStates.RedDefender
+                Case FieldStates.RedAttackerOnBase
+                Case FieldStates.RedDefenderOnBase
+                Case FieldStates.BlueTransporter
+                Case FieldStates.BlueTransporterOnBase
+                Case FieldStates.RedTransporter
+                Case FieldStates.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -582,18 +582,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField764_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField764.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(25, 13)
-                Case FieldStates.Nehar_Thurex
-                Case FieldStates.Nehar_Shade
-                Case FieldStates.Zephyr_Lithop
-                Case FieldStates.Zephyr_Ataka
-                Case FieldStates.Mobius_Eku
-                Case FieldStates.Mobius_Kago
-                Case FieldStates.Abraxas_Paako
-                Case FieldStates.Abraxas_Kia
-                Case FieldStates.Rommel_Harrier
-                Case FieldStates.Rommel_Firefox
-                Case FieldStates.Medusa_Marty
-                Case FieldStates.Medusa_Bosconovitch
+                Case FieldStates.BlueAttacker
+                Case FieldStates.BlueDefender
+                Case FieldStates.BlueAttackerOnBase
+                Case FieldStates.BlueDefenderOnBase
+                Case FieldStates.RedAttacker
+                Case FieldStates.RedDefender
+                Case FieldStates.RedAttackerOnBase
+                Case FieldStates.RedDefenderOnBase
+                Case FieldStates.BlueTransporter
+                Case FieldStates.BlueTransporterOnBase
+                Case FieldStates.RedTransporter
+                Case FieldStates.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -611,18 +611,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField765_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField765.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(25, 14)
-                Case FieldStates.Nehar_Thurex
-                Case FieldStates.Nehar_Shade
-                Case FieldStates.Zephyr_Lithop
-                Case FieldStates.Zephyr_Ataka
-                Case FieldStates.Mobius_Eku
-                Case FieldStates.Mobius_Kago
-                Case FieldStates.Abraxas_Paako
-                Case FieldStates.Abraxas_Kia
-                Case FieldStates.Rommel_Harrier
-                Case FieldStates.Rommel_Firefox
-                Case FieldStates.Medusa_Marty
-                Case FieldStates.Medusa_Bosconovitch
+                Case FieldStates.BlueAttacker
+                Case FieldStates.BlueDefender
+                Case FieldStates.BlueAttackerOnBase
+                Case FieldStates.BlueDefenderOnBase
+                Case FieldStates.RedAttacker
+                Case FieldStates.RedDefender
+                Case FieldStates.RedAttackerOnBase
+                Case FieldStates.RedDefenderOnBase
+                Case FieldStates.BlueTransporter
+                Case FieldStates.BlueTransporterOnBase
+                Case FieldStates.RedTransporter
+                Case FieldStates.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -641,18 +641,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField766_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField766.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(25, 15)
-                Case FieldStates.Nehar_Thurex
-                Case FieldStates.Nehar_Shade
-                Case FieldStates.Zephyr_Lithop
-                Case FieldStates.Zephyr_Ataka
-                Case FieldStates.Mobius_Eku
-                Case FieldStates.Mobius_Kago
-                Case FieldStates.Abraxas_Paako
-                Case FieldStates.Abraxas_Kia
-                Case FieldStates.Rommel_Harrier
-                Case FieldStates.Rommel_Firefox
-                Case FieldStates.Medusa_Marty
-                Case FieldStates.Medusa_Bosconovitch
+                Case FieldStates.BlueAttacker
+                Case FieldStates.BlueDefender
+                Case FieldStates.BlueAttackerOnBase
+                Case FieldStates.BlueDefenderOnBase
+                Case FieldStates.RedAttacker
+                Case FieldStates.RedDefender
+                Case FieldStates.RedAttackerOnBase
+                Case FieldStates.RedDefenderOnBase
+                Case FieldStates.BlueTransporter
+                Case FieldStates.BlueTransporterOnBase
+                Case FieldStates.RedTransporter
+                Case FieldStates.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select

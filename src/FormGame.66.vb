@@ -17,18 +17,18 @@ Partial Public Class FormGame
                 ' Empty Case bodies are deliberate. Visual Basic never falls through, so a
                 ' matching unit code leaves the Select and goes on to the drawing code below.
                 ' Listing the codes comma-separated in one Case would behave the same way.
-                Case FieldStateCode.HaveSmallallJapaneseUnit
-                Case FieldStateCode.HaveLittleJapaneseUnit
-                Case FieldStateCode.HaveAlliesUnit
-                Case FieldStateCode.HaveChineseUnit
-                Case FieldStateCode.HaveSmallallGermanUnit
-                Case FieldStateCode.HaveLittleGermanUnit
-                Case FieldStateCode.HaveASBAUSUnit
-                Case FieldStateCode.HaveUSUnit
-                Case FieldStateCode.HaveSeaEnemyUnit
-                Case FieldStateCode.HaveEnemyUnit
-                Case FieldStateCode.HaveSeaEnemyAirUnit
-                Case FieldStateCode.HaveEnemyAirUnit
+                Case FieldStateCode.BlueAttacker
+                Case FieldStateCode.BlueDefender
+                Case FieldStateCode.BlueAttackerOnBase
+                Case FieldStateCode.BlueDefenderOnBase
+                Case FieldStateCode.RedAttacker
+                Case FieldStateCode.RedDefender
+                Case FieldStateCode.RedAttackerOnBase
+                Case FieldStateCode.RedDefenderOnBase
+                Case FieldStateCode.BlueTransporter
+                Case FieldStateCode.BlueTransporterOnBase
+                Case FieldStateCode.RedTransporter
+                Case FieldStateCode.RedTransporterOnBase
                 ' Any other state returns without drawing, and that includes an empty cell. A
                 ' FieldStateCode value missing from this list gets no bars, so a new unit code has
                 ' to be added to the list in every handler.
@@ -69,18 +69,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField900_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField900.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(29, 29)
-                Case FieldStateCode.HaveSmallallJapaneseUnit
-                Case FieldStateCode.HaveLittleJapaneseUnit
-                Case FieldStateCode.HaveAlliesUnit
-                Case FieldStateCode.HaveChineseUnit
-                Case FieldStateCode.HaveSmallallGermanUnit
-                Case FieldStateCode.HaveLittleGermanUnit
-                Case FieldStateCode.HaveASBAUSUnit
-                Case FieldStateCode.HaveUSUnit
-                Case FieldStateCode.HaveSeaEnemyUnit
-                Case FieldStateCode.HaveEnemyUnit
-                Case FieldStateCode.HaveSeaEnemyAirUnit
-                Case FieldStateCode.HaveEnemyAirUnit
+                Case FieldStateCode.BlueAttacker
+                Case FieldStateCode.BlueDefender
+                Case FieldStateCode.BlueAttackerOnBase
+                Case FieldStateCode.BlueDefenderOnBase
+                Case FieldStateCode.RedAttacker
+                Case FieldStateCode.RedDefender
+                Case FieldStateCode.RedAttackerOnBase
+                Case FieldStateCode.RedDefenderOnBase
+                Case FieldStateCode.BlueTransporter
+                Case FieldStateCode.BlueTransporterOnBase
+                Case FieldStateCode.RedTransporter
+                Case FieldStateCode.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -100,18 +100,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField901_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField901.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(30, 0)
-                Case FieldStateCode.HaveSmallallJapaneseUnit
-                Case FieldStateCode.HaveLittleJapaneseUnit
-                Case FieldStateCode.HaveAlliesUnit
-                Case FieldStateCode.HaveChineseUnit
-                Case FieldStateCode.HaveSmallallGermanUnit
-                Case FieldStateCode.HaveLittleGermanUnit
-                Case FieldStateCode.HaveASBAUSUnit
-                Case FieldStateCode.HaveUSUnit
-                Case FieldStateCode.HaveSeaEnemyUnit
-                Case FieldStateCode.HaveEnemyUnit
-                Case FieldStateCode.HaveSeaEnemyAirUnit
-                Case FieldStateCode.HaveEnemyAirUnit
+                Case FieldStateCode.BlueAttacker
+                Case FieldStateCode.BlueDefender
+                Case FieldStateCode.BlueAttackerOnBase
+                Case FieldStateCode.BlueDefenderOnBase
+                Case FieldStateCode.RedAttacker
+                Case FieldStateCode.RedDefender
+                Case FieldStateCode.RedAttackerOnBase
+                Case FieldStateCode.RedDefenderOnBase
+                Case FieldStateCode.BlueTransporter
+                Case FieldStateCode.BlueTransporterOnBase
+                Case FieldStateCode.RedTransporter
+                Case FieldStateCode.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -130,18 +130,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField902_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField902.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(30, 1)
-                Case FieldStateCode.HaveSmallallJapaneseUnit
-                Case FieldStateCode.HaveLittleJapaneseUnit
-                Case FieldStateCode.HaveAlliesUnit
-                Case FieldStateCode.HaveChineseUnit
-                Case FieldStateCode.HaveSmallallGermanUnit
-                Case FieldStateCode.HaveLittleGermanUnit
-                Case FieldStateCode.HaveASBAUSUnit
-                Case FieldStateCode.HaveUSUnit
-                Case FieldStateCode.HaveSeaEnemyUnit
-                Case FieldStateCode.HaveEnemyUnit
-                Case FieldStateCode.HaveSeaEnemyAirUnit
-                Case FieldStateCode.HaveEnemyAirUnit
+                Case FieldStateCode.BlueAttacker
+                Case FieldStateCode.BlueDefender
+                Case FieldStateCode.BlueAttackerOnBase
+                Case FieldStateCode.BlueDefenderOnBase
+                Case FieldStateCode.RedAttacker
+                Case FieldStateCode.RedDefender
+                Case FieldStateCode.RedAttackerOnBase
+                Case FieldStateCode.RedDefenderOnBase
+                Case FieldStateCode.BlueTransporter
+                Case FieldStateCode.BlueTransporterOnBase
+                Case FieldStateCode.RedTransporter
+                Case FieldStateCode.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -161,18 +161,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField903_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField903.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(30, 2)
-                Case FieldStateCode.HaveSmallallJapaneseUnit
-                Case FieldStateCode.HaveLittleJapaneseUnit
-                Case FieldStateCode.HaveAlliesUnit
-                Case FieldStateCode.HaveChineseUnit
-                Case FieldStateCode.HaveSmallallGermanUnit
-                Case FieldStateCode.HaveLittleGermanUnit
-                Case FieldStateCode.HaveASBAUSUnit
-                Case FieldStateCode.HaveUSUnit
-                Case FieldStateCode.HaveSeaEnemyUnit
-                Case FieldStateCode.HaveEnemyUnit
-                Case FieldStateCode.HaveSeaEnemyAirUnit
-                Case FieldStateCode.HaveEnemyAirUnit
+                Case FieldStateCode.BlueAttacker
+                Case FieldStateCode.BlueDefender
+                Case FieldStateCode.BlueAttackerOnBase
+                Case FieldStateCode.BlueDefenderOnBase
+                Case FieldStateCode.RedAttacker
+                Case FieldStateCode.RedDefender
+                Case FieldStateCode.RedAttackerOnBase
+                Case FieldStateCode.RedDefenderOnBase
+                Case FieldStateCode.BlueTransporter
+                Case FieldStateCode.BlueTransporterOnBase
+                Case FieldStateCode.RedTransporter
+                Case FieldStateCode.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -191,18 +191,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField904_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField904.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(30, 3)
-                Case FieldStateCode.HaveSmallallJapaneseUnit
-                Case FieldStateCode.HaveLittleJapaneseUnit
-                Case FieldStateCode.HaveAlliesUnit
-                Case FieldStateCode.HaveChineseUnit
-                Case FieldStateCode.HaveSmallallGermanUnit
-                Case FieldStateCode.HaveLittleGermanUnit
-                Case FieldStateCode.HaveASBAUSUnit
-                Case FieldStateCode.HaveUSUnit
-                Case FieldStateCode.HaveSeaEnemyUnit
-                Case FieldStateCode.HaveEnemyUnit
-                Case FieldStateCode.HaveSeaEnemyAirUnit
-                Case FieldStateCode.HaveEnemyAirUnit
+                Case FieldStateCode.BlueAttacker
+                Case FieldStateCode.BlueDefender
+                Case FieldStateCode.BlueAttackerOnBase
+                Case FieldStateCode.BlueDefenderOnBase
+                Case FieldStateCode.RedAttacker
+                Case FieldStateCode.RedDefender
+                Case FieldStateCode.RedAttackerOnBase
+                Case FieldStateCode.RedDefenderOnBase
+                Case FieldStateCode.BlueTransporter
+                Case FieldStateCode.BlueTransporterOnBase
+                Case FieldStateCode.RedTransporter
+                Case FieldStateCode.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -222,18 +222,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField905_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField905.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(30, 4)
-                Case FieldStateCode.HaveSmallallJapaneseUnit
-                Case FieldStateCode.HaveLittleJapaneseUnit
-                Case FieldStateCode.HaveAlliesUnit
-                Case FieldStateCode.HaveChineseUnit
-                Case FieldStateCode.HaveSmallallGermanUnit
-                Case FieldStateCode.HaveLittleGermanUnit
-                Case FieldStateCode.HaveASBAUSUnit
-                Case FieldStateCode.HaveUSUnit
-                Case FieldStateCode.HaveSeaEnemyUnit
-                Case FieldStateCode.HaveEnemyUnit
-                Case FieldStateCode.HaveSeaEnemyAirUnit
-                Case FieldStateCode.HaveEnemyAirUnit
+                Case FieldStateCode.BlueAttacker
+                Case FieldStateCode.BlueDefender
+                Case FieldStateCode.BlueAttackerOnBase
+                Case FieldStateCode.BlueDefenderOnBase
+                Case FieldStateCode.RedAttacker
+                Case FieldStateCode.RedDefender
+                Case FieldStateCode.RedAttackerOnBase
+                Case FieldStateCode.RedDefenderOnBase
+                Case FieldStateCode.BlueTransporter
+                Case FieldStateCode.BlueTransporterOnBase
+                Case FieldStateCode.RedTransporter
+                Case FieldStateCode.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -252,18 +252,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField906_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField906.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(30, 5)
-                Case FieldStateCode.HaveSmallallJapaneseUnit
-                Case FieldStateCode.HaveLittleJapaneseUnit
-                Case FieldStateCode.HaveAlliesUnit
-                Case FieldStateCode.HaveChineseUnit
-                Case FieldStateCode.HaveSmallallGermanUnit
-                Case FieldStateCode.HaveLittleGermanUnit
-                Case FieldStateCode.HaveASBAUSUnit
-                Case FieldStateCode.HaveUSUnit
-                Case FieldStateCode.HaveSeaEnemyUnit
-                Case FieldStateCode.HaveEnemyUnit
-                Case FieldStateCode.HaveSeaEnemyAirUnit
-                Case FieldStateCode.HaveEnemyAirUnit
+                Case FieldStateCode.BlueAttacker
+                Case FieldStateCode.BlueDefender
+                Case FieldStateCode.BlueAttackerOnBase
+                Case FieldStateCode.BlueDefenderOnBase
+                Case FieldStateCode.RedAttacker
+                Case FieldStateCode.RedDefender
+                Case FieldStateCode.RedAttackerOnBase
+                Case FieldStateCode.RedDefenderOnBase
+                Case FieldStateCode.BlueTransporter
+                Case FieldStateCode.BlueTransporterOnBase
+                Case FieldStateCode.RedTransporter
+                Case FieldStateCode.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -282,18 +282,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField907_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField907.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(30, 6)
-                Case FieldStateCode.HaveSmallallJapaneseUnit
-                Case FieldStateCode.HaveLittleJapaneseUnit
-                Case FieldStateCode.HaveAlliesUnit
-                Case FieldStateCode.HaveChineseUnit
-                Case FieldStateCode.HaveSmallallGermanUnit
-                Case FieldStateCode.HaveLittleGermanUnit
-                Case FieldStateCode.HaveASBAUSUnit
-                Case FieldStateCode.HaveUSUnit
-                Case FieldStateCode.HaveSeaEnemyUnit
-                Case FieldStateCode.HaveEnemyUnit
-                Case FieldStateCode.HaveSeaEnemyAirUnit
-                Case FieldStateCode.HaveEnemyAirUnit
+                Case FieldStateCode.BlueAttacker
+                Case FieldStateCode.BlueDefender
+                Case FieldStateCode.BlueAttackerOnBase
+                Case FieldStateCode.BlueDefenderOnBase
+                Case FieldStateCode.RedAttacker
+                Case FieldStateCode.RedDefender
+                Case FieldStateCode.RedAttackerOnBase
+                Case FieldStateCode.RedDefenderOnBase
+                Case FieldStateCode.BlueTransporter
+                Case FieldStateCode.BlueTransporterOnBase
+                Case FieldStateCode.RedTransporter
+                Case FieldStateCode.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -312,18 +312,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField908_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField908.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(30, 7)
-                Case FieldStateCode.HaveSmallallJapaneseUnit
-                Case FieldStateCode.HaveLittleJapaneseUnit
-                Case FieldStateCode.HaveAlliesUnit
-                Case FieldStateCode.HaveChineseUnit
-                Case FieldStateCode.HaveSmallallGermanUnit
-                Case FieldStateCode.HaveLittleGermanUnit
-                Case FieldStateCode.HaveASBAUSUnit
-                Case FieldStateCode.HaveUSUnit
-                Case FieldStateCode.HaveSeaEnemyUnit
-                Case FieldStateCode.HaveEnemyUnit
-                Case FieldStateCode.HaveSeaEnemyAirUnit
-                Case FieldStateCode.HaveEnemyAirUnit
+                Case FieldStateCode.BlueAttacker
+                Case FieldStateCode.BlueDefender
+                Case FieldStateCode.BlueAttackerOnBase
+                Case FieldStateCode.BlueDefenderOnBase
+                Case FieldStateCode.RedAttacker
+                Case FieldStateCode.RedDefender
+                Case FieldStateCode.RedAttackerOnBase
+                Case FieldStateCode.RedDefenderOnBase
+                Case FieldStateCode.BlueTransporter
+                Case FieldStateCode.BlueTransporterOnBase
+                Case FieldStateCode.RedTransporter
+                Case FieldStateCode.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -342,18 +342,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField909_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField909.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(30, 8)
-                Case FieldStateCode.HaveSmallallJapaneseUnit
-                Case FieldStateCode.HaveLittleJapaneseUnit
-                Case FieldStateCode.HaveAlliesUnit
-                Case FieldStateCode.HaveChineseUnit
-                Case FieldStateCode.HaveSmallallGermanUnit
-                Case FieldStateCode.HaveLittleGermanUnit
-                Case FieldStateCode.HaveASBAUSUnit
-                Case FieldStateCode.HaveUSUnit
-                Case FieldStateCode.HaveSeaEnemyUnit
-                Case FieldStateCode.HaveEnemyUnit
-                Case FieldStateCode.HaveSeaEnemyAirUnit
-                Case FieldStateCode.HaveEnemyAirUnit
+                Case FieldStateCode.BlueAttacker
+                Case FieldStateCode.BlueDefender
+                Case FieldStateCode.BlueAttackerOnBase
+                Case FieldStateCode.BlueDefenderOnBase
+                Case FieldStateCode.RedAttacker
+                Case FieldStateCode.RedDefender
+                Case FieldStateCode.RedAttackerOnBase
+                Case FieldStateCode.RedDefenderOnBase
+                Case FieldStateCode.BlueTransporter
+                Case FieldStateCode.BlueTransporterOnBase
+                Case FieldStateCode.RedTransporter
+                Case FieldStateCode.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -372,18 +372,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField910_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField910.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(30, 9)
-                Case FieldStateCode.HaveSmallallJapaneseUnit
-                Case FieldStateCode.HaveLittleJapaneseUnit
-                Case FieldStateCode.HaveAlliesUnit
-                Case FieldStateCode.HaveChineseUnit
-                Case FieldStateCode.HaveSmallallGermanUnit
-                Case FieldStateCode.HaveLittleGermanUnit
-                Case FieldStateCode.HaveASBAUSUnit
-                Case FieldStateCode.HaveUSUnit
-                Case FieldStateCode.HaveSeaEnemyUnit
-                Case FieldStateCode.HaveEnemyUnit
-                Case FieldStateCode.HaveSeaEnemyAirUnit
-                Case FieldStateCode.HaveEnemyAirUnit
+                Case FieldStateCode.BlueAttacker
+                Case FieldStateCode.BlueDefender
+                Case FieldStateCode.BlueAttackerOnBase
+                Case FieldStateCode.BlueDefenderOnBase
+                Case FieldStateCode.RedAttacker
+                Case FieldStateCode.RedDefender
+                Case FieldStateCode.RedAttackerOnBase
+                Case FieldStateCode.RedDefenderOnBase
+                Case FieldStateCode.BlueTransporter
+                Case FieldStateCode.BlueTransporterOnBase
+                Case FieldStateCode.RedTransporter
+                Case FieldStateCode.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -402,18 +402,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField911_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField911.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(30, 10)
-                Case FieldStateCode.HaveSmallallJapaneseUnit
-                Case FieldStateCode.HaveLittleJapaneseUnit
-                Case FieldStateCode.HaveAlliesUnit
-                Case FieldStateCode.HaveChineseUnit
-                Case FieldStateCode.HaveSmallallGermanUnit
-                Case FieldStateCode.HaveLittleGermanUnit
-                Case FieldStateCode.HaveASBAUSUnit
-                Case FieldStateCode.HaveUSUnit
-                Case FieldStateCode.HaveSeaEnemyUnit
-                Case FieldStateCode.HaveEnemyUnit
-                Case FieldStateCode.HaveSeaEnemyAirUnit
-                Case FieldStateCode.HaveEnemyAirUnit
+                Case FieldStateCode.BlueAttacker
+                Case FieldStateCode.BlueDefender
+                Case FieldStateCode.BlueAttackerOnBase
+                Case FieldStateCode.BlueDefenderOnBase
+                Case FieldStateCode.RedAttacker
+                Case FieldStateCode.RedDefender
+                Case FieldStateCode.RedAttackerOnBase
+                Case FieldStateCode.RedDefenderOnBase
+                Case FieldStateCode.BlueTransporter
+                Case FieldStateCode.BlueTransporterOnBase
+                Case FieldStateCode.RedTransporter
+                Case FieldStateCode.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -432,18 +432,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField912_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField912.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(30, 11)
-                Case FieldStateCode.HaveSmallallJapaneseUnit
-                Case FieldStateCode.HaveLittleJapaneseUnit
-                Case FieldStateCode.HaveAlliesUnit
-                Case FieldStateCode.HaveChineseUnit
-                Case FieldStateCode.HaveSmallallGermanUnit
-                Case FieldStateCode.HaveLittleGermanUnit
-                Case FieldStateCode.HaveASBAUSUnit
-                Case FieldStateCode.HaveUSUnit
-                Case FieldStateCode.HaveSeaEnemyUnit
-                Case FieldStateCode.HaveEnemyUnit
-                Case FieldStateCode.HaveSeaEnemyAirUnit
-                Case FieldStateCode.HaveEnemyAirUnit
+                Case FieldStateCode.BlueAttacker
+                Case FieldStateCode.BlueDefender
+                Case FieldStateCode.BlueAttackerOnBase
+                Case FieldStateCode.BlueDefenderOnBase
+                Case FieldStateCode.RedAttacker
+                Case FieldStateCode.RedDefender
+                Case FieldStateCode.RedAttackerOnBase
+                Case FieldStateCode.RedDefenderOnBase
+                Case FieldStateCode.BlueTransporter
+                Case FieldStateCode.BlueTransporterOnBase
+                Case FieldStateCode.RedTransporter
+                Case FieldStateCode.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -462,18 +462,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField913_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField913.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(30, 12)
-                Case FieldStateCode.HaveSmallallJapaneseUnit
-                Case FieldStateCode.HaveLittleJapaneseUnit
-                Case FieldStateCode.HaveAlliesUnit
-                Case FieldStateCode.HaveChineseUnit
-                Case FieldStateCode.HaveSmallallGermanUnit
-                Case FieldStateCode.HaveLittleGermanUnit
-                Case FieldStateCode.HaveASBAUSUnit
-                Case FieldStateCode.HaveUSUnit
-                Case FieldStateCode.HaveSeaEnemyUnit
-                Case FieldStateCode.HaveEnemyUnit
-                Case FieldStateCode.HaveSeaEnemyAirUnit
-                Case FieldStateCode.HaveEnemyAirUnit
+                Case FieldStateCode.BlueAttacker
+                Case FieldStateCode.BlueDefender
+                Case FieldStateCode.BlueAttackerOnBase
+                Case FieldStateCode.BlueDefenderOnBase
+                Case FieldStateCode.RedAttacker
+                Case FieldStateCode.RedDefender
+                Case FieldStateCode.RedAttackerOnBase
+                Case FieldStateCode.RedDefenderOnBase
+                Case FieldStateCode.BlueTransporter
+                Case FieldStateCode.BlueTransporterOnBase
+                Case FieldStateCode.RedTransporter
+                Case FieldStateCode.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -492,18 +492,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField914_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField914.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(30, 13)
-                Case FieldStateCode.HaveSmallallJapaneseUnit
-                Case FieldStateCode.HaveLittleJapaneseUnit
-                Case FieldStateCode.HaveAlliesUnit
-                Case FieldStateCode.HaveChineseUnit
-                Case FieldStateCode.HaveSmallallGermanUnit
-                Case FieldStateCode.HaveLittleGermanUnit
-                Case FieldStateCode.HaveASBAUSUnit
-                Case FieldStateCode.HaveUSUnit
-                Case FieldStateCode.HaveSeaEnemyUnit
-                Case FieldStateCode.HaveEnemyUnit
-                Case FieldStateCode.HaveSeaEnemyAirUnit
-                Case FieldStateCode.HaveEnemyAirUnit
+                Case FieldStateCode.BlueAttacker
+                Case FieldStateCode.BlueDefender
+                Case FieldStateCode.BlueAttackerOnBase
+                Case FieldStateCode.BlueDefenderOnBase
+                Case FieldStateCode.RedAttacker
+                Case FieldStateCode.RedDefender
+                Case FieldStateCode.RedAttackerOnBase
+                Case FieldStateCode.RedDefenderOnBase
+                Case FieldStateCode.BlueTransporter
+                Case FieldStateCode.BlueTransporterOnBase
+                Case FieldStateCode.RedTransporter
+                Case FieldStateCode.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -522,18 +522,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField915_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField915.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(30, 14)
-                Case FieldStateCode.HaveSmallallJapaneseUnit
-                Case FieldStateCode.HaveLittleJapaneseUnit
-                Case FieldStateCode.HaveAlliesUnit
-                Case FieldStateCode.HaveChineseUnit
-                Case FieldStateCode.HaveSmallallGermanUnit
-                Case FieldStateCode.HaveLittleGermanUnit
-                Case FieldStateCode.HaveASBAUSUnit
-                Case FieldStateCode.HaveUSUnit
-                Case FieldStateCode.HaveSeaEnemyUnit
-                Case FieldStateCode.HaveEnemyUnit
-                Case FieldStateCode.HaveSeaEnemyAirUnit
-                Case FieldStateCode.HaveEnemyAirUnit
+                Case FieldStateCode.BlueAttacker
+                Case FieldStateCode.BlueDefender
+                Case FieldStateCode.BlueAttackerOnBase
+                Case FieldStateCode.BlueDefenderOnBase
+                Case FieldStateCode.RedAttacker
+                Case FieldStateCode.RedDefender
+                Case FieldStateCode.RedAttackerOnBase
+                Case FieldStateCode.RedDefenderOnBase
+                Case FieldStateCode.BlueTransporter
+                Case FieldStateCode.BlueTransporterOnBase
+                Case FieldStateCode.RedTransporter
+                Case FieldStateCode.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -552,18 +552,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField916_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField916.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(30, 15)
-                Case FieldStateCode.HaveSmallallJapaneseUnit
-                Case FieldStateCode.HaveLittleJapaneseUnit
-                Case FieldStateCode.HaveAlliesUnit
-                Case FieldStateCode.HaveChineseUnit
-                Case FieldStateCode.HaveSmallallGermanUnit
-                Case FieldStateCode.HaveLittleGermanUnit
-                Case FieldStateCode.HaveASBAUSUnit
-                Case FieldStateCode.HaveUSUnit
-                Case FieldStateCode.HaveSeaEnemyUnit
-                Case FieldStateCode.HaveEnemyUnit
-                Case FieldStateCode.HaveSeaEnemyAirUnit
-                Case FieldStateCode.HaveEnemyAirUnit
+                Case FieldStateCode.BlueAttacker
+                Case FieldStateCode.BlueDefender
+                Case FieldStateCode.BlueAttackerOnBase
+                Case FieldStateCode.BlueDefenderOnBase
+                Case FieldStateCode.RedAttacker
+                Case FieldStateCode.RedDefender
+                Case FieldStateCode.RedAttackerOnBase
+                Case FieldStateCode.RedDefenderOnBase
+                Case FieldStateCode.BlueTransporter
+                Case FieldStateCode.BlueTransporterOnBase
+                Case FieldStateCode.RedTransporter
+                Case FieldStateCode.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -582,18 +582,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField917_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField917.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(30, 16)
-                Case FieldStateCode.HaveSmallallJapaneseUnit
-                Case FieldStateCode.HaveLittleJapaneseUnit
-                Case FieldStateCode.HaveAlliesUnit
-                Case FieldStateCode.HaveChineseUnit
-                Case FieldStateCode.HaveSmallallGermanUnit
-                Case FieldStateCode.HaveLittleGermanUnit
-                Case FieldStateCode.HaveASBAUSUnit
-                Case FieldStateCode.HaveUSUnit
-                Case FieldStateCode.HaveSeaEnemyUnit
-                Case FieldStateCode.HaveEnemyUnit
-                Case FieldStateCode.HaveSeaEnemyAirUnit
-                Case FieldStateCode.HaveEnemyAirUnit
+                Case FieldStateCode.BlueAttacker
+                Case FieldStateCode.BlueDefender
+                Case FieldStateCode.BlueAttackerOnBase
+                Case FieldStateCode.BlueDefenderOnBase
+                Case FieldStateCode.RedAttacker
+                Case FieldStateCode.RedDefender
+                Case FieldStateCode.RedAttackerOnBase
+                Case FieldStateCode.RedDefenderOnBase
+                Case FieldStateCode.BlueTransporter
+                Case FieldStateCode.BlueTransporterOnBase
+                Case FieldStateCode.RedTransporter
+                Case FieldStateCode.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -612,18 +612,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField918_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField918.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(30, 17)
-                Case FieldStateCode.HaveSmallallJapaneseUnit
-                Case FieldStateCode.HaveLittleJapaneseUnit
-                Case FieldStateCode.HaveAlliesUnit
-                Case FieldStateCode.HaveChineseUnit
-                Case FieldStateCode.HaveSmallallGermanUnit
-                Case FieldStateCode.HaveLittleGermanUnit
-                Case FieldStateCode.HaveASBAUSUnit
-                Case FieldStateCode.HaveUSUnit
-                Case FieldStateCode.HaveSeaEnemyUnit
-                Case FieldStateCode.HaveEnemyUnit
-                Case FieldStateCode.HaveSeaEnemyAirUnit
-                Case FieldStateCode.HaveEnemyAirUnit
+                Case FieldStateCode.BlueAttacker
+                Case FieldStateCode.BlueDefender
+                Case FieldStateCode.BlueAttackerOnBase
+                Case FieldStateCode.BlueDefenderOnBase
+                Case FieldStateCode.RedAttacker
+                Case FieldStateCode.RedDefender
+                Case FieldStateCode.RedAttackerOnBase
+                Case FieldStateCode.RedDefenderOnBase
+                Case FieldStateCode.BlueTransporter
+                Case FieldStateCode.BlueTransporterOnBase
+                Case FieldStateCode.RedTransporter
+                Case FieldStateCode.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -642,18 +642,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField919_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField919.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(30, 18)
-                Case FieldStateCode.HaveSmallallJapaneseUnit
-                Case FieldStateCode.HaveLittleJapaneseUnit
-                Case FieldStateCode.HaveAlliesUnit
-                Case FieldStateCode.HaveChineseUnit
-                Case FieldStateCode.HaveSmallallGermanUnit
-                Case FieldStateCode.HaveLittleGermanUnit
-                Case FieldStateCode.HaveASBAUSUnit
-                Case FieldStateCode.HaveUSUnit
-                Case FieldStateCode.HaveSeaEnemyUnit
-                Case FieldStateCode.HaveEnemyUnit
-                Case FieldStateCode.HaveSeaEnemyAirUnit
-                Case FieldStateCode.HaveEnemyAirUnit
+                Case FieldStateCode.BlueAttacker
+                Case FieldStateCode.BlueDefender
+                Case FieldStateCode.BlueAttackerOnBase
+                Case FieldStateCode.BlueDefenderOnBase
+                Case FieldStateCode.RedAttacker
+                Case FieldStateCode.RedDefender
+                Case FieldStateCode.RedAttackerOnBase
+                Case FieldStateCode.RedDefenderOnBase
+                Case FieldStateCode.BlueTransporter
+                Case FieldStateCode.BlueTransporterOnBase
+                Case FieldStateCode.RedTransporter
+                Case FieldStateCode.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -672,18 +672,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField920_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField920.Paint
         If script.MiniUnitInfoOn Then
             Select Case script.FieldState(30, 19)
-                Case FieldStateCode.HaveSmallallJapaneseUnit
-                Case FieldStateCode.HaveLittleJapaneseUnit
-                Case FieldStateCode.HaveAlliesUnit
-                Case FieldStateCode.HaveChineseUnit
-                Case FieldStateCode.HaveSmallallGermanUnit
-                Case FieldStateCode.HaveLittleGermanUnit
-                Case FieldStateCode.HaveASBAUSUnit
-                Case FieldStateCode.HaveUSUnit
-                Case FieldStateCode.HaveSeaEnemyUnit
-                Case FieldStateCode.HaveEnemyUnit
-                Case FieldStateCode.HaveSeaEnemyAirUnit
-                Case FieldStateCode.HaveEnemyAirUnit
+                Case FieldStateCode.BlueAttacker
+                Case FieldStateCode.BlueDefender
+                Case FieldStateCode.BlueAttackerOnBase
+                Case FieldStateCode.BlueDefenderOnBase
+                Case FieldStateCode.RedAttacker
+                Case FieldStateCode.RedDefender
+                Case FieldStateCode.RedAttackerOnBase
+                Case FieldStateCode.RedDefenderOnBase
+                Case FieldStateCode.BlueTransporter
+                Case FieldStateCode.BlueTransporterOnBase
+                Case FieldStateCode.RedTransporter
+                Case FieldStateCode.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select

@@ -15,9 +15,9 @@ Partial Public Class FormGame
                 Select Case script.FieldState(30, 20)
                     ' Only these unit and tower types get bars. Any other value, including an
                     ' empty cell, matches no case and draws nothing.
-                    Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
-                        UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
-                        UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
+                    Case UnitTypeEnum.BlueAttacker, UnitTypeEnum.BlueDefender, UnitTypeEnum.BlueAttackerOnBase, UnitTypeEnum.BlueDefenderOnBase, _
+                        UnitTypeEnum.RedAttacker, UnitTypeEnum.RedDefender, UnitTypeEnum.RedAttackerOnBase, UnitTypeEnum.RedDefenderOnBase, _
+                        UnitTypeEnum.BlueTransporter, UnitTypeEnum.BlueTransporterOnBase, UnitTypeEnum.RedTransporter, UnitTypeEnum.RedTransporterOnBase
                         ' The maroon strip runs from x 1 to side - 2, leaving one pixel at each
                         ' edge. It covers only the energy row (y side - 8 to side - 6). With side
                         ' 32 that is y 24 to 26; y 27 is a gap, the ammo row is y 28 to 30, and y
@@ -54,9 +54,9 @@ Partial Public Class FormGame
     Private Sub PictureBoxField922_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField922.Paint
         If script.MiniUnitInfoOn Then
                 Select Case script.FieldState(30, 21)
-                    Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
-                        UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
-                        UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
+                    Case UnitTypeEnum.BlueAttacker, UnitTypeEnum.BlueDefender, UnitTypeEnum.BlueAttackerOnBase, UnitTypeEnum.BlueDefenderOnBase, _
+                        UnitTypeEnum.RedAttacker, UnitTypeEnum.RedDefender, UnitTypeEnum.RedAttackerOnBase, UnitTypeEnum.RedDefenderOnBase, _
+                        UnitTypeEnum.BlueTransporter, UnitTypeEnum.BlueTransporterOnBase, UnitTypeEnum.RedTransporter, UnitTypeEnum.RedTransporterOnBase
                         Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                         Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(30, 21) / 200 * (script.FieldSideLength - 2)), 3)
                         Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(30, 21) / 8 * (script.FieldSideLength - 2)), 3)
@@ -73,9 +73,9 @@ Partial Public Class FormGame
     Private Sub PictureBoxField923_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField923.Paint
         If script.MiniUnitInfoOn Then
                 Select Case script.FieldState(30, 22)
-                    Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
-                        UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
-                        UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
+                    Case UnitTypeEnum.BlueAttacker, UnitTypeEnum.BlueDefender, UnitTypeEnum.BlueAttackerOnBase, UnitTypeEnum.BlueDefenderOnBase, _
+                        UnitTypeEnum.RedAttacker, UnitTypeEnum.RedDefender, UnitTypeEnum.RedAttackerOnBase, UnitTypeEnum.RedDefenderOnBase, _
+                        UnitTypeEnum.BlueTransporter, UnitTypeEnum.BlueTransporterOnBase, UnitTypeEnum.RedTransporter, UnitTypeEnum.RedTransporterOnBase
                         Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                         Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(30, 22) / 200 * (script.FieldSideLength - 2)), 3)
                         Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(30, 22) / 8 * (script.FieldSideLength - 2)), 3)
@@ -92,9 +92,9 @@ Partial Public Class FormGame
     Private Sub PictureBoxField924_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField924.Paint
         If script.MiniUnitInfoOn Then
                 Select Case script.FieldState(30, 23)
-                    Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
-                        UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
-                        UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
+                    Case UnitTypeEnum.BlueAttacker, UnitTypeEnum.BlueDefender, UnitTypeEnum.BlueAttackerOnBase, UnitTypeEnum.BlueDefenderOnBase, _
+                        UnitTypeEnum.RedAttacker, UnitTypeEnum.RedDefender, UnitTypeEnum.RedAttackerOnBase, UnitTypeEnum.RedDefenderOnBase, _
+                        UnitTypeEnum.BlueTransporter, UnitTypeEnum.BlueTransporterOnBase, UnitTypeEnum.RedTransporter, UnitTypeEnum.RedTransporterOnBase
                         Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                         Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(30, 23) / 200 * (script.FieldSideLength - 2)), 3)
                         Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(30, 23) / 8 * (script.FieldSideLength - 2)), 3)
@@ -111,9 +111,9 @@ Partial Public Class FormGame
     Private Sub PictureBoxField925_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField925.Paint
         If script.MiniUnitInfoOn Then
                 Select Case script.FieldState(30, 24)
-                    Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
-                        UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
-                        UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
+                    Case UnitTypeEnum.BlueAttacker, UnitTypeEnum.BlueDefender, UnitTypeEnum.BlueAttackerOnBase, UnitTypeEnum.BlueDefenderOnBase, _
+                        UnitTypeEnum.RedAttacker, UnitTypeEnum.RedDefender, UnitTypeEnum.RedAttackerOnBase, UnitTypeEnum.RedDefenderOnBase, _
+                        UnitTypeEnum.BlueTransporter, UnitTypeEnum.BlueTransporterOnBase, UnitTypeEnum.RedTransporter, UnitTypeEnum.RedTransporterOnBase
                         Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                         Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(30, 24) / 200 * (script.FieldSideLength - 2)), 3)
                         Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(30, 24) / 8 * (script.FieldSideLength - 2)), 3)
@@ -130,9 +130,9 @@ Partial Public Class FormGame
     Private Sub PictureBoxField926_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField926.Paint
         If script.MiniUnitInfoOn Then
                 Select Case script.FieldState(30, 25)
-                    Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
-                        UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
-                        UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
+                    Case UnitTypeEnum.BlueAttacker, UnitTypeEnum.BlueDefender, UnitTypeEnum.BlueAttackerOnBase, UnitTypeEnum.BlueDefenderOnBase, _
+                        UnitTypeEnum.RedAttacker, UnitTypeEnum.RedDefender, UnitTypeEnum.RedAttackerOnBase, UnitTypeEnum.RedDefenderOnBase, _
+                        UnitTypeEnum.BlueTransporter, UnitTypeEnum.BlueTransporterOnBase, UnitTypeEnum.RedTransporter, UnitTypeEnum.RedTransporterOnBase
                         Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                         Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(30, 25) / 200 * (script.FieldSideLength - 2)), 3)
                         Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(30, 25) / 8 * (script.FieldSideLength - 2)), 3)
@@ -149,9 +149,9 @@ Partial Public Class FormGame
     Private Sub PictureBoxField927_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField927.Paint
         If script.MiniUnitInfoOn Then
                 Select Case script.FieldState(30, 26)
-                    Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
-                        UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
-                        UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
+                    Case UnitTypeEnum.BlueAttacker, UnitTypeEnum.BlueDefender, UnitTypeEnum.BlueAttackerOnBase, UnitTypeEnum.BlueDefenderOnBase, _
+                        UnitTypeEnum.RedAttacker, UnitTypeEnum.RedDefender, UnitTypeEnum.RedAttackerOnBase, UnitTypeEnum.RedDefenderOnBase, _
+                        UnitTypeEnum.BlueTransporter, UnitTypeEnum.BlueTransporterOnBase, UnitTypeEnum.RedTransporter, UnitTypeEnum.RedTransporterOnBase
                         Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                         Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(30, 26) / 200 * (script.FieldSideLength - 2)), 3)
                         Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(30, 26) / 8 * (script.FieldSideLength - 2)), 3)
@@ -168,9 +168,9 @@ Partial Public Class FormGame
     Private Sub PictureBoxField928_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField928.Paint
         If script.MiniUnitInfoOn Then
                 Select Case script.FieldState(30, 27)
-                    Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
-                        UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
-                        UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
+                    Case UnitTypeEnum.BlueAttacker, UnitTypeEnum.BlueDefender, UnitTypeEnum.BlueAttackerOnBase, UnitTypeEnum.BlueDefenderOnBase, _
+                        UnitTypeEnum.RedAttacker, UnitTypeEnum.RedDefender, UnitTypeEnum.RedAttackerOnBase, UnitTypeEnum.RedDefenderOnBase, _
+                        UnitTypeEnum.BlueTransporter, UnitTypeEnum.BlueTransporterOnBase, UnitTypeEnum.RedTransporter, UnitTypeEnum.RedTransporterOnBase
                         Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                         Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(30, 27) / 200 * (script.FieldSideLength - 2)), 3)
                         Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(30, 27) / 8 * (script.FieldSideLength - 2)), 3)
@@ -187,9 +187,9 @@ Partial Public Class FormGame
     Private Sub PictureBoxField929_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField929.Paint
         If script.MiniUnitInfoOn Then
                 Select Case script.FieldState(30, 28)
-                    Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
-                        UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
-                        UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
+                    Case UnitTypeEnum.BlueAttacker, UnitTypeEnum.BlueDefender, UnitTypeEnum.BlueAttackerOnBase, UnitTypeEnum.BlueDefenderOnBase, _
+                        UnitTypeEnum.RedAttacker, UnitTypeEnum.RedDefender, UnitTypeEnum.RedAttackerOnBase, UnitTypeEnum.RedDefenderOnBase, _
+                        UnitTypeEnum.BlueTransporter, UnitTypeEnum.BlueTransporterOnBase, UnitTypeEnum.RedTransporter, UnitTypeEnum.RedTransporterOnBase
                         Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                         Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(30, 28) / 200 * (script.FieldSideLength - 2)), 3)
                         Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(30, 28) / 8 * (script.FieldSideLength - 2)), 3)
@@ -206,9 +206,9 @@ Partial Public Class FormGame
     Private Sub PictureBoxField930_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField930.Paint
         If script.MiniUnitInfoOn Then
                 Select Case script.FieldState(30, 29)
-                    Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
-                        UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
-                        UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
+                    Case UnitTypeEnum.BlueAttacker, UnitTypeEnum.BlueDefender, UnitTypeEnum.BlueAttackerOnBase, UnitTypeEnum.BlueDefenderOnBase, _
+                        UnitTypeEnum.RedAttacker, UnitTypeEnum.RedDefender, UnitTypeEnum.RedAttackerOnBase, UnitTypeEnum.RedDefenderOnBase, _
+                        UnitTypeEnum.BlueTransporter, UnitTypeEnum.BlueTransporterOnBase, UnitTypeEnum.RedTransporter, UnitTypeEnum.RedTransporterOnBase
                         Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                         Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(30, 29) / 200 * (script.FieldSideLength - 2)), 3)
                         Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(30, 29) / 8 * (script.FieldSideLength - 2)), 3)
@@ -226,9 +226,9 @@ Partial Public Class FormGame
     Private Sub PictureBoxField931_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField931.Paint
         If script.MiniUnitInfoOn Then
                 Select Case script.FieldState(31, 0)
-                    Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
-                        UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
-                        UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
+                    Case UnitTypeEnum.BlueAttacker, UnitTypeEnum.BlueDefender, UnitTypeEnum.BlueAttackerOnBase, UnitTypeEnum.BlueDefenderOnBase, _
+                        UnitTypeEnum.RedAttacker, UnitTypeEnum.RedDefender, UnitTypeEnum.RedAttackerOnBase, UnitTypeEnum.RedDefenderOnBase, _
+                        UnitTypeEnum.BlueTransporter, UnitTypeEnum.BlueTransporterOnBase, UnitTypeEnum.RedTransporter, UnitTypeEnum.RedTransporterOnBase
                         Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                         Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(31, 0) / 200 * (script.FieldSideLength - 2)), 3)
                         Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(31, 0) / 8 * (script.FieldSideLength - 2)), 3)
@@ -245,9 +245,9 @@ Partial Public Class FormGame
     Private Sub PictureBoxField932_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField932.Paint
         If script.MiniUnitInfoOn Then
                 Select Case script.FieldState(31, 1)
-                    Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
-                        UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
-                        UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
+                    Case UnitTypeEnum.BlueAttacker, UnitTypeEnum.BlueDefender, UnitTypeEnum.BlueAttackerOnBase, UnitTypeEnum.BlueDefenderOnBase, _
+                        UnitTypeEnum.RedAttacker, UnitTypeEnum.RedDefender, UnitTypeEnum.RedAttackerOnBase, UnitTypeEnum.RedDefenderOnBase, _
+                        UnitTypeEnum.BlueTransporter, UnitTypeEnum.BlueTransporterOnBase, UnitTypeEnum.RedTransporter, UnitTypeEnum.RedTransporterOnBase
                         Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                         Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(31, 1) / 200 * (script.FieldSideLength - 2)), 3)
                         Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(31, 1) / 8 * (script.FieldSideLength - 2)), 3)
@@ -264,9 +264,9 @@ Partial Public Class FormGame
     Private Sub PictureBoxField933_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField933.Paint
         If script.MiniUnitInfoOn Then
                 Select Case script.FieldState(31, 2)
-                    Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
-                        UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
-                        UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
+                    Case UnitTypeEnum.BlueAttacker, UnitTypeEnum.BlueDefender, UnitTypeEnum.BlueAttackerOnBase, UnitTypeEnum.BlueDefenderOnBase, _
+                        UnitTypeEnum.RedAttacker, UnitTypeEnum.RedDefender, UnitTypeEnum.RedAttackerOnBase, UnitTypeEnum.RedDefenderOnBase, _
+                        UnitTypeEnum.BlueTransporter, UnitTypeEnum.BlueTransporterOnBase, UnitTypeEnum.RedTransporter, UnitTypeEnum.RedTransporterOnBase
                         Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                         Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(31, 2) / 200 * (script.FieldSideLength - 2)), 3)
                         Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(31, 2) / 8 * (script.FieldSideLength - 2)), 3)
@@ -283,9 +283,9 @@ Partial Public Class FormGame
     Private Sub PictureBoxField934_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField934.Paint
         If script.MiniUnitInfoOn Then
                 Select Case script.FieldState(31, 3)
-                    Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
-                        UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
-                        UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
+                    Case UnitTypeEnum.BlueAttacker, UnitTypeEnum.BlueDefender, UnitTypeEnum.BlueAttackerOnBase, UnitTypeEnum.BlueDefenderOnBase, _
+                        UnitTypeEnum.RedAttacker, UnitTypeEnum.RedDefender, UnitTypeEnum.RedAttackerOnBase, UnitTypeEnum.RedDefenderOnBase, _
+                        UnitTypeEnum.BlueTransporter, UnitTypeEnum.BlueTransporterOnBase, UnitTypeEnum.RedTransporter, UnitTypeEnum.RedTransporterOnBase
                         Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                         Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(31, 3) / 200 * (script.FieldSideLength - 2)), 3)
                         Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(31, 3) / 8 * (script.FieldSideLength - 2)), 3)
@@ -302,9 +302,9 @@ Partial Public Class FormGame
     Private Sub PictureBoxField935_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField935.Paint
         If script.MiniUnitInfoOn Then
                 Select Case script.FieldState(31, 4)
-                    Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
-                        UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
-                        UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
+                    Case UnitTypeEnum.BlueAttacker, UnitTypeEnum.BlueDefender, UnitTypeEnum.BlueAttackerOnBase, UnitTypeEnum.BlueDefenderOnBase, _
+                        UnitTypeEnum.RedAttacker, UnitTypeEnum.RedDefender, UnitTypeEnum.RedAttackerOnBase, UnitTypeEnum.RedDefenderOnBase, _
+                        UnitTypeEnum.BlueTransporter, UnitTypeEnum.BlueTransporterOnBase, UnitTypeEnum.RedTransporter, UnitTypeEnum.RedTransporterOnBase
                         Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                         Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(31, 4) / 200 * (script.FieldSideLength - 2)), 3)
                         Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(31, 4) / 8 * (script.FieldSideLength - 2)), 3)
@@ -321,9 +321,9 @@ Partial Public Class FormGame
     Private Sub PictureBoxField936_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField936.Paint
         If script.MiniUnitInfoOn Then
                 Select Case script.FieldState(31, 5)
-                    Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
-                        UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
-                        UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
+                    Case UnitTypeEnum.BlueAttacker, UnitTypeEnum.BlueDefender, UnitTypeEnum.BlueAttackerOnBase, UnitTypeEnum.BlueDefenderOnBase, _
+                        UnitTypeEnum.RedAttacker, UnitTypeEnum.RedDefender, UnitTypeEnum.RedAttackerOnBase, UnitTypeEnum.RedDefenderOnBase, _
+                        UnitTypeEnum.BlueTransporter, UnitTypeEnum.BlueTransporterOnBase, UnitTypeEnum.RedTransporter, UnitTypeEnum.RedTransporterOnBase
                         Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                         Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(31, 5) / 200 * (script.FieldSideLength - 2)), 3)
                         Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(31, 5) / 8 * (script.FieldSideLength - 2)), 3)
@@ -340,9 +340,9 @@ Partial Public Class FormGame
     Private Sub PictureBoxField937_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField937.Paint
         If script.MiniUnitInfoOn Then
                 Select Case script.FieldState(31, 6)
-                    Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
-                        UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
-                        UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
+                    Case UnitTypeEnum.BlueAttacker, UnitTypeEnum.BlueDefender, UnitTypeEnum.BlueAttackerOnBase, UnitTypeEnum.BlueDefenderOnBase, _
+                        UnitTypeEnum.RedAttacker, UnitTypeEnum.RedDefender, UnitTypeEnum.RedAttackerOnBase, UnitTypeEnum.RedDefenderOnBase, _
+                        UnitTypeEnum.BlueTransporter, UnitTypeEnum.BlueTransporterOnBase, UnitTypeEnum.RedTransporter, UnitTypeEnum.RedTransporterOnBase
                         Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                         Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(31, 6) / 200 * (script.FieldSideLength - 2)), 3)
                         Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(31, 6) / 8 * (script.FieldSideLength - 2)), 3)
@@ -359,9 +359,9 @@ Partial Public Class FormGame
     Private Sub PictureBoxField938_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField938.Paint
         If script.MiniUnitInfoOn Then
                 Select Case script.FieldState(31, 7)
-                    Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
-                        UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
-                        UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
+                    Case UnitTypeEnum.BlueAttacker, UnitTypeEnum.BlueDefender, UnitTypeEnum.BlueAttackerOnBase, UnitTypeEnum.BlueDefenderOnBase, _
+                        UnitTypeEnum.RedAttacker, UnitTypeEnum.RedDefender, UnitTypeEnum.RedAttackerOnBase, UnitTypeEnum.RedDefenderOnBase, _
+                        UnitTypeEnum.BlueTransporter, UnitTypeEnum.BlueTransporterOnBase, UnitTypeEnum.RedTransporter, UnitTypeEnum.RedTransporterOnBase
                         Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                         Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(31, 7) / 200 * (script.FieldSideLength - 2)), 3)
                         Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(31, 7) / 8 * (script.FieldSideLength - 2)), 3)
@@ -378,9 +378,9 @@ Partial Public Class FormGame
     Private Sub PictureBoxField939_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField939.Paint
         If script.MiniUnitInfoOn Then
                 Select Case script.FieldState(31, 8)
-                    Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
-                        UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
-                        UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
+                    Case UnitTypeEnum.BlueAttacker, UnitTypeEnum.BlueDefender, UnitTypeEnum.BlueAttackerOnBase, UnitTypeEnum.BlueDefenderOnBase, _
+                        UnitTypeEnum.RedAttacker, UnitTypeEnum.RedDefender, UnitTypeEnum.RedAttackerOnBase, UnitTypeEnum.RedDefenderOnBase, _
+                        UnitTypeEnum.BlueTransporter, UnitTypeEnum.BlueTransporterOnBase, UnitTypeEnum.RedTransporter, UnitTypeEnum.RedTransporterOnBase
                         Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                         Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(31, 8) / 200 * (script.FieldSideLength - 2)), 3)
                         Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(31, 8) / 8 * (script.FieldSideLength - 2)), 3)
@@ -397,9 +397,9 @@ Partial Public Class FormGame
     Private Sub PictureBoxField940_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField940.Paint
         If script.MiniUnitInfoOn Then
                 Select Case script.FieldState(31, 9)
-                    Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
-                        UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
-                        UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
+                    Case UnitTypeEnum.BlueAttacker, UnitTypeEnum.BlueDefender, UnitTypeEnum.BlueAttackerOnBase, UnitTypeEnum.BlueDefenderOnBase, _
+                        UnitTypeEnum.RedAttacker, UnitTypeEnum.RedDefender, UnitTypeEnum.RedAttackerOnBase, UnitTypeEnum.RedDefenderOnBase, _
+                        UnitTypeEnum.BlueTransporter, UnitTypeEnum.BlueTransporterOnBase, UnitTypeEnum.RedTransporter, UnitTypeEnum.RedTransporterOnBase
                         Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                         Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(31, 9) / 200 * (script.FieldSideLength - 2)), 3)
                         Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(31, 9) / 8 * (script.FieldSideLength - 2)), 3)
@@ -416,9 +416,9 @@ Partial Public Class FormGame
     Private Sub PictureBoxField941_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField941.Paint
         If script.MiniUnitInfoOn Then
                 Select Case script.FieldState(31, 10)
-                    Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
-                        UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
-                        UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
+                    Case UnitTypeEnum.BlueAttacker, UnitTypeEnum.BlueDefender, UnitTypeEnum.BlueAttackerOnBase, UnitTypeEnum.BlueDefenderOnBase, _
+                        UnitTypeEnum.RedAttacker, UnitTypeEnum.RedDefender, UnitTypeEnum.RedAttackerOnBase, UnitTypeEnum.RedDefenderOnBase, _
+                        UnitTypeEnum.BlueTransporter, UnitTypeEnum.BlueTransporterOnBase, UnitTypeEnum.RedTransporter, UnitTypeEnum.RedTransporterOnBase
                         Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                         Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(31, 10) / 200 * (script.FieldSideLength - 2)), 3)
                         Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(31, 10) / 8 * (script.FieldSideLength - 2)), 3)
@@ -435,9 +435,9 @@ Partial Public Class FormGame
     Private Sub PictureBoxField942_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField942.Paint
         If script.MiniUnitInfoOn Then
                 Select Case script.FieldState(31, 11)
-                    Case UnitTypeEnum.Lancer, UnitTypeEnum.Railgunner, UnitTypeEnum.DoubleTurret, UnitTypeEnum.MagnetLauncher, _
-                        UnitTypeEnum.Tank, UnitTypeEnum.ArmoredCar, UnitTypeEnum.Cannon, UnitTypeEnum.GatlingGun, _
-                        UnitTypeEnum.ArtilleryTower, UnitTypeEnum.LaserTower, UnitTypeEnum.SamTower, UnitTypeEnum.RailgunTower
+                    Case UnitTypeEnum.BlueAttacker, UnitTypeEnum.BlueDefender, UnitTypeEnum.BlueAttackerOnBase, UnitTypeEnum.BlueDefenderOnBase, _
+                        UnitTypeEnum.RedAttacker, UnitTypeEnum.RedDefender, UnitTypeEnum.RedAttackerOnBase, UnitTypeEnum.RedDefenderOnBase, _
+                        UnitTypeEnum.BlueTransporter, UnitTypeEnum.BlueTransporterOnBase, UnitTypeEnum.RedTransporter, UnitTypeEnum.RedTransporterOnBase
                         Dim MaxRectangle As New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                         Dim NowEnergyRectangle As New Rectangle(1, script.FieldSideLength - 8, CInt(script.Energy(31, 11) / 200 * (script.FieldSideLength - 2)), 3)
                         Dim NowAmmoRectangle As New Rectangle(1, script.FieldSideLength - 4, CInt(script.Ammo(31, 11) / 8 * (script.FieldSideLength - 2)), 3)

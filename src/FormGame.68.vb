@@ -19,20 +19,20 @@ Partial Public Class FormGame
             ' on to draw the bars, and only Case Else exits. A state added to eFightState gets no
             ' bars until it is listed here and in every other handler below.
             Select Case script.FieldState(31,12)
-                Case eFightState.Alive
-                Case eFightState.InDanger
-                Case eFightState.Move
-                Case eFightState.MoveInDanger
+                Case eFightState.BlueAttacker
+                Case eFightState.BlueDefender
+                Case eFightState.BlueAttackerOnBase
+                Case eFightState.BlueDefenderOnBase
 
-                Case eFightState.Attack
-                Case eFightState.AttackInDanger
-                Case eFightState.StealthMove
-                Case eFightState.StealthMoveInDanger
+                Case eFightState.RedAttacker
+                Case eFightState.RedDefender
+                Case eFightState.RedAttackerOnBase
+                Case eFightState.RedDefenderOnBase
 
-                Case eFightState.Blocked
-                Case eFightState.BlockedInDanger
-                Case eFightState.Acted
-                Case eFightState.ActedInDanger
+                Case eFightState.BlueTransporter
+                Case eFightState.BlueTransporterOnBase
+                Case eFightState.RedTransporter
+                Case eFightState.RedTransporterOnBase
                 ' Every unlisted state ends up here, and the cell keeps whatever the PictureBox
                 ' itself drew.
                 Case Else
@@ -70,20 +70,20 @@ Partial Public Class FormGame
     Private Sub PictureBoxField944_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField944.Paint
         If script.MiniUnitInfoOn = true Then
             Select Case script.FieldState(31,13)
-                Case eFightState.Alive
-                Case eFightState.InDanger
-                Case eFightState.Move
-                Case eFightState.MoveInDanger
+                Case eFightState.BlueAttacker
+                Case eFightState.BlueDefender
+                Case eFightState.BlueAttackerOnBase
+                Case eFightState.BlueDefenderOnBase
 
-                Case eFightState.Attack
-                Case eFightState.AttackInDanger
-                Case eFightState.StealthMove
-                Case eFightState.StealthMoveInDanger
+                Case eFightState.RedAttacker
+                Case eFightState.RedDefender
+                Case eFightState.RedAttackerOnBase
+                Case eFightState.RedDefenderOnBase
 
-                Case eFightState.Blocked
-                Case eFightState.BlockedInDanger
-                Case eFightState.Acted
-                Case eFightState.ActedInDanger
+                Case eFightState.BlueTransporter
+                Case eFightState.BlueTransporterOnBase
+                Case eFightState.RedTransporter
+                Case eFightState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -102,20 +102,20 @@ Partial Public Class FormGame
     Private Sub PictureBoxField945_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField945.Paint
         If script.MiniUnitInfoOn = true Then
             Select Case script.FieldState(31,14)
-                Case eFightState.Alive
-                Case eFightState.InDanger
-                Case eFightState.Move
-                Case eFightState.MoveInDanger
+                Case eFightState.BlueAttacker
+                Case eFightState.BlueDefender
+                Case eFightState.BlueAttackerOnBase
+                Case eFightState.BlueDefenderOnBase
 
-                Case eFightState.Attack
-                Case eFightState.AttackInDanger
-                Case eFightState.StealthMove
-                Case eFightState.StealthMoveInDanger
+                Case eFightState.RedAttacker
+                Case eFightState.RedDefender
+                Case eFightState.RedAttackerOnBase
+                Case eFightState.RedDefenderOnBase
 
-                Case eFightState.Blocked
-                Case eFightState.BlockedInDanger
-                Case eFightState.Acted
-                Case eFightState.ActedInDanger
+                Case eFightState.BlueTransporter
+                Case eFightState.BlueTransporterOnBase
+                Case eFightState.RedTransporter
+                Case eFightState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -134,20 +134,20 @@ Partial Public Class FormGame
     Private Sub PictureBoxField946_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField946.Paint
         If script.MiniUnitInfoOn = true Then
             Select Case script.FieldState(31,15)
-                Case eFightState.Alive
-                Case eFightState.InDanger
-                Case eFightState.Move
-                Case eFightState.MoveInDanger
+                Case eFightState.BlueAttacker
+                Case eFightState.BlueDefender
+                Case eFightState.BlueAttackerOnBase
+                Case eFightState.BlueDefenderOnBase
 
-                Case eFightState.Attack
-                Case eFightState.AttackInDanger
-                Case eFightState.StealthMove
-                Case eFightState.StealthMoveInDanger
+                Case eFightState.RedAttacker
+                Case eFightState.RedDefender
+                Case eFightState.RedAttackerOnBase
+                Case eFightState.RedDefenderOnBase
 
-                Case eFightState.Blocked
-                Case eFightState.BlockedInDanger
-                Case eFightState.Acted
-                Case eFightState.ActedInDanger
+                Case eFightState.BlueTransporter
+                Case eFightState.BlueTransporterOnBase
+                Case eFightState.RedTransporter
+                Case eFightState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -166,20 +166,20 @@ Partial Public Class FormGame
     Private Sub PictureBoxField947_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField947.Paint
         If script.MiniUnitInfoOn = true Then
             Select Case script.FieldState(31,16)
-                Case eFightState.Alive
-                Case eFightState.InDanger
-                Case eFightState.Move
-                Case eFightState.MoveInDanger
+                Case eFightState.BlueAttacker
+                Case eFightState.BlueDefender
+                Case eFightState.BlueAttackerOnBase
+                Case eFightState.BlueDefenderOnBase
 
-                Case eFightState.Attack
-                Case eFightState.AttackInDanger
-                Case eFightState.StealthMove
-                Case eFightState.StealthMoveInDanger
+                Case eFightState.RedAttacker
+                Case eFightState.RedDefender
+                Case eFightState.RedAttackerOnBase
+                Case eFightState.RedDefenderOnBase
 
-                Case eFightState.Blocked
-                Case eFightState.BlockedInDanger
-                Case eFightState.Acted
-                Case eFightState.ActedInDanger
+                Case eFightState.BlueTransporter
+                Case eFightState.BlueTransporterOnBase
+                Case eFightState.RedTransporter
+                Case eFightState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -198,20 +198,20 @@ Partial Public Class FormGame
     Private Sub PictureBoxField948_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField948.Paint
         If script.MiniUnitInfoOn = true Then
             Select Case script.FieldState(31,17)
-                Case eFightState.Alive
-                Case eFightState.InDanger
-                Case eFightState.Move
-                Case eFightState.MoveInDanger
+                Case eFightState.BlueAttacker
+                Case eFightState.BlueDefender
+                Case eFightState.BlueAttackerOnBase
+                Case eFightState.BlueDefenderOnBase
 
-                Case eFightState.Attack
-                Case eFightState.AttackInDanger
-                Case eFightState.StealthMove
-                Case eFightState.StealthMoveInDanger
+                Case eFightState.RedAttacker
+                Case eFightState.RedDefender
+                Case eFightState.RedAttackerOnBase
+                Case eFightState.RedDefenderOnBase
 
-                Case eFightState.Blocked
-                Case eFightState.BlockedInDanger
-                Case eFightState.Acted
-                Case eFightState.ActedInDanger
+                Case eFightState.BlueTransporter
+                Case eFightState.BlueTransporterOnBase
+                Case eFightState.RedTransporter
+                Case eFightState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -230,20 +230,20 @@ Partial Public Class FormGame
     Private Sub PictureBoxField949_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField949.Paint
         If script.MiniUnitInfoOn = true Then
             Select Case script.FieldState(31,18)
-                Case eFightState.Alive
-                Case eFightState.InDanger
-                Case eFightState.Move
-                Case eFightState.MoveInDanger
+                Case eFightState.BlueAttacker
+                Case eFightState.BlueDefender
+                Case eFightState.BlueAttackerOnBase
+                Case eFightState.BlueDefenderOnBase
 
-                Case eFightState.Attack
-                Case eFightState.AttackInDanger
-                Case eFightState.StealthMove
-                Case eFightState.StealthMoveInDanger
+                Case eFightState.RedAttacker
+                Case eFightState.RedDefender
+                Case eFightState.RedAttackerOnBase
+                Case eFightState.RedDefenderOnBase
 
-                Case eFightState.Blocked
-                Case eFightState.BlockedInDanger
-                Case eFightState.Acted
-                Case eFightState.ActedInDanger
+                Case eFightState.BlueTransporter
+                Case eFightState.BlueTransporterOnBase
+                Case eFightState.RedTransporter
+                Case eFightState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -262,20 +262,20 @@ Partial Public Class FormGame
     Private Sub PictureBoxField950_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField950.Paint
         If script.MiniUnitInfoOn = true Then
             Select Case script.FieldState(31,19)
-                Case eFightState.Alive
-                Case eFightState.InDanger
-                Case eFightState.Move
-                Case eFightState.MoveInDanger
+                Case eFightState.BlueAttacker
+                Case eFightState.BlueDefender
+                Case eFightState.BlueAttackerOnBase
+                Case eFightState.BlueDefenderOnBase
 
-                Case eFightState.Attack
-                Case eFightState.AttackInDanger
-                Case eFightState.StealthMove
-                Case eFightState.StealthMoveInDanger
+                Case eFightState.RedAttacker
+                Case eFightState.RedDefender
+                Case eFightState.RedAttackerOnBase
+                Case eFightState.RedDefenderOnBase
 
-                Case eFightState.Blocked
-                Case eFightState.BlockedInDanger
-                Case eFightState.Acted
-                Case eFightState.ActedInDanger
+                Case eFightState.BlueTransporter
+                Case eFightState.BlueTransporterOnBase
+                Case eFightState.RedTransporter
+                Case eFightState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -294,20 +294,20 @@ Partial Public Class FormGame
     Private Sub PictureBoxField951_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField951.Paint
         If script.MiniUnitInfoOn = true Then
             Select Case script.FieldState(31,20)
-                Case eFightState.Alive
-                Case eFightState.InDanger
-                Case eFightState.Move
-                Case eFightState.MoveInDanger
+                Case eFightState.BlueAttacker
+                Case eFightState.BlueDefender
+                Case eFightState.BlueAttackerOnBase
+                Case eFightState.BlueDefenderOnBase
 
-                Case eFightState.Attack
-                Case eFightState.AttackInDanger
-                Case eFightState.StealthMove
-                Case eFightState.StealthMoveInDanger
+                Case eFightState.RedAttacker
+                Case eFightState.RedDefender
+                Case eFightState.RedAttackerOnBase
+                Case eFightState.RedDefenderOnBase
 
-                Case eFightState.Blocked
-                Case eFightState.BlockedInDanger
-                Case eFightState.Acted
-                Case eFightState.ActedInDanger
+                Case eFightState.BlueTransporter
+                Case eFightState.BlueTransporterOnBase
+                Case eFightState.RedTransporter
+                Case eFightState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -326,20 +326,20 @@ Partial Public Class FormGame
     Private Sub PictureBoxField952_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField952.Paint
         If script.MiniUnitInfoOn = true Then
             Select Case script.FieldState(31,21)
-                Case eFightState.Alive
-                Case eFightState.InDanger
-                Case eFightState.Move
-                Case eFightState.MoveInDanger
+                Case eFightState.BlueAttacker
+                Case eFightState.BlueDefender
+                Case eFightState.BlueAttackerOnBase
+                Case eFightState.BlueDefenderOnBase
 
-                Case eFightState.Attack
-                Case eFightState.AttackInDanger
-                Case eFightState.StealthMove
-                Case eFightState.StealthMoveInDanger
+                Case eFightState.RedAttacker
+                Case eFightState.RedDefender
+                Case eFightState.RedAttackerOnBase
+                Case eFightState.RedDefenderOnBase
 
-                Case eFightState.Blocked
-                Case eFightState.BlockedInDanger
-                Case eFightState.Acted
-                Case eFightState.ActedInDanger
+                Case eFightState.BlueTransporter
+                Case eFightState.BlueTransporterOnBase
+                Case eFightState.RedTransporter
+                Case eFightState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -358,20 +358,20 @@ Partial Public Class FormGame
     Private Sub PictureBoxField953_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField953.Paint
         If script.MiniUnitInfoOn = true Then
             Select Case script.FieldState(31,22)
-                Case eFightState.Alive
-                Case eFightState.InDanger
-                Case eFightState.Move
-                Case eFightState.MoveInDanger
+                Case eFightState.BlueAttacker
+                Case eFightState.BlueDefender
+                Case eFightState.BlueAttackerOnBase
+                Case eFightState.BlueDefenderOnBase
 
-                Case eFightState.Attack
-                Case eFightState.AttackInDanger
-                Case eFightState.StealthMove
-                Case eFightState.StealthMoveInDanger
+                Case eFightState.RedAttacker
+                Case eFightState.RedDefender
+                Case eFightState.RedAttackerOnBase
+                Case eFightState.RedDefenderOnBase
 
-                Case eFightState.Blocked
-                Case eFightState.BlockedInDanger
-                Case eFightState.Acted
-                Case eFightState.ActedInDanger
+                Case eFightState.BlueTransporter
+                Case eFightState.BlueTransporterOnBase
+                Case eFightState.RedTransporter
+                Case eFightState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -390,20 +390,20 @@ Partial Public Class FormGame
     Private Sub PictureBoxField954_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField954.Paint
         If script.MiniUnitInfoOn = true Then
             Select Case script.FieldState(31,23)
-                Case eFightState.Alive
-                Case eFightState.InDanger
-                Case eFightState.Move
-                Case eFightState.MoveInDanger
+                Case eFightState.BlueAttacker
+                Case eFightState.BlueDefender
+                Case eFightState.BlueAttackerOnBase
+                Case eFightState.BlueDefenderOnBase
 
-                Case eFightState.Attack
-                Case eFightState.AttackInDanger
-                Case eFightState.StealthMove
-                Case eFightState.StealthMoveInDanger
+                Case eFightState.RedAttacker
+                Case eFightState.RedDefender
+                Case eFightState.RedAttackerOnBase
+                Case eFightState.RedDefenderOnBase
 
-                Case eFightState.Blocked
-                Case eFightState.BlockedInDanger
-                Case eFightState.Acted
-                Case eFightState.ActedInDanger
+                Case eFightState.BlueTransporter
+                Case eFightState.BlueTransporterOnBase
+                Case eFightState.RedTransporter
+                Case eFightState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -422,20 +422,20 @@ Partial Public Class FormGame
     Private Sub PictureBoxField955_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField955.Paint
         If script.MiniUnitInfoOn = true Then
             Select Case script.FieldState(31,24)
-                Case eFightState.Alive
-                Case eFightState.InDanger
-                Case eFightState.Move
-                Case eFightState.MoveInDanger
+                Case eFightState.BlueAttacker
+                Case eFightState.BlueDefender
+                Case eFightState.BlueAttackerOnBase
+                Case eFightState.BlueDefenderOnBase
 
-                Case eFightState.Attack
-                Case eFightState.AttackInDanger
-                Case eFightState.StealthMove
-                Case eFightState.StealthMoveInDanger
+                Case eFightState.RedAttacker
+                Case eFightState.RedDefender
+                Case eFightState.RedAttackerOnBase
+                Case eFightState.RedDefenderOnBase
 
-                Case eFightState.Blocked
-                Case eFightState.BlockedInDanger
-                Case eFightState.Acted
-                Case eFightState.ActedInDanger
+                Case eFightState.BlueTransporter
+                Case eFightState.BlueTransporterOnBase
+                Case eFightState.RedTransporter
+                Case eFightState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -454,20 +454,20 @@ Partial Public Class FormGame
     Private Sub PictureBoxField956_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField956.Paint
         If script.MiniUnitInfoOn = true Then
             Select Case script.FieldState(31,25)
-                Case eFightState.Alive
-                Case eFightState.InDanger
-                Case eFightState.Move
-                Case eFightState.MoveInDanger
+                Case eFightState.BlueAttacker
+                Case eFightState.BlueDefender
+                Case eFightState.BlueAttackerOnBase
+                Case eFightState.BlueDefenderOnBase
 
-                Case eFightState.Attack
-                Case eFightState.AttackInDanger
-                Case eFightState.StealthMove
-                Case eFightState.StealthMoveInDanger
+                Case eFightState.RedAttacker
+                Case eFightState.RedDefender
+                Case eFightState.RedAttackerOnBase
+                Case eFightState.RedDefenderOnBase
 
-                Case eFightState.Blocked
-                Case eFightState.BlockedInDanger
-                Case eFightState.Acted
-                Case eFightState.ActedInDanger
+                Case eFightState.BlueTransporter
+                Case eFightState.BlueTransporterOnBase
+                Case eFightState.RedTransporter
+                Case eFightState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -486,20 +486,20 @@ Partial Public Class FormGame
     Private Sub PictureBoxField957_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField957.Paint
         If script.MiniUnitInfoOn = true Then
             Select Case script.FieldState(31,26)
-                Case eFightState.Alive
-                Case eFightState.InDanger
-                Case eFightState.Move
-                Case eFightState.MoveInDanger
+                Case eFightState.BlueAttacker
+                Case eFightState.BlueDefender
+                Case eFightState.BlueAttackerOnBase
+                Case eFightState.BlueDefenderOnBase
 
-                Case eFightState.Attack
-                Case eFightState.AttackInDanger
-                Case eFightState.StealthMove
-                Case eFightState.StealthMoveInDanger
+                Case eFightState.RedAttacker
+                Case eFightState.RedDefender
+                Case eFightState.RedAttackerOnBase
+                Case eFightState.RedDefenderOnBase
 
-                Case eFightState.Blocked
-                Case eFightState.BlockedInDanger
-                Case eFightState.Acted
-                Case eFightState.ActedInDanger
+                Case eFightState.BlueTransporter
+                Case eFightState.BlueTransporterOnBase
+                Case eFightState.RedTransporter
+                Case eFightState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -518,20 +518,20 @@ Partial Public Class FormGame
     Private Sub PictureBoxField958_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField958.Paint
         If script.MiniUnitInfoOn = true Then
             Select Case script.FieldState(31,27)
-                Case eFightState.Alive
-                Case eFightState.InDanger
-                Case eFightState.Move
-                Case eFightState.MoveInDanger
+                Case eFightState.BlueAttacker
+                Case eFightState.BlueDefender
+                Case eFightState.BlueAttackerOnBase
+                Case eFightState.BlueDefenderOnBase
 
-                Case eFightState.Attack
-                Case eFightState.AttackInDanger
-                Case eFightState.StealthMove
-                Case eFightState.StealthMoveInDanger
+                Case eFightState.RedAttacker
+                Case eFightState.RedDefender
+                Case eFightState.RedAttackerOnBase
+                Case eFightState.RedDefenderOnBase
 
-                Case eFightState.Blocked
-                Case eFightState.BlockedInDanger
-                Case eFightState.Acted
-                Case eFightState.ActedInDanger
+                Case eFightState.BlueTransporter
+                Case eFightState.BlueTransporterOnBase
+                Case eFightState.RedTransporter
+                Case eFightState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -550,20 +550,20 @@ Partial Public Class FormGame
     Private Sub PictureBoxField959_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField959.Paint
         If script.MiniUnitInfoOn = true Then
             Select Case script.FieldState(31,28)
-                Case eFightState.Alive
-                Case eFightState.InDanger
-                Case eFightState.Move
-                Case eFightState.MoveInDanger
+                Case eFightState.BlueAttacker
+                Case eFightState.BlueDefender
+                Case eFightState.BlueAttackerOnBase
+                Case eFightState.BlueDefenderOnBase
 
-                Case eFightState.Attack
-                Case eFightState.AttackInDanger
-                Case eFightState.StealthMove
-                Case eFightState.StealthMoveInDanger
+                Case eFightState.RedAttacker
+                Case eFightState.RedDefender
+                Case eFightState.RedAttackerOnBase
+                Case eFightState.RedDefenderOnBase
 
-                Case eFightState.Blocked
-                Case eFightState.BlockedInDanger
-                Case eFightState.Acted
-                Case eFightState.ActedInDanger
+                Case eFightState.BlueTransporter
+                Case eFightState.BlueTransporterOnBase
+                Case eFightState.RedTransporter
+                Case eFightState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -583,20 +583,20 @@ Partial Public Class FormGame
     Private Sub PictureBoxField960_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField960.Paint
         If script.MiniUnitInfoOn = true Then
             Select Case script.FieldState(31,29)
-                Case eFightState.Alive
-                Case eFightState.InDanger
-                Case eFightState.Move
-                Case eFightState.MoveInDanger
+                Case eFightState.BlueAttacker
+                Case eFightState.BlueDefender
+                Case eFightState.BlueAttackerOnBase
+                Case eFightState.BlueDefenderOnBase
 
-                Case eFightState.Attack
-                Case eFightState.AttackInDanger
-                Case eFightState.StealthMove
-                Case eFightState.StealthMoveInDanger
+                Case eFightState.RedAttacker
+                Case eFightState.RedDefender
+                Case eFightState.RedAttackerOnBase
+                Case eFightState.RedDefenderOnBase
 
-                Case eFightState.Blocked
-                Case eFightState.BlockedInDanger
-                Case eFightState.Acted
-                Case eFightState.ActedInDanger
+                Case eFightState.BlueTransporter
+                Case eFightState.BlueTransporterOnBase
+                Case eFightState.RedTransporter
+                Case eFightState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -616,20 +616,20 @@ Partial Public Class FormGame
     Private Sub PictureBoxField961_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField961.Paint
         If script.MiniUnitInfoOn = true Then
             Select Case script.FieldState(32,0)
-                Case eFightState.Alive
-                Case eFightState.InDanger
-                Case eFightState.Move
-                Case eFightState.MoveInDanger
+                Case eFightState.BlueAttacker
+                Case eFightState.BlueDefender
+                Case eFightState.BlueAttackerOnBase
+                Case eFightState.BlueDefenderOnBase
 
-                Case eFightState.Attack
-                Case eFightState.AttackInDanger
-                Case eFightState.StealthMove
-                Case eFightState.StealthMoveInDanger
+                Case eFightState.RedAttacker
+                Case eFightState.RedDefender
+                Case eFightState.RedAttackerOnBase
+                Case eFightState.RedDefenderOnBase
 
-                Case eFightState.Blocked
-                Case eFightState.BlockedInDanger
-                Case eFightState.Acted
-                Case eFightState.ActedInDanger
+                Case eFightState.BlueTransporter
+                Case eFightState.BlueTransporterOnBase
+                Case eFightState.RedTransporter
+                Case eFightState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -648,20 +648,20 @@ Partial Public Class FormGame
     Private Sub PictureBoxField962_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField962.Paint
         If script.MiniUnitInfoOn = true Then
             Select Case script.FieldState(32,1)
-                Case eFightState.Alive
-                Case eFightState.InDanger
-                Case eFightState.Move
-                Case eFightState.MoveInDanger
+                Case eFightState.BlueAttacker
+                Case eFightState.BlueDefender
+                Case eFightState.BlueAttackerOnBase
+                Case eFightState.BlueDefenderOnBase
 
-                Case eFightState.Attack
-                Case eFightState.AttackInDanger
-                Case eFightState.StealthMove
-                Case eFightState.StealthMoveInDanger
+                Case eFightState.RedAttacker
+                Case eFightState.RedDefender
+                Case eFightState.RedAttackerOnBase
+                Case eFightState.RedDefenderOnBase
 
-                Case eFightState.Blocked
-                Case eFightState.BlockedInDanger
-                Case eFightState.Acted
-                Case eFightState.ActedInDanger
+                Case eFightState.BlueTransporter
+                Case eFightState.BlueTransporterOnBase
+                Case eFightState.RedTransporter
+                Case eFightState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -680,20 +680,20 @@ Partial Public Class FormGame
     Private Sub PictureBoxField963_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField963.Paint
         If script.MiniUnitInfoOn = true Then
             Select Case script.FieldState(32,2)
-                Case eFightState.Alive
-                Case eFightState.InDanger
-                Case eFightState.Move
-                Case eFightState.MoveInDanger
+                Case eFightState.BlueAttacker
+                Case eFightState.BlueDefender
+                Case eFightState.BlueAttackerOnBase
+                Case eFightState.BlueDefenderOnBase
 
-                Case eFightState.Attack
-                Case eFightState.AttackInDanger
-                Case eFightState.StealthMove
-                Case eFightState.StealthMoveInDanger
+                Case eFightState.RedAttacker
+                Case eFightState.RedDefender
+                Case eFightState.RedAttackerOnBase
+                Case eFightState.RedDefenderOnBase
 
-                Case eFightState.Blocked
-                Case eFightState.BlockedInDanger
-                Case eFightState.Acted
-                Case eFightState.ActedInDanger
+                Case eFightState.BlueTransporter
+                Case eFightState.BlueTransporterOnBase
+                Case eFightState.RedTransporter
+                Case eFightState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -712,20 +712,20 @@ Partial Public Class FormGame
     Private Sub PictureBoxField964_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField964.Paint
         If script.MiniUnitInfoOn = true Then
             Select Case script.FieldState(32,3)
-                Case eFightState.Alive
-                Case eFightState.InDanger
-                Case eFightState.Move
-                Case eFightState.MoveInDanger
+                Case eFightState.BlueAttacker
+                Case eFightState.BlueDefender
+                Case eFightState.BlueAttackerOnBase
+                Case eFightState.BlueDefenderOnBase
 
-                Case eFightState.Attack
-                Case eFightState.AttackInDanger
-                Case eFightState.StealthMove
-                Case eFightState.StealthMoveInDanger
+                Case eFightState.RedAttacker
+                Case eFightState.RedDefender
+                Case eFightState.RedAttackerOnBase
+                Case eFightState.RedDefenderOnBase
 
-                Case eFightState.Blocked
-                Case eFightState.BlockedInDanger
-                Case eFightState.Acted
-                Case eFightState.ActedInDanger
+                Case eFightState.BlueTransporter
+                Case eFightState.BlueTransporterOnBase
+                Case eFightState.RedTransporter
+                Case eFightState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select

@@ -16,18 +16,18 @@ Partial Public Class FormGame
             ' a membership test on the list. The first index is written as 32 + 1, and it must
             ' stay equal to the 33 used for Energy and Ammo below, or the bars would show another
             ' cell's values.
-            If FieldState(32 + 1, 18) = UnitType.WellCommander _
-               Or FieldState(32 + 1, 18) = UnitType.Reporter _
-               Or FieldState(32 + 1, 18) = UnitType.EarthStriker _
-               Or FieldState(32 + 1, 18) = UnitType.HeavyTank _
-               Or FieldState(32 + 1, 18) = UnitType.Ranger _
-               Or FieldState(32 + 1, 18) = UnitType.Battery _
-               Or FieldState(32 + 1, 18) = UnitType.AirStriker _
-               Or FieldState(32 + 1, 18) = UnitType.Bomber _
-               Or FieldState(32 + 1, 18) = UnitType.ClayMan _
-               Or FieldState(32 + 1, 18) = UnitType.EngineerMan _
-               Or FieldState(32 + 1, 18) = UnitType.Scout _
-               Or FieldState(32 + 1, 18) = UnitType.Bike Then
+            If FieldState(32 + 1, 18) = UnitType.BlueAttacker _
+               Or FieldState(32 + 1, 18) = UnitType.BlueDefender _
+               Or FieldState(32 + 1, 18) = UnitType.BlueAttackerOnBase _
+               Or FieldState(32 + 1, 18) = UnitType.BlueDefenderOnBase _
+               Or FieldState(32 + 1, 18) = UnitType.RedAttacker _
+               Or FieldState(32 + 1, 18) = UnitType.RedDefender _
+               Or FieldState(32 + 1, 18) = UnitType.RedAttackerOnBase _
+               Or FieldState(32 + 1, 18) = UnitType.RedDefenderOnBase _
+               Or FieldState(32 + 1, 18) = UnitType.BlueTransporter _
+               Or FieldState(32 + 1, 18) = UnitType.BlueTransporterOnBase _
+               Or FieldState(32 + 1, 18) = UnitType.RedTransporter _
+               Or FieldState(32 + 1, 18) = UnitType.RedTransporterOnBase Then
 
                 ' The background covers the full usable width, because x = 1 and width
                 ' FieldSideLength - 2 leave one pixel clear on each side. It fills rows
@@ -65,18 +65,18 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField1010_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField1010.Paint
         If MiniUnitInfoOn = True Then
-            If FieldState(32 + 1, 19) = UnitType.WellCommander _
-               Or FieldState(32 + 1, 19) = UnitType.Reporter _
-               Or FieldState(32 + 1, 19) = UnitType.EarthStriker _
-               Or FieldState(32 + 1, 19) = UnitType.HeavyTank _
-               Or FieldState(32 + 1, 19) = UnitType.Ranger _
-               Or FieldState(32 + 1, 19) = UnitType.Battery _
-               Or FieldState(32 + 1, 19) = UnitType.AirStriker _
-               Or FieldState(32 + 1, 19) = UnitType.Bomber _
-               Or FieldState(32 + 1, 19) = UnitType.ClayMan _
-               Or FieldState(32 + 1, 19) = UnitType.EngineerMan _
-               Or FieldState(32 + 1, 19) = UnitType.Scout _
-               Or FieldState(32 + 1, 19) = UnitType.Bike Then
+            If FieldState(32 + 1, 19) = UnitType.BlueAttacker _
+               Or FieldState(32 + 1, 19) = UnitType.BlueDefender _
+               Or FieldState(32 + 1, 19) = UnitType.BlueAttackerOnBase _
+               Or FieldState(32 + 1, 19) = UnitType.BlueDefenderOnBase _
+               Or FieldState(32 + 1, 19) = UnitType.RedAttacker _
+               Or FieldState(32 + 1, 19) = UnitType.RedDefender _
+               Or FieldState(32 + 1, 19) = UnitType.RedAttackerOnBase _
+               Or FieldState(32 + 1, 19) = UnitType.RedDefenderOnBase _
+               Or FieldState(32 + 1, 19) = UnitType.BlueTransporter _
+               Or FieldState(32 + 1, 19) = UnitType.BlueTransporterOnBase _
+               Or FieldState(32 + 1, 19) = UnitType.RedTransporter _
+               Or FieldState(32 + 1, 19) = UnitType.RedTransporterOnBase Then
 
                 Dim Bar1 As Rectangle = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
                 Dim Bar2 As Rectangle = New Rectangle(1, FieldSideLength - 8, (Energy(33, 19) / 200) * (FieldSideLength - 2), 3)
@@ -95,18 +95,18 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField1011_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField1011.Paint
         If MiniUnitInfoOn = True Then
-            If FieldState(32 + 1, 20) = UnitType.WellCommander _
-               Or FieldState(32 + 1, 20) = UnitType.Reporter _
-               Or FieldState(32 + 1, 20) = UnitType.EarthStriker _
-               Or FieldState(32 + 1, 20) = UnitType.HeavyTank _
-               Or FieldState(32 + 1, 20) = UnitType.Ranger _
-               Or FieldState(32 + 1, 20) = UnitType.Battery _
-               Or FieldState(32 + 1, 20) = UnitType.AirStriker _
-               Or FieldState(32 + 1, 20) = UnitType.Bomber _
-               Or FieldState(32 + 1, 20) = UnitType.ClayMan _
-               Or FieldState(32 + 1, 20) = UnitType.EngineerMan _
-               Or FieldState(32 + 1, 20) = UnitType.Scout _
-               Or FieldState(32 + 1, 20) = UnitType.Bike Then
+            If FieldState(32 + 1, 20) = UnitType.BlueAttacker _
+               Or FieldState(32 + 1, 20) = UnitType.BlueDefender _
+               Or FieldState(32 + 1, 20) = UnitType.BlueAttackerOnBase _
+               Or FieldState(32 + 1, 20) = UnitType.BlueDefenderOnBase _
+               Or FieldState(32 + 1, 20) = UnitType.RedAttacker _
+               Or FieldState(32 + 1, 20) = UnitType.RedDefender _
+               Or FieldState(32 + 1, 20) = UnitType.RedAttackerOnBase _
+               Or FieldState(32 + 1, 20) = UnitType.RedDefenderOnBase _
+               Or FieldState(32 + 1, 20) = UnitType.BlueTransporter _
+               Or FieldState(32 + 1, 20) = UnitType.BlueTransporterOnBase _
+               Or FieldState(32 + 1, 20) = UnitType.RedTransporter _
+               Or FieldState(32 + 1, 20) = UnitType.RedTransporterOnBase Then
 
                 Dim Bar1 As Rectangle = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
                 Dim Bar2 As Rectangle = New Rectangle(1, FieldSideLength - 8, (Energy(33, 20) / 200) * (FieldSideLength - 2), 3)
@@ -125,18 +125,18 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField1012_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField1012.Paint
         If MiniUnitInfoOn = True Then
-            If FieldState(32 + 1, 21) = UnitType.WellCommander _
-               Or FieldState(32 + 1, 21) = UnitType.Reporter _
-               Or FieldState(32 + 1, 21) = UnitType.EarthStriker _
-               Or FieldState(32 + 1, 21) = UnitType.HeavyTank _
-               Or FieldState(32 + 1, 21) = UnitType.Ranger _
-               Or FieldState(32 + 1, 21) = UnitType.Battery _
-               Or FieldState(32 + 1, 21) = UnitType.AirStriker _
-               Or FieldState(32 + 1, 21) = UnitType.Bomber _
-               Or FieldState(32 + 1, 21) = UnitType.ClayMan _
-               Or FieldState(32 + 1, 21) = UnitType.EngineerMan _
-               Or FieldState(32 + 1, 21) = UnitType.Scout _
-               Or FieldState(32 + 1, 21) = UnitType.Bike Then
+            If FieldState(32 + 1, 21) = UnitType.BlueAttacker _
+               Or FieldState(32 + 1, 21) = UnitType.BlueDefender _
+               Or FieldState(32 + 1, 21) = UnitType.BlueAttackerOnBase _
+               Or FieldState(32 + 1, 21) = UnitType.BlueDefenderOnBase _
+               Or FieldState(32 + 1, 21) = UnitType.RedAttacker _
+               Or FieldState(32 + 1, 21) = UnitType.RedDefender _
+               Or FieldState(32 + 1, 21) = UnitType.RedAttackerOnBase _
+               Or FieldState(32 + 1, 21) = UnitType.RedDefenderOnBase _
+               Or FieldState(32 + 1, 21) = UnitType.BlueTransporter _
+               Or FieldState(32 + 1, 21) = UnitType.BlueTransporterOnBase _
+               Or FieldState(32 + 1, 21) = UnitType.RedTransporter _
+               Or FieldState(32 + 1, 21) = UnitType.RedTransporterOnBase Then
 
                 Dim Bar1 As Rectangle = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
                 Dim Bar2 As Rectangle = New Rectangle(1, FieldSideLength - 8, (Energy(33, 21) / 200) * (FieldSideLength - 2), 3)
@@ -155,18 +155,18 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField1013_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField1013.Paint
         If MiniUnitInfoOn = True Then
-            If FieldState(32 + 1, 22) = UnitType.WellCommander _
-               Or FieldState(32 + 1, 22) = UnitType.Reporter _
-               Or FieldState(32 + 1, 22) = UnitType.EarthStriker _
-               Or FieldState(32 + 1, 22) = UnitType.HeavyTank _
-               Or FieldState(32 + 1, 22) = UnitType.Ranger _
-               Or FieldState(32 + 1, 22) = UnitType.Battery _
-               Or FieldState(32 + 1, 22) = UnitType.AirStriker _
-               Or FieldState(32 + 1, 22) = UnitType.Bomber _
-               Or FieldState(32 + 1, 22) = UnitType.ClayMan _
-               Or FieldState(32 + 1, 22) = UnitType.EngineerMan _
-               Or FieldState(32 + 1, 22) = UnitType.Scout _
-               Or FieldState(32 + 1, 22) = UnitType.Bike Then
+            If FieldState(32 + 1, 22) = UnitType.BlueAttacker _
+               Or FieldState(32 + 1, 22) = UnitType.BlueDefender _
+               Or FieldState(32 + 1, 22) = UnitType.BlueAttackerOnBase _
+               Or FieldState(32 + 1, 22) = UnitType.BlueDefenderOnBase _
+               Or FieldState(32 + 1, 22) = UnitType.RedAttacker _
+               Or FieldState(32 + 1, 22) = UnitType.RedDefender _
+               Or FieldState(32 + 1, 22) = UnitType.RedAttackerOnBase _
+               Or FieldState(32 + 1, 22) = UnitType.RedDefenderOnBase _
+               Or FieldState(32 + 1, 22) = UnitType.BlueTransporter _
+               Or FieldState(32 + 1, 22) = UnitType.BlueTransporterOnBase _
+               Or FieldState(32 + 1, 22) = UnitType.RedTransporter _
+               Or FieldState(32 + 1, 22) = UnitType.RedTransporterOnBase Then
 
                 Dim Bar1 As Rectangle = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
                 Dim Bar2 As Rectangle = New Rectangle(1, FieldSideLength - 8, (Energy(33, 22) / 200) * (FieldSideLength - 2), 3)
@@ -185,18 +185,18 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField1014_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField1014.Paint
         If MiniUnitInfoOn = True Then
-            If FieldState(32 + 1, 23) = UnitType.WellCommander _
-               Or FieldState(32 + 1, 23) = UnitType.Reporter _
-               Or FieldState(32 + 1, 23) = UnitType.EarthStriker _
-               Or FieldState(32 + 1, 23) = UnitType.HeavyTank _
-               Or FieldState(32 + 1, 23) = UnitType.Ranger _
-               Or FieldState(32 + 1, 23) = UnitType.Battery _
-               Or FieldState(32 + 1, 23) = UnitType.AirStriker _
-               Or FieldState(32 + 1, 23) = UnitType.Bomber _
-               Or FieldState(32 + 1, 23) = UnitType.ClayMan _
-               Or FieldState(32 + 1, 23) = UnitType.EngineerMan _
-               Or FieldState(32 + 1, 23) = UnitType.Scout _
-               Or FieldState(32 + 1, 23) = UnitType.Bike Then
+            If FieldState(32 + 1, 23) = UnitType.BlueAttacker _
+               Or FieldState(32 + 1, 23) = UnitType.BlueDefender _
+               Or FieldState(32 + 1, 23) = UnitType.BlueAttackerOnBase _
+               Or FieldState(32 + 1, 23) = UnitType.BlueDefenderOnBase _
+               Or FieldState(32 + 1, 23) = UnitType.RedAttacker _
+               Or FieldState(32 + 1, 23) = UnitType.RedDefender _
+               Or FieldState(32 + 1, 23) = UnitType.RedAttackerOnBase _
+               Or FieldState(32 + 1, 23) = UnitType.RedDefenderOnBase _
+               Or FieldState(32 + 1, 23) = UnitType.BlueTransporter _
+               Or FieldState(32 + 1, 23) = UnitType.BlueTransporterOnBase _
+               Or FieldState(32 + 1, 23) = UnitType.RedTransporter _
+               Or FieldState(32 + 1, 23) = UnitType.RedTransporterOnBase Then
 
                 Dim Bar1 As Rectangle = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
                 Dim Bar2 As Rectangle = New Rectangle(1, FieldSideLength - 8, (Energy(33, 23) / 200) * (FieldSideLength - 2), 3)
@@ -215,18 +215,18 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField1015_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField1015.Paint
         If MiniUnitInfoOn = True Then
-            If FieldState(32 + 1, 24) = UnitType.WellCommander _
-               Or FieldState(32 + 1, 24) = UnitType.Reporter _
-               Or FieldState(32 + 1, 24) = UnitType.EarthStriker _
-               Or FieldState(32 + 1, 24) = UnitType.HeavyTank _
-               Or FieldState(32 + 1, 24) = UnitType.Ranger _
-               Or FieldState(32 + 1, 24) = UnitType.Battery _
-               Or FieldState(32 + 1, 24) = UnitType.AirStriker _
-               Or FieldState(32 + 1, 24) = UnitType.Bomber _
-               Or FieldState(32 + 1, 24) = UnitType.ClayMan _
-               Or FieldState(32 + 1, 24) = UnitType.EngineerMan _
-               Or FieldState(32 + 1, 24) = UnitType.Scout _
-               Or FieldState(32 + 1, 24) = UnitType.Bike Then
+            If FieldState(32 + 1, 24) = UnitType.BlueAttacker _
+               Or FieldState(32 + 1, 24) = UnitType.BlueDefender _
+               Or FieldState(32 + 1, 24) = UnitType.BlueAttackerOnBase _
+               Or FieldState(32 + 1, 24) = UnitType.BlueDefenderOnBase _
+               Or FieldState(32 + 1, 24) = UnitType.RedAttacker _
+               Or FieldState(32 + 1, 24) = UnitType.RedDefender _
+               Or FieldState(32 + 1, 24) = UnitType.RedAttackerOnBase _
+               Or FieldState(32 + 1, 24) = UnitType.RedDefenderOnBase _
+               Or FieldState(32 + 1, 24) = UnitType.BlueTransporter _
+               Or FieldState(32 + 1, 24) = UnitType.BlueTransporterOnBase _
+               Or FieldState(32 + 1, 24) = UnitType.RedTransporter _
+               Or FieldState(32 + 1, 24) = UnitType.RedTransporterOnBase Then
 
                 Dim Bar1 As Rectangle = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
                 Dim Bar2 As Rectangle = New Rectangle(1, FieldSideLength - 8, (Energy(33, 24) / 200) * (FieldSideLength - 2), 3)
@@ -245,18 +245,18 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField1016_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField1016.Paint
         If MiniUnitInfoOn = True Then
-            If FieldState(32 + 1, 25) = UnitType.WellCommander _
-               Or FieldState(32 + 1, 25) = UnitType.Reporter _
-               Or FieldState(32 + 1, 25) = UnitType.EarthStriker _
-               Or FieldState(32 + 1, 25) = UnitType.HeavyTank _
-               Or FieldState(32 + 1, 25) = UnitType.Ranger _
-               Or FieldState(32 + 1, 25) = UnitType.Battery _
-               Or FieldState(32 + 1, 25) = UnitType.AirStriker _
-               Or FieldState(32 + 1, 25) = UnitType.Bomber _
-               Or FieldState(32 + 1, 25) = UnitType.ClayMan _
-               Or FieldState(32 + 1, 25) = UnitType.EngineerMan _
-               Or FieldState(32 + 1, 25) = UnitType.Scout _
-               Or FieldState(32 + 1, 25) = UnitType.Bike Then
+            If FieldState(32 + 1, 25) = UnitType.BlueAttacker _
+               Or FieldState(32 + 1, 25) = UnitType.BlueDefender _
+               Or FieldState(32 + 1, 25) = UnitType.BlueAttackerOnBase _
+               Or FieldState(32 + 1, 25) = UnitType.BlueDefenderOnBase _
+               Or FieldState(32 + 1, 25) = UnitType.RedAttacker _
+               Or FieldState(32 + 1, 25) = UnitType.RedDefender _
+               Or FieldState(32 + 1, 25) = UnitType.RedAttackerOnBase _
+               Or FieldState(32 + 1, 25) = UnitType.RedDefenderOnBase _
+               Or FieldState(32 + 1, 25) = UnitType.BlueTransporter _
+               Or FieldState(32 + 1, 25) = UnitType.BlueTransporterOnBase _
+               Or FieldState(32 + 1, 25) = UnitType.RedTransporter _
+               Or FieldState(32 + 1, 25) = UnitType.RedTransporterOnBase Then
 
                 Dim Bar1 As Rectangle = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
                 Dim Bar2 As Rectangle = New Rectangle(1, FieldSideLength - 8, (Energy(33, 25) / 200) * (FieldSideLength - 2), 3)
@@ -275,18 +275,18 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField1017_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField1017.Paint
         If MiniUnitInfoOn = True Then
-            If FieldState(32 + 1, 26) = UnitType.WellCommander _
-               Or FieldState(32 + 1, 26) = UnitType.Reporter _
-               Or FieldState(32 + 1, 26) = UnitType.EarthStriker _
-               Or FieldState(32 + 1, 26) = UnitType.HeavyTank _
-               Or FieldState(32 + 1, 26) = UnitType.Ranger _
-               Or FieldState(32 + 1, 26) = UnitType.Battery _
-               Or FieldState(32 + 1, 26) = UnitType.AirStriker _
-               Or FieldState(32 + 1, 26) = UnitType.Bomber _
-               Or FieldState(32 + 1, 26) = UnitType.ClayMan _
-               Or FieldState(32 + 1, 26) = UnitType.EngineerMan _
-               Or FieldState(32 + 1, 26) = UnitType.Scout _
-               Or FieldState(32 + 1, 26) = UnitType.Bike Then
+            If FieldState(32 + 1, 26) = UnitType.BlueAttacker _
+               Or FieldState(32 + 1, 26) = UnitType.BlueDefender _
+               Or FieldState(32 + 1, 26) = UnitType.BlueAttackerOnBase _
+               Or FieldState(32 + 1, 26) = UnitType.BlueDefenderOnBase _
+               Or FieldState(32 + 1, 26) = UnitType.RedAttacker _
+               Or FieldState(32 + 1, 26) = UnitType.RedDefender _
+               Or FieldState(32 + 1, 26) = UnitType.RedAttackerOnBase _
+               Or FieldState(32 + 1, 26) = UnitType.RedDefenderOnBase _
+               Or FieldState(32 + 1, 26) = UnitType.BlueTransporter _
+               Or FieldState(32 + 1, 26) = UnitType.BlueTransporterOnBase _
+               Or FieldState(32 + 1, 26) = UnitType.RedTransporter _
+               Or FieldState(32 + 1, 26) = UnitType.RedTransporterOnBase Then
 
                 Dim Bar1 As Rectangle = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
                 Dim Bar2 As Rectangle = New Rectangle(1, FieldSideLength - 8, (Energy(33, 26) / 200) * (FieldSideLength - 2), 3)
@@ -305,18 +305,18 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField1018_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField1018.Paint
         If MiniUnitInfoOn = True Then
-            If FieldState(32 + 1, 27) = UnitType.WellCommander _
-               Or FieldState(32 + 1, 27) = UnitType.Reporter _
-               Or FieldState(32 + 1, 27) = UnitType.EarthStriker _
-               Or FieldState(32 + 1, 27) = UnitType.HeavyTank _
-               Or FieldState(32 + 1, 27) = UnitType.Ranger _
-               Or FieldState(32 + 1, 27) = UnitType.Battery _
-               Or FieldState(32 + 1, 27) = UnitType.AirStriker _
-               Or FieldState(32 + 1, 27) = UnitType.Bomber _
-               Or FieldState(32 + 1, 27) = UnitType.ClayMan _
-               Or FieldState(32 + 1, 27) = UnitType.EngineerMan _
-               Or FieldState(32 + 1, 27) = UnitType.Scout _
-               Or FieldState(32 + 1, 27) = UnitType.Bike Then
+            If FieldState(32 + 1, 27) = UnitType.BlueAttacker _
+               Or FieldState(32 + 1, 27) = UnitType.BlueDefender _
+               Or FieldState(32 + 1, 27) = UnitType.BlueAttackerOnBase _
+               Or FieldState(32 + 1, 27) = UnitType.BlueDefenderOnBase _
+               Or FieldState(32 + 1, 27) = UnitType.RedAttacker _
+               Or FieldState(32 + 1, 27) = UnitType.RedDefender _
+               Or FieldState(32 + 1, 27) = UnitType.RedAttackerOnBase _
+               Or FieldState(32 + 1, 27) = UnitType.RedDefenderOnBase _
+               Or FieldState(32 + 1, 27) = UnitType.BlueTransporter _
+               Or FieldState(32 + 1, 27) = UnitType.BlueTransporterOnBase _
+               Or FieldState(32 + 1, 27) = UnitType.RedTransporter _
+               Or FieldState(32 + 1, 27) = UnitType.RedTransporterOnBase Then
 
                 Dim Bar1 As Rectangle = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
                 Dim Bar2 As Rectangle = New Rectangle(1, FieldSideLength - 8, (Energy(33, 27) / 200) * (FieldSideLength - 2), 3)
@@ -335,18 +335,18 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField1019_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField1019.Paint
         If MiniUnitInfoOn = True Then
-            If FieldState(32 + 1, 28) = UnitType.WellCommander _
-               Or FieldState(32 + 1, 28) = UnitType.Reporter _
-               Or FieldState(32 + 1, 28) = UnitType.EarthStriker _
-               Or FieldState(32 + 1, 28) = UnitType.HeavyTank _
-               Or FieldState(32 + 1, 28) = UnitType.Ranger _
-               Or FieldState(32 + 1, 28) = UnitType.Battery _
-               Or FieldState(32 + 1, 28) = UnitType.AirStriker _
-               Or FieldState(32 + 1, 28) = UnitType.Bomber _
-               Or FieldState(32 + 1, 28) = UnitType.ClayMan _
-               Or FieldState(32 + 1, 28) = UnitType.EngineerMan _
-               Or FieldState(32 + 1, 28) = UnitType.Scout _
-               Or FieldState(32 + 1, 28) = UnitType.Bike Then
+            If FieldState(32 + 1, 28) = UnitType.BlueAttacker _
+               Or FieldState(32 + 1, 28) = UnitType.BlueDefender _
+               Or FieldState(32 + 1, 28) = UnitType.BlueAttackerOnBase _
+               Or FieldState(32 + 1, 28) = UnitType.BlueDefenderOnBase _
+               Or FieldState(32 + 1, 28) = UnitType.RedAttacker _
+               Or FieldState(32 + 1, 28) = UnitType.RedDefender _
+               Or FieldState(32 + 1, 28) = UnitType.RedAttackerOnBase _
+               Or FieldState(32 + 1, 28) = UnitType.RedDefenderOnBase _
+               Or FieldState(32 + 1, 28) = UnitType.BlueTransporter _
+               Or FieldState(32 + 1, 28) = UnitType.BlueTransporterOnBase _
+               Or FieldState(32 + 1, 28) = UnitType.RedTransporter _
+               Or FieldState(32 + 1, 28) = UnitType.RedTransporterOnBase Then
 
                 Dim Bar1 As Rectangle = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
                 Dim Bar2 As Rectangle = New Rectangle(1, FieldSideLength - 8, (Energy(33, 28) / 200) * (FieldSideLength - 2), 3)
@@ -366,18 +366,18 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField1020_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField1020.Paint
         If MiniUnitInfoOn = True Then
-            If FieldState(32 + 1, 29) = UnitType.WellCommander _
-               Or FieldState(32 + 1, 29) = UnitType.Reporter _
-               Or FieldState(32 + 1, 29) = UnitType.EarthStriker _
-               Or FieldState(32 + 1, 29) = UnitType.HeavyTank _
-               Or FieldState(32 + 1, 29) = UnitType.Ranger _
-               Or FieldState(32 + 1, 29) = UnitType.Battery _
-               Or FieldState(32 + 1, 29) = UnitType.AirStriker _
-               Or FieldState(32 + 1, 29) = UnitType.Bomber _
-               Or FieldState(32 + 1, 29) = UnitType.ClayMan _
-               Or FieldState(32 + 1, 29) = UnitType.EngineerMan _
-               Or FieldState(32 + 1, 29) = UnitType.Scout _
-               Or FieldState(32 + 1, 29) = UnitType.Bike Then
+            If FieldState(32 + 1, 29) = UnitType.BlueAttacker _
+               Or FieldState(32 + 1, 29) = UnitType.BlueDefender _
+               Or FieldState(32 + 1, 29) = UnitType.BlueAttackerOnBase _
+               Or FieldState(32 + 1, 29) = UnitType.BlueDefenderOnBase _
+               Or FieldState(32 + 1, 29) = UnitType.RedAttacker _
+               Or FieldState(32 + 1, 29) = UnitType.RedDefender _
+               Or FieldState(32 + 1, 29) = UnitType.RedAttackerOnBase _
+               Or FieldState(32 + 1, 29) = UnitType.RedDefenderOnBase _
+               Or FieldState(32 + 1, 29) = UnitType.BlueTransporter _
+               Or FieldState(32 + 1, 29) = UnitType.BlueTransporterOnBase _
+               Or FieldState(32 + 1, 29) = UnitType.RedTransporter _
+               Or FieldState(32 + 1, 29) = UnitType.RedTransporterOnBase Then
 
                 Dim Bar1 As Rectangle = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
                 Dim Bar2 As Rectangle = New Rectangle(1, FieldSideLength - 8, (Energy(33, 29) / 200) * (FieldSideLength - 2), 3)
@@ -398,18 +398,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField1021_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField1021.Paint
         If MiniUnitInfoOn = True Then
             ' The 33 + 1 here must equal the 34 in Energy(34, 0) and Ammo(34, 0) below.
-            If FieldState(33 + 1, 0) = UnitType.WellCommander _
-               Or FieldState(33 + 1, 0) = UnitType.Reporter _
-               Or FieldState(33 + 1, 0) = UnitType.EarthStriker _
-               Or FieldState(33 + 1, 0) = UnitType.HeavyTank _
-               Or FieldState(33 + 1, 0) = UnitType.Ranger _
-               Or FieldState(33 + 1, 0) = UnitType.Battery _
-               Or FieldState(33 + 1, 0) = UnitType.AirStriker _
-               Or FieldState(33 + 1, 0) = UnitType.Bomber _
-               Or FieldState(33 + 1, 0) = UnitType.ClayMan _
-               Or FieldState(33 + 1, 0) = UnitType.EngineerMan _
-               Or FieldState(33 + 1, 0) = UnitType.Scout _
-               Or FieldState(33 + 1, 0) = UnitType.Bike Then
+            If FieldState(33 + 1, 0) = UnitType.BlueAttacker _
+               Or FieldState(33 + 1, 0) = UnitType.BlueDefender _
+               Or FieldState(33 + 1, 0) = UnitType.BlueAttackerOnBase _
+               Or FieldState(33 + 1, 0) = UnitType.BlueDefenderOnBase _
+               Or FieldState(33 + 1, 0) = UnitType.RedAttacker _
+               Or FieldState(33 + 1, 0) = UnitType.RedDefender _
+               Or FieldState(33 + 1, 0) = UnitType.RedAttackerOnBase _
+               Or FieldState(33 + 1, 0) = UnitType.RedDefenderOnBase _
+               Or FieldState(33 + 1, 0) = UnitType.BlueTransporter _
+               Or FieldState(33 + 1, 0) = UnitType.BlueTransporterOnBase _
+               Or FieldState(33 + 1, 0) = UnitType.RedTransporter _
+               Or FieldState(33 + 1, 0) = UnitType.RedTransporterOnBase Then
 
                 Dim Bar1 As Rectangle = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
                 ' The energy width follows the same scale as above. Energy 50 in a 40-pixel cell
@@ -431,18 +431,18 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField1022_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField1022.Paint
         If MiniUnitInfoOn = True Then
-            If FieldState(33 + 1, 1) = UnitType.WellCommander _
-               Or FieldState(33 + 1, 1) = UnitType.Reporter _
-               Or FieldState(33 + 1, 1) = UnitType.EarthStriker _
-               Or FieldState(33 + 1, 1) = UnitType.HeavyTank _
-               Or FieldState(33 + 1, 1) = UnitType.Ranger _
-               Or FieldState(33 + 1, 1) = UnitType.Battery _
-               Or FieldState(33 + 1, 1) = UnitType.AirStriker _
-               Or FieldState(33 + 1, 1) = UnitType.Bomber _
-               Or FieldState(33 + 1, 1) = UnitType.ClayMan _
-               Or FieldState(33 + 1, 1) = UnitType.EngineerMan _
-               Or FieldState(33 + 1, 1) = UnitType.Scout _
-               Or FieldState(33 + 1, 1) = UnitType.Bike Then
+            If FieldState(33 + 1, 1) = UnitType.BlueAttacker _
+               Or FieldState(33 + 1, 1) = UnitType.BlueDefender _
+               Or FieldState(33 + 1, 1) = UnitType.BlueAttackerOnBase _
+               Or FieldState(33 + 1, 1) = UnitType.BlueDefenderOnBase _
+               Or FieldState(33 + 1, 1) = UnitType.RedAttacker _
+               Or FieldState(33 + 1, 1) = UnitType.RedDefender _
+               Or FieldState(33 + 1, 1) = UnitType.RedAttackerOnBase _
+               Or FieldState(33 + 1, 1) = UnitType.RedDefenderOnBase _
+               Or FieldState(33 + 1, 1) = UnitType.BlueTransporter _
+               Or FieldState(33 + 1, 1) = UnitType.BlueTransporterOnBase _
+               Or FieldState(33 + 1, 1) = UnitType.RedTransporter _
+               Or FieldState(33 + 1, 1) = UnitType.RedTransporterOnBase Then
 
                 Dim Bar1 As Rectangle = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
                 Dim Bar2 As Rectangle = New Rectangle(1, FieldSideLength - 8, (Energy(34, 1) / 200) * (FieldSideLength - 2), 3)
@@ -461,18 +461,18 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField1023_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField1023.Paint
         If MiniUnitInfoOn = True Then
-            If FieldState(33 + 1, 2) = UnitType.WellCommander _
-               Or FieldState(33 + 1, 2) = UnitType.Reporter _
-               Or FieldState(33 + 1, 2) = UnitType.EarthStriker _
-               Or FieldState(33 + 1, 2) = UnitType.HeavyTank _
-               Or FieldState(33 + 1, 2) = UnitType.Ranger _
-               Or FieldState(33 + 1, 2) = UnitType.Battery _
-               Or FieldState(33 + 1, 2) = UnitType.AirStriker _
-               Or FieldState(33 + 1, 2) = UnitType.Bomber _
-               Or FieldState(33 + 1, 2) = UnitType.ClayMan _
-               Or FieldState(33 + 1, 2) = UnitType.EngineerMan _
-               Or FieldState(33 + 1, 2) = UnitType.Scout _
-               Or FieldState(33 + 1, 2) = UnitType.Bike Then
+            If FieldState(33 + 1, 2) = UnitType.BlueAttacker _
+               Or FieldState(33 + 1, 2) = UnitType.BlueDefender _
+               Or FieldState(33 + 1, 2) = UnitType.BlueAttackerOnBase _
+               Or FieldState(33 + 1, 2) = UnitType.BlueDefenderOnBase _
+               Or FieldState(33 + 1, 2) = UnitType.RedAttacker _
+               Or FieldState(33 + 1, 2) = UnitType.RedDefender _
+               Or FieldState(33 + 1, 2) = UnitType.RedAttackerOnBase _
+               Or FieldState(33 + 1, 2) = UnitType.RedDefenderOnBase _
+               Or FieldState(33 + 1, 2) = UnitType.BlueTransporter _
+               Or FieldState(33 + 1, 2) = UnitType.BlueTransporterOnBase _
+               Or FieldState(33 + 1, 2) = UnitType.RedTransporter _
+               Or FieldState(33 + 1, 2) = UnitType.RedTransporterOnBase Then
 
                 Dim Bar1 As Rectangle = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
                 Dim Bar2 As Rectangle = New Rectangle(1, FieldSideLength - 8, (Energy(34, 2) / 200) * (FieldSideLength - 2), 3)
@@ -491,18 +491,18 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField1024_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField1024.Paint
         If MiniUnitInfoOn = True Then
-            If FieldState(33 + 1, 3) = UnitType.WellCommander _
-               Or FieldState(33 + 1, 3) = UnitType.Reporter _
-               Or FieldState(33 + 1, 3) = UnitType.EarthStriker _
-               Or FieldState(33 + 1, 3) = UnitType.HeavyTank _
-               Or FieldState(33 + 1, 3) = UnitType.Ranger _
-               Or FieldState(33 + 1, 3) = UnitType.Battery _
-               Or FieldState(33 + 1, 3) = UnitType.AirStriker _
-               Or FieldState(33 + 1, 3) = UnitType.Bomber _
-               Or FieldState(33 + 1, 3) = UnitType.ClayMan _
-               Or FieldState(33 + 1, 3) = UnitType.EngineerMan _
-               Or FieldState(33 + 1, 3) = UnitType.Scout _
-               Or FieldState(33 + 1, 3) = UnitType.Bike Then
+            If FieldState(33 + 1, 3) = UnitType.BlueAttacker _
+               Or FieldState(33 + 1, 3) = UnitType.BlueDefender _
+               Or FieldState(33 + 1, 3) = UnitType.BlueAttackerOnBase _
+               Or FieldState(33 + 1, 3) = UnitType.BlueDefenderOnBase _
+               Or FieldState(33 + 1, 3) = UnitType.RedAttacker _
+               Or FieldState(33 + 1, 3) = UnitType.RedDefender _
+               Or FieldState(33 + 1, 3) = UnitType.RedAttackerOnBase _
+               Or FieldState(33 + 1, 3) = UnitType.RedDefenderOnBase _
+               Or FieldState(33 + 1, 3) = UnitType.BlueTransporter _
+               Or FieldState(33 + 1, 3) = UnitType.BlueTransporterOnBase _
+               Or FieldState(33 + 1, 3) = UnitType.RedTransporter _
+               Or FieldState(33 + 1, 3) = UnitType.RedTransporterOnBase Then
 
                 Dim Bar1 As Rectangle = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
                 Dim Bar2 As Rectangle = New Rectangle(1, FieldSideLength - 8, (Energy(34, 3) / 200) * (FieldSideLength - 2), 3)
@@ -521,18 +521,18 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField1025_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField1025.Paint
         If MiniUnitInfoOn = True Then
-            If FieldState(33 + 1, 4) = UnitType.WellCommander _
-               Or FieldState(33 + 1, 4) = UnitType.Reporter _
-               Or FieldState(33 + 1, 4) = UnitType.EarthStriker _
-               Or FieldState(33 + 1, 4) = UnitType.HeavyTank _
-               Or FieldState(33 + 1, 4) = UnitType.Ranger _
-               Or FieldState(33 + 1, 4) = UnitType.Battery _
-               Or FieldState(33 + 1, 4) = UnitType.AirStriker _
-               Or FieldState(33 + 1, 4) = UnitType.Bomber _
-               Or FieldState(33 + 1, 4) = UnitType.ClayMan _
-               Or FieldState(33 + 1, 4) = UnitType.EngineerMan _
-               Or FieldState(33 + 1, 4) = UnitType.Scout _
-               Or FieldState(33 + 1, 4) = UnitType.Bike Then
+            If FieldState(33 + 1, 4) = UnitType.BlueAttacker _
+               Or FieldState(33 + 1, 4) = UnitType.BlueDefender _
+               Or FieldState(33 + 1, 4) = UnitType.BlueAttackerOnBase _
+               Or FieldState(33 + 1, 4) = UnitType.BlueDefenderOnBase _
+               Or FieldState(33 + 1, 4) = UnitType.RedAttacker _
+               Or FieldState(33 + 1, 4) = UnitType.RedDefender _
+               Or FieldState(33 + 1, 4) = UnitType.RedAttackerOnBase _
+               Or FieldState(33 + 1, 4) = UnitType.RedDefenderOnBase _
+               Or FieldState(33 + 1, 4) = UnitType.BlueTransporter _
+               Or FieldState(33 + 1, 4) = UnitType.BlueTransporterOnBase _
+               Or FieldState(33 + 1, 4) = UnitType.RedTransporter _
+               Or FieldState(33 + 1, 4) = UnitType.RedTransporterOnBase Then
 
                 Dim Bar1 As Rectangle = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
                 Dim Bar2 As Rectangle = New Rectangle(1, FieldSideLength - 8, (Energy(34, 4) / 200) * (FieldSideLength - 2), 3)
@@ -551,18 +551,18 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField1026_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField1026.Paint
         If MiniUnitInfoOn = True Then
-            If FieldState(33 + 1, 5) = UnitType.WellCommander _
-               Or FieldState(33 + 1, 5) = UnitType.Reporter _
-               Or FieldState(33 + 1, 5) = UnitType.EarthStriker _
-               Or FieldState(33 + 1, 5) = UnitType.HeavyTank _
-               Or FieldState(33 + 1, 5) = UnitType.Ranger _
-               Or FieldState(33 + 1, 5) = UnitType.Battery _
-               Or FieldState(33 + 1, 5) = UnitType.AirStriker _
-               Or FieldState(33 + 1, 5) = UnitType.Bomber _
-               Or FieldState(33 + 1, 5) = UnitType.ClayMan _
-               Or FieldState(33 + 1, 5) = UnitType.EngineerMan _
-               Or FieldState(33 + 1, 5) = UnitType.Scout _
-               Or FieldState(33 + 1, 5) = UnitType.Bike Then
+            If FieldState(33 + 1, 5) = UnitType.BlueAttacker _
+               Or FieldState(33 + 1, 5) = UnitType.BlueDefender _
+               Or FieldState(33 + 1, 5) = UnitType.BlueAttackerOnBase _
+               Or FieldState(33 + 1, 5) = UnitType.BlueDefenderOnBase _
+               Or FieldState(33 + 1, 5) = UnitType.RedAttacker _
+               Or FieldState(33 + 1, 5) = UnitType.RedDefender _
+               Or FieldState(33 + 1, 5) = UnitType.RedAttackerOnBase _
+               Or FieldState(33 + 1, 5) = UnitType.RedDefenderOnBase _
+               Or FieldState(33 + 1, 5) = UnitType.BlueTransporter _
+               Or FieldState(33 + 1, 5) = UnitType.BlueTransporterOnBase _
+               Or FieldState(33 + 1, 5) = UnitType.RedTransporter _
+               Or FieldState(33 + 1, 5) = UnitType.RedTransporterOnBase Then
 
                 Dim Bar1 As Rectangle = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
                 Dim Bar2 As Rectangle = New Rectangle(1, FieldSideLength - 8, (Energy(34, 5) / 200) * (FieldSideLength - 2), 3)
@@ -581,18 +581,18 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField1027_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField1027.Paint
         If MiniUnitInfoOn = True Then
-            If FieldState(33 + 1, 6) = UnitType.WellCommander _
-               Or FieldState(33 + 1, 6) = UnitType.Reporter _
-               Or FieldState(33 + 1, 6) = UnitType.EarthStriker _
-               Or FieldState(33 + 1, 6) = UnitType.HeavyTank _
-               Or FieldState(33 + 1, 6) = UnitType.Ranger _
-               Or FieldState(33 + 1, 6) = UnitType.Battery _
-               Or FieldState(33 + 1, 6) = UnitType.AirStriker _
-               Or FieldState(33 + 1, 6) = UnitType.Bomber _
-               Or FieldState(33 + 1, 6) = UnitType.ClayMan _
-               Or FieldState(33 + 1, 6) = UnitType.EngineerMan _
-               Or FieldState(33 + 1, 6) = UnitType.Scout _
-               Or FieldState(33 + 1, 6) = UnitType.Bike Then
+            If FieldState(33 + 1, 6) = UnitType.BlueAttacker _
+               Or FieldState(33 + 1, 6) = UnitType.BlueDefender _
+               Or FieldState(33 + 1, 6) = UnitType.BlueAttackerOnBase _
+               Or FieldState(33 + 1, 6) = UnitType.BlueDefenderOnBase _
+               Or FieldState(33 + 1, 6) = UnitType.RedAttacker _
+               Or FieldState(33 + 1, 6) = UnitType.RedDefender _
+               Or FieldState(33 + 1, 6) = UnitType.RedAttackerOnBase _
+               Or FieldState(33 + 1, 6) = UnitType.RedDefenderOnBase _
+               Or FieldState(33 + 1, 6) = UnitType.BlueTransporter _
+               Or FieldState(33 + 1, 6) = UnitType.BlueTransporterOnBase _
+               Or FieldState(33 + 1, 6) = UnitType.RedTransporter _
+               Or FieldState(33 + 1, 6) = UnitType.RedTransporterOnBase Then
 
                 Dim Bar1 As Rectangle = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
                 Dim Bar2 As Rectangle = New Rectangle(1, FieldSideLength - 8, (Energy(34, 6) / 200) * (FieldSideLength - 2), 3)
@@ -611,18 +611,18 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField1028_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField1028.Paint
         If MiniUnitInfoOn = True Then
-            If FieldState(33 + 1, 7) = UnitType.WellCommander _
-               Or FieldState(33 + 1, 7) = UnitType.Reporter _
-               Or FieldState(33 + 1, 7) = UnitType.EarthStriker _
-               Or FieldState(33 + 1, 7) = UnitType.HeavyTank _
-               Or FieldState(33 + 1, 7) = UnitType.Ranger _
-               Or FieldState(33 + 1, 7) = UnitType.Battery _
-               Or FieldState(33 + 1, 7) = UnitType.AirStriker _
-               Or FieldState(33 + 1, 7) = UnitType.Bomber _
-               Or FieldState(33 + 1, 7) = UnitType.ClayMan _
-               Or FieldState(33 + 1, 7) = UnitType.EngineerMan _
-               Or FieldState(33 + 1, 7) = UnitType.Scout _
-               Or FieldState(33 + 1, 7) = UnitType.Bike Then
+            If FieldState(33 + 1, 7) = UnitType.BlueAttacker _
+               Or FieldState(33 + 1, 7) = UnitType.BlueDefender _
+               Or FieldState(33 + 1, 7) = UnitType.BlueAttackerOnBase _
+               Or FieldState(33 + 1, 7) = UnitType.BlueDefenderOnBase _
+               Or FieldState(33 + 1, 7) = UnitType.RedAttacker _
+               Or FieldState(33 + 1, 7) = UnitType.RedDefender _
+               Or FieldState(33 + 1, 7) = UnitType.RedAttackerOnBase _
+               Or FieldState(33 + 1, 7) = UnitType.RedDefenderOnBase _
+               Or FieldState(33 + 1, 7) = UnitType.BlueTransporter _
+               Or FieldState(33 + 1, 7) = UnitType.BlueTransporterOnBase _
+               Or FieldState(33 + 1, 7) = UnitType.RedTransporter _
+               Or FieldState(33 + 1, 7) = UnitType.RedTransporterOnBase Then
 
                 Dim Bar1 As Rectangle = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
                 Dim Bar2 As Rectangle = New Rectangle(1, FieldSideLength - 8, (Energy(34, 7) / 200) * (FieldSideLength - 2), 3)
@@ -641,18 +641,18 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField1029_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField1029.Paint
         If MiniUnitInfoOn = True Then
-            If FieldState(33 + 1, 8) = UnitType.WellCommander _
-               Or FieldState(33 + 1, 8) = UnitType.Reporter _
-               Or FieldState(33 + 1, 8) = UnitType.EarthStriker _
-               Or FieldState(33 + 1, 8) = UnitType.HeavyTank _
-               Or FieldState(33 + 1, 8) = UnitType.Ranger _
-               Or FieldState(33 + 1, 8) = UnitType.Battery _
-               Or FieldState(33 + 1, 8) = UnitType.AirStriker _
-               Or FieldState(33 + 1, 8) = UnitType.Bomber _
-               Or FieldState(33 + 1, 8) = UnitType.ClayMan _
-               Or FieldState(33 + 1, 8) = UnitType.EngineerMan _
-               Or FieldState(33 + 1, 8) = UnitType.Scout _
-               Or FieldState(33 + 1, 8) = UnitType.Bike Then
+            If FieldState(33 + 1, 8) = UnitType.BlueAttacker _
+               Or FieldState(33 + 1, 8) = UnitType.BlueDefender _
+               Or FieldState(33 + 1, 8) = UnitType.BlueAttackerOnBase _
+               Or FieldState(33 + 1, 8) = UnitType.BlueDefenderOnBase _
+               Or FieldState(33 + 1, 8) = UnitType.RedAttacker _
+               Or FieldState(33 + 1, 8) = UnitType.RedDefender _
+               Or FieldState(33 + 1, 8) = UnitType.RedAttackerOnBase _
+               Or FieldState(33 + 1, 8) = UnitType.RedDefenderOnBase _
+               Or FieldState(33 + 1, 8) = UnitType.BlueTransporter _
+               Or FieldState(33 + 1, 8) = UnitType.BlueTransporterOnBase _
+               Or FieldState(33 + 1, 8) = UnitType.RedTransporter _
+               Or FieldState(33 + 1, 8) = UnitType.RedTransporterOnBase Then
 
                 Dim Bar1 As Rectangle = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
                 Dim Bar2 As Rectangle = New Rectangle(1, FieldSideLength - 8, (Energy(34, 8) / 200) * (FieldSideLength - 2), 3)
@@ -671,18 +671,18 @@ Partial Public Class FormGame
     ''' </summary>
     Private Sub PictureBoxField1030_Paint(sender As Object, e As PaintEventArgs) Handles PictureBoxField1030.Paint
         If MiniUnitInfoOn = True Then
-            If FieldState(33 + 1, 9) = UnitType.WellCommander _
-               Or FieldState(33 + 1, 9) = UnitType.Reporter _
-               Or FieldState(33 + 1, 9) = UnitType.EarthStriker _
-               Or FieldState(33 + 1, 9) = UnitType.HeavyTank _
-               Or FieldState(33 + 1, 9) = UnitType.Ranger _
-               Or FieldState(33 + 1, 9) = UnitType.Battery _
-               Or FieldState(33 + 1, 9) = UnitType.AirStriker _
-               Or FieldState(33 + 1, 9) = UnitType.Bomber _
-               Or FieldState(33 + 1, 9) = UnitType.ClayMan _
-               Or FieldState(33 + 1, 9) = UnitType.EngineerMan _
-               Or FieldState(33 + 1, 9) = UnitType.Scout _
-               Or FieldState(33 + 1, 9) = UnitType.Bike Then
+            If FieldState(33 + 1, 9) = UnitType.BlueAttacker _
+               Or FieldState(33 + 1, 9) = UnitType.BlueDefender _
+               Or FieldState(33 + 1, 9) = UnitType.BlueAttackerOnBase _
+               Or FieldState(33 + 1, 9) = UnitType.BlueDefenderOnBase _
+               Or FieldState(33 + 1, 9) = UnitType.RedAttacker _
+               Or FieldState(33 + 1, 9) = UnitType.RedDefender _
+               Or FieldState(33 + 1, 9) = UnitType.RedAttackerOnBase _
+               Or FieldState(33 + 1, 9) = UnitType.RedDefenderOnBase _
+               Or FieldState(33 + 1, 9) = UnitType.BlueTransporter _
+               Or FieldState(33 + 1, 9) = UnitType.BlueTransporterOnBase _
+               Or FieldState(33 + 1, 9) = UnitType.RedTransporter _
+               Or FieldState(33 + 1, 9) = UnitType.RedTransporterOnBase Then
 
                 Dim Bar1 As Rectangle = New Rectangle(1, FieldSideLength - 8, FieldSideLength - 2, 3)
                 Dim Bar2 As Rectangle = New Rectangle(1, FieldSideLength - 8, (Energy(34, 9) / 200) * (FieldSideLength - 2), 3)

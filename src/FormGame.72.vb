@@ -27,18 +27,18 @@ Partial Public Class FormGame
 				' The empty case bodies mean a match simply ends the Select, and execution goes on
 				' to the drawing code. VB cases never fall through, so each creature type needs
 				' its own line, and a type left out here gets no bars.
-				Case Is = EnumSpiritTypes.Owl
-				Case Is = EnumSpiritTypes.Rabbit
-				Case Is = EnumSpiritTypes.Squirrel
-				Case Is = EnumSpiritTypes.Skunk
-				Case Is = EnumSpiritTypes.PigeonLight
-				Case Is = EnumSpiritTypes.SnakeBlue
-				Case Is = EnumSpiritTypes.PanteraPink
-				Case Is = EnumSpiritTypes.HorseGreen
-				Case Is = EnumSpiritTypes.Deer
-				Case Is = EnumSpiritTypes.Unicorn
-				Case Is = EnumSpiritTypes.Pegasus
-				Case Is = EnumSpiritTypes.Tengu
+				Case Is = EnumSpiritTypes.BlueAttacker
+				Case Is = EnumSpiritTypes.BlueDefender
+				Case Is = EnumSpiritTypes.BlueAttackerOnBase
+				Case Is = EnumSpiritTypes.BlueDefenderOnBase
+				Case Is = EnumSpiritTypes.RedAttacker
+				Case Is = EnumSpiritTypes.RedDefender
+				Case Is = EnumSpiritTypes.RedAttackerOnBase
+				Case Is = EnumSpiritTypes.RedDefenderOnBase
+				Case Is = EnumSpiritTypes.BlueTransporter
+				Case Is = EnumSpiritTypes.BlueTransporterOnBase
+				Case Is = EnumSpiritTypes.RedTransporter
+				Case Is = EnumSpiritTypes.RedTransporterOnBase
 				' Case Else catches every value not named above, including an empty cell and any
 				' other member of EnumSpiritTypes. Such a cell leaves before any rectangle is
 				' built. A type that should show bars needs a Case line in each of these handlers.
@@ -85,18 +85,18 @@ Partial Public Class FormGame
 			
 			Select Case script.FieldState(34, 11)
 				
-				Case Is = EnumSpiritTypes.Owl
-				Case Is = EnumSpiritTypes.Rabbit
-				Case Is = EnumSpiritTypes.Squirrel
-				Case Is = EnumSpiritTypes.Skunk
-				Case Is = EnumSpiritTypes.PigeonLight
-				Case Is = EnumSpiritTypes.SnakeBlue
-				Case Is = EnumSpiritTypes.PanteraPink
-				Case Is = EnumSpiritTypes.HorseGreen
-				Case Is = EnumSpiritTypes.Deer
-				Case Is = EnumSpiritTypes.Unicorn
-				Case Is = EnumSpiritTypes.Pegasus
-				Case Is = EnumSpiritTypes.Tengu
+				Case Is = EnumSpiritTypes.BlueAttacker
+				Case Is = EnumSpiritTypes.BlueDefender
+				Case Is = EnumSpiritTypes.BlueAttackerOnBase
+				Case Is = EnumSpiritTypes.BlueDefenderOnBase
+				Case Is = EnumSpiritTypes.RedAttacker
+				Case Is = EnumSpiritTypes.RedDefender
+				Case Is = EnumSpiritTypes.RedAttackerOnBase
+				Case Is = EnumSpiritTypes.RedDefenderOnBase
+				Case Is = EnumSpiritTypes.BlueTransporter
+				Case Is = EnumSpiritTypes.BlueTransporterOnBase
+				Case Is = EnumSpiritTypes.RedTransporter
+				Case Is = EnumSpiritTypes.RedTransporterOnBase
 				Case Else
 					Exit Sub
 					
@@ -127,18 +127,18 @@ Partial Public Class FormGame
 			
 			Select Case script.FieldState(34, 12)
 				
-				Case Is = EnumSpiritTypes.Owl
-				Case Is = EnumSpiritTypes.Rabbit
-				Case Is = EnumSpiritTypes.Squirrel
-				Case Is = EnumSpiritTypes.Skunk
-				Case Is = EnumSpiritTypes.PigeonLight
-				Case Is = EnumSpiritTypes.SnakeBlue
-				Case Is = EnumSpiritTypes.PanteraPink
-				Case Is = EnumSpiritTypes.HorseGreen
-				Case Is = EnumSpiritTypes.Deer
-				Case Is = EnumSpiritTypes.Unicorn
-				Case Is = EnumSpiritTypes.Pegasus
-				Case Is = EnumSpiritTypes.Tengu
+				Case Is = EnumSpiritTypes.BlueAttacker
+				Case Is = EnumSpiritTypes.BlueDefender
+				Case Is = EnumSpiritTypes.BlueAttackerOnBase
+				Case Is = EnumSpiritTypes.BlueDefenderOnBase
+				Case Is = EnumSpiritTypes.RedAttacker
+				Case Is = EnumSpiritTypes.RedDefender
+				Case Is = EnumSpiritTypes.RedAttackerOnBase
+				Case Is = EnumSpiritTypes.RedDefenderOnBase
+				Case Is = EnumSpiritTypes.BlueTransporter
+				Case Is = EnumSpiritTypes.BlueTransporterOnBase
+				Case Is = EnumSpiritTypes.RedTransporter
+				Case Is = EnumSpiritTypes.RedTransporterOnBase
 				Case Else
 					Exit Sub
 					
@@ -169,18 +169,18 @@ Partial Public Class FormGame
 			
 			Select Case script.FieldState(34, 13)
 				
-				Case Is = EnumSpiritTypes.Owl
-				Case Is = EnumSpiritTypes.Rabbit
-				Case Is = EnumSpiritTypes.Squirrel
-				Case Is = EnumSpiritTypes.Skunk
-				Case Is = EnumSpiritTypes.PigeonLight
-				Case Is = EnumSpiritTypes.SnakeBlue
-				Case Is = EnumSpiritTypes.PanteraPink
-				Case Is = EnumSpiritTypes.HorseGreen
-				Case Is = EnumSpiritTypes.Deer
-				Case Is = EnumSpiritTypes.Unicorn
-				Case Is = EnumSpiritTypes.Pegasus
-				Case Is = EnumSpiritTypes.Tengu
+				Case Is = EnumSpiritTypes.BlueAttacker
+				Case Is = EnumSpiritTypes.BlueDefender
+				Case Is = EnumSpiritTypes.BlueAttackerOnBase
+				Case Is = EnumSpiritTypes.BlueDefenderOnBase
+				Case Is = EnumSpiritTypes.RedAttacker
+				Case Is = EnumSpiritTypes.RedDefender
+				Case Is = EnumSpiritTypes.RedAttackerOnBase
+				Case Is = EnumSpiritTypes.RedDefenderOnBase
+				Case Is = EnumSpiritTypes.BlueTransporter
+				Case Is = EnumSpiritTypes.BlueTransporterOnBase
+				Case Is = EnumSpiritTypes.RedTransporter
+				Case Is = EnumSpiritTypes.RedTransporterOnBase
 				Case Else
 					Exit Sub
 					
@@ -211,18 +211,18 @@ Partial Public Class FormGame
 			
 			Select Case script.FieldState(34, 14)
 				
-				Case Is = EnumSpiritTypes.Owl
-				Case Is = EnumSpiritTypes.Rabbit
-				Case Is = EnumSpiritTypes.Squirrel
-				Case Is = EnumSpiritTypes.Skunk
-				Case Is = EnumSpiritTypes.PigeonLight
-				Case Is = EnumSpiritTypes.SnakeBlue
-				Case Is = EnumSpiritTypes.PanteraPink
-				Case Is = EnumSpiritTypes.HorseGreen
-				Case Is = EnumSpiritTypes.Deer
-				Case Is = EnumSpiritTypes.Unicorn
-				Case Is = EnumSpiritTypes.Pegasus
-				Case Is = EnumSpiritTypes.Tengu
+				Case Is = EnumSpiritTypes.BlueAttacker
+				Case Is = EnumSpiritTypes.BlueDefender
+				Case Is = EnumSpiritTypes.BlueAttackerOnBase
+				Case Is = EnumSpiritTypes.BlueDefenderOnBase
+				Case Is = EnumSpiritTypes.RedAttacker
+				Case Is = EnumSpiritTypes.RedDefender
+				Case Is = EnumSpiritTypes.RedAttackerOnBase
+				Case Is = EnumSpiritTypes.RedDefenderOnBase
+				Case Is = EnumSpiritTypes.BlueTransporter
+				Case Is = EnumSpiritTypes.BlueTransporterOnBase
+				Case Is = EnumSpiritTypes.RedTransporter
+				Case Is = EnumSpiritTypes.RedTransporterOnBase
 				Case Else
 					Exit Sub
 					
@@ -253,18 +253,18 @@ Partial Public Class FormGame
 			
 			Select Case script.FieldState(34, 15)
 				
-				Case Is = EnumSpiritTypes.Owl
-				Case Is = EnumSpiritTypes.Rabbit
-				Case Is = EnumSpiritTypes.Squirrel
-				Case Is = EnumSpiritTypes.Skunk
-				Case Is = EnumSpiritTypes.PigeonLight
-				Case Is = EnumSpiritTypes.SnakeBlue
-				Case Is = EnumSpiritTypes.PanteraPink
-				Case Is = EnumSpiritTypes.HorseGreen
-				Case Is = EnumSpiritTypes.Deer
-				Case Is = EnumSpiritTypes.Unicorn
-				Case Is = EnumSpiritTypes.Pegasus
-				Case Is = EnumSpiritTypes.Tengu
+				Case Is = EnumSpiritTypes.BlueAttacker
+				Case Is = EnumSpiritTypes.BlueDefender
+				Case Is = EnumSpiritTypes.BlueAttackerOnBase
+				Case Is = EnumSpiritTypes.BlueDefenderOnBase
+				Case Is = EnumSpiritTypes.RedAttacker
+				Case Is = EnumSpiritTypes.RedDefender
+				Case Is = EnumSpiritTypes.RedAttackerOnBase
+				Case Is = EnumSpiritTypes.RedDefenderOnBase
+				Case Is = EnumSpiritTypes.BlueTransporter
+				Case Is = EnumSpiritTypes.BlueTransporterOnBase
+				Case Is = EnumSpiritTypes.RedTransporter
+				Case Is = EnumSpiritTypes.RedTransporterOnBase
 				Case Else
 					Exit Sub
 					
@@ -295,18 +295,18 @@ Partial Public Class FormGame
 			
 			Select Case script.FieldState(34, 16)
 				
-				Case Is = EnumSpiritTypes.Owl
-				Case Is = EnumSpiritTypes.Rabbit
-				Case Is = EnumSpiritTypes.Squirrel
-				Case Is = EnumSpiritTypes.Skunk
-				Case Is = EnumSpiritTypes.PigeonLight
-				Case Is = EnumSpiritTypes.SnakeBlue
-				Case Is = EnumSpiritTypes.PanteraPink
-				Case Is = EnumSpiritTypes.HorseGreen
-				Case Is = EnumSpiritTypes.Deer
-				Case Is = EnumSpiritTypes.Unicorn
-				Case Is = EnumSpiritTypes.Pegasus
-				Case Is = EnumSpiritTypes.Tengu
+				Case Is = EnumSpiritTypes.BlueAttacker
+				Case Is = EnumSpiritTypes.BlueDefender
+				Case Is = EnumSpiritTypes.BlueAttackerOnBase
+				Case Is = EnumSpiritTypes.BlueDefenderOnBase
+				Case Is = EnumSpiritTypes.RedAttacker
+				Case Is = EnumSpiritTypes.RedDefender
+				Case Is = EnumSpiritTypes.RedAttackerOnBase
+				Case Is = EnumSpiritTypes.RedDefenderOnBase
+				Case Is = EnumSpiritTypes.BlueTransporter
+				Case Is = EnumSpiritTypes.BlueTransporterOnBase
+				Case Is = EnumSpiritTypes.RedTransporter
+				Case Is = EnumSpiritTypes.RedTransporterOnBase
 				Case Else
 					Exit Sub
 					
@@ -337,18 +337,18 @@ Partial Public Class FormGame
 			
 			Select Case script.FieldState(34, 17)
 				
-				Case Is = EnumSpiritTypes.Owl
-				Case Is = EnumSpiritTypes.Rabbit
-				Case Is = EnumSpiritTypes.Squirrel
-				Case Is = EnumSpiritTypes.Skunk
-				Case Is = EnumSpiritTypes.PigeonLight
-				Case Is = EnumSpiritTypes.SnakeBlue
-				Case Is = EnumSpiritTypes.PanteraPink
-				Case Is = EnumSpiritTypes.HorseGreen
-				Case Is = EnumSpiritTypes.Deer
-				Case Is = EnumSpiritTypes.Unicorn
-				Case Is = EnumSpiritTypes.Pegasus
-				Case Is = EnumSpiritTypes.Tengu
+				Case Is = EnumSpiritTypes.BlueAttacker
+				Case Is = EnumSpiritTypes.BlueDefender
+				Case Is = EnumSpiritTypes.BlueAttackerOnBase
+				Case Is = EnumSpiritTypes.BlueDefenderOnBase
+				Case Is = EnumSpiritTypes.RedAttacker
+				Case Is = EnumSpiritTypes.RedDefender
+				Case Is = EnumSpiritTypes.RedAttackerOnBase
+				Case Is = EnumSpiritTypes.RedDefenderOnBase
+				Case Is = EnumSpiritTypes.BlueTransporter
+				Case Is = EnumSpiritTypes.BlueTransporterOnBase
+				Case Is = EnumSpiritTypes.RedTransporter
+				Case Is = EnumSpiritTypes.RedTransporterOnBase
 				Case Else
 					Exit Sub
 					
@@ -379,18 +379,18 @@ Partial Public Class FormGame
 			
 			Select Case script.FieldState(34, 18)
 				
-				Case Is = EnumSpiritTypes.Owl
-				Case Is = EnumSpiritTypes.Rabbit
-				Case Is = EnumSpiritTypes.Squirrel
-				Case Is = EnumSpiritTypes.Skunk
-				Case Is = EnumSpiritTypes.PigeonLight
-				Case Is = EnumSpiritTypes.SnakeBlue
-				Case Is = EnumSpiritTypes.PanteraPink
-				Case Is = EnumSpiritTypes.HorseGreen
-				Case Is = EnumSpiritTypes.Deer
-				Case Is = EnumSpiritTypes.Unicorn
-				Case Is = EnumSpiritTypes.Pegasus
-				Case Is = EnumSpiritTypes.Tengu
+				Case Is = EnumSpiritTypes.BlueAttacker
+				Case Is = EnumSpiritTypes.BlueDefender
+				Case Is = EnumSpiritTypes.BlueAttackerOnBase
+				Case Is = EnumSpiritTypes.BlueDefenderOnBase
+				Case Is = EnumSpiritTypes.RedAttacker
+				Case Is = EnumSpiritTypes.RedDefender
+				Case Is = EnumSpiritTypes.RedAttackerOnBase
+				Case Is = EnumSpiritTypes.RedDefenderOnBase
+				Case Is = EnumSpiritTypes.BlueTransporter
+				Case Is = EnumSpiritTypes.BlueTransporterOnBase
+				Case Is = EnumSpiritTypes.RedTransporter
+				Case Is = EnumSpiritTypes.RedTransporterOnBase
 				Case Else
 					Exit Sub
 					
@@ -421,18 +421,18 @@ Partial Public Class FormGame
 			
 			Select Case script.FieldState(34, 19)
 				
-				Case Is = EnumSpiritTypes.Owl
-				Case Is = EnumSpiritTypes.Rabbit
-				Case Is = EnumSpiritTypes.Squirrel
-				Case Is = EnumSpiritTypes.Skunk
-				Case Is = EnumSpiritTypes.PigeonLight
-				Case Is = EnumSpiritTypes.SnakeBlue
-				Case Is = EnumSpiritTypes.PanteraPink
-				Case Is = EnumSpiritTypes.HorseGreen
-				Case Is = EnumSpiritTypes.Deer
-				Case Is = EnumSpiritTypes.Unicorn
-				Case Is = EnumSpiritTypes.Pegasus
-				Case Is = EnumSpiritTypes.Tengu
+				Case Is = EnumSpiritTypes.BlueAttacker
+				Case Is = EnumSpiritTypes.BlueDefender
+				Case Is = EnumSpiritTypes.BlueAttackerOnBase
+				Case Is = EnumSpiritTypes.BlueDefenderOnBase
+				Case Is = EnumSpiritTypes.RedAttacker
+				Case Is = EnumSpiritTypes.RedDefender
+				Case Is = EnumSpiritTypes.RedAttackerOnBase
+				Case Is = EnumSpiritTypes.RedDefenderOnBase
+				Case Is = EnumSpiritTypes.BlueTransporter
+				Case Is = EnumSpiritTypes.BlueTransporterOnBase
+				Case Is = EnumSpiritTypes.RedTransporter
+				Case Is = EnumSpiritTypes.RedTransporterOnBase
 				Case Else
 					Exit Sub
 					
@@ -463,18 +463,18 @@ Partial Public Class FormGame
 			
 			Select Case script.FieldState(34, 20)
 				
-				Case Is = EnumSpiritTypes.Owl
-				Case Is = EnumSpiritTypes.Rabbit
-				Case Is = EnumSpiritTypes.Squirrel
-				Case Is = EnumSpiritTypes.Skunk
-				Case Is = EnumSpiritTypes.PigeonLight
-				Case Is = EnumSpiritTypes.SnakeBlue
-				Case Is = EnumSpiritTypes.PanteraPink
-				Case Is = EnumSpiritTypes.HorseGreen
-				Case Is = EnumSpiritTypes.Deer
-				Case Is = EnumSpiritTypes.Unicorn
-				Case Is = EnumSpiritTypes.Pegasus
-				Case Is = EnumSpiritTypes.Tengu
+				Case Is = EnumSpiritTypes.BlueAttacker
+				Case Is = EnumSpiritTypes.BlueDefender
+				Case Is = EnumSpiritTypes.BlueAttackerOnBase
+				Case Is = EnumSpiritTypes.BlueDefenderOnBase
+				Case Is = EnumSpiritTypes.RedAttacker
+				Case Is = EnumSpiritTypes.RedDefender
+				Case Is = EnumSpiritTypes.RedAttackerOnBase
+				Case Is = EnumSpiritTypes.RedDefenderOnBase
+				Case Is = EnumSpiritTypes.BlueTransporter
+				Case Is = EnumSpiritTypes.BlueTransporterOnBase
+				Case Is = EnumSpiritTypes.RedTransporter
+				Case Is = EnumSpiritTypes.RedTransporterOnBase
 				Case Else
 					Exit Sub
 					
@@ -505,18 +505,18 @@ Partial Public Class FormGame
 			
 			Select Case script.FieldState(34, 21)
 				
-				Case Is = EnumSpiritTypes.Owl
-				Case Is = EnumSpiritTypes.Rabbit
-				Case Is = EnumSpiritTypes.Squirrel
-				Case Is = EnumSpiritTypes.Skunk
-				Case Is = EnumSpiritTypes.PigeonLight
-				Case Is = EnumSpiritTypes.SnakeBlue
-				Case Is = EnumSpiritTypes.PanteraPink
-				Case Is = EnumSpiritTypes.HorseGreen
-				Case Is = EnumSpiritTypes.Deer
-				Case Is = EnumSpiritTypes.Unicorn
-				Case Is = EnumSpiritTypes.Pegasus
-				Case Is = EnumSpiritTypes.Tengu
+				Case Is = EnumSpiritTypes.BlueAttacker
+				Case Is = EnumSpiritTypes.BlueDefender
+				Case Is = EnumSpiritTypes.BlueAttackerOnBase
+				Case Is = EnumSpiritTypes.BlueDefenderOnBase
+				Case Is = EnumSpiritTypes.RedAttacker
+				Case Is = EnumSpiritTypes.RedDefender
+				Case Is = EnumSpiritTypes.RedAttackerOnBase
+				Case Is = EnumSpiritTypes.RedDefenderOnBase
+				Case Is = EnumSpiritTypes.BlueTransporter
+				Case Is = EnumSpiritTypes.BlueTransporterOnBase
+				Case Is = EnumSpiritTypes.RedTransporter
+				Case Is = EnumSpiritTypes.RedTransporterOnBase
 				Case Else
 					Exit Sub
 					
@@ -547,18 +547,18 @@ Partial Public Class FormGame
 			
 			Select Case script.FieldState(34, 22)
 				
-				Case Is = EnumSpiritTypes.Owl
-				Case Is = EnumSpiritTypes.Rabbit
-				Case Is = EnumSpiritTypes.Squirrel
-				Case Is = EnumSpiritTypes.Skunk
-				Case Is = EnumSpiritTypes.PigeonLight
-				Case Is = EnumSpiritTypes.SnakeBlue
-				Case Is = EnumSpiritTypes.PanteraPink
-				Case Is = EnumSpiritTypes.HorseGreen
-				Case Is = EnumSpiritTypes.Deer
-				Case Is = EnumSpiritTypes.Unicorn
-				Case Is = EnumSpiritTypes.Pegasus
-				Case Is = EnumSpiritTypes.Tengu
+				Case Is = EnumSpiritTypes.BlueAttacker
+				Case Is = EnumSpiritTypes.BlueDefender
+				Case Is = EnumSpiritTypes.BlueAttackerOnBase
+				Case Is = EnumSpiritTypes.BlueDefenderOnBase
+				Case Is = EnumSpiritTypes.RedAttacker
+				Case Is = EnumSpiritTypes.RedDefender
+				Case Is = EnumSpiritTypes.RedAttackerOnBase
+				Case Is = EnumSpiritTypes.RedDefenderOnBase
+				Case Is = EnumSpiritTypes.BlueTransporter
+				Case Is = EnumSpiritTypes.BlueTransporterOnBase
+				Case Is = EnumSpiritTypes.RedTransporter
+				Case Is = EnumSpiritTypes.RedTransporterOnBase
 				Case Else
 					Exit Sub
 					
@@ -589,18 +589,18 @@ Partial Public Class FormGame
 			
 			Select Case script.FieldState(34, 23)
 				
-				Case Is = EnumSpiritTypes.Owl
-				Case Is = EnumSpiritTypes.Rabbit
-				Case Is = EnumSpiritTypes.Squirrel
-				Case Is = EnumSpiritTypes.Skunk
-				Case Is = EnumSpiritTypes.PigeonLight
-				Case Is = EnumSpiritTypes.SnakeBlue
-				Case Is = EnumSpiritTypes.PanteraPink
-				Case Is = EnumSpiritTypes.HorseGreen
-				Case Is = EnumSpiritTypes.Deer
-				Case Is = EnumSpiritTypes.Unicorn
-				Case Is = EnumSpiritTypes.Pegasus
-				Case Is = EnumSpiritTypes.Tengu
+				Case Is = EnumSpiritTypes.BlueAttacker
+				Case Is = EnumSpiritTypes.BlueDefender
+				Case Is = EnumSpiritTypes.BlueAttackerOnBase
+				Case Is = EnumSpiritTypes.BlueDefenderOnBase
+				Case Is = EnumSpiritTypes.RedAttacker
+				Case Is = EnumSpiritTypes.RedDefender
+				Case Is = EnumSpiritTypes.RedAttackerOnBase
+				Case Is = EnumSpiritTypes.RedDefenderOnBase
+				Case Is = EnumSpiritTypes.BlueTransporter
+				Case Is = EnumSpiritTypes.BlueTransporterOnBase
+				Case Is = EnumSpiritTypes.RedTransporter
+				Case Is = EnumSpiritTypes.RedTransporterOnBase
 				Case Else
 					Exit Sub
 					
@@ -631,18 +631,18 @@ Partial Public Class FormGame
 			
 			Select Case script.FieldState(34, 24)
 				
-				Case Is = EnumSpiritTypes.Owl
-				Case Is = EnumSpiritTypes.Rabbit
-				Case Is = EnumSpiritTypes.Squirrel
-				Case Is = EnumSpiritTypes.Skunk
-				Case Is = EnumSpiritTypes.PigeonLight
-				Case Is = EnumSpiritTypes.SnakeBlue
-				Case Is = EnumSpiritTypes.PanteraPink
-				Case Is = EnumSpiritTypes.HorseGreen
-				Case Is = EnumSpiritTypes.Deer
-				Case Is = EnumSpiritTypes.Unicorn
-				Case Is = EnumSpiritTypes.Pegasus
-				Case Is = EnumSpiritTypes.Tengu
+				Case Is = EnumSpiritTypes.BlueAttacker
+				Case Is = EnumSpiritTypes.BlueDefender
+				Case Is = EnumSpiritTypes.BlueAttackerOnBase
+				Case Is = EnumSpiritTypes.BlueDefenderOnBase
+				Case Is = EnumSpiritTypes.RedAttacker
+				Case Is = EnumSpiritTypes.RedDefender
+				Case Is = EnumSpiritTypes.RedAttackerOnBase
+				Case Is = EnumSpiritTypes.RedDefenderOnBase
+				Case Is = EnumSpiritTypes.BlueTransporter
+				Case Is = EnumSpiritTypes.BlueTransporterOnBase
+				Case Is = EnumSpiritTypes.RedTransporter
+				Case Is = EnumSpiritTypes.RedTransporterOnBase
 				Case Else
 					Exit Sub
 					
@@ -673,18 +673,18 @@ Partial Public Class FormGame
 			
 			Select Case script.FieldState(34, 25)
 				
-				Case Is = EnumSpiritTypes.Owl
-				Case Is = EnumSpiritTypes.Rabbit
-				Case Is = EnumSpiritTypes.Squirrel
-				Case Is = EnumSpiritTypes.Skunk
-				Case Is = EnumSpiritTypes.PigeonLight
-				Case Is = EnumSpiritTypes.SnakeBlue
-				Case Is = EnumSpiritTypes.PanteraPink
-				Case Is = EnumSpiritTypes.HorseGreen
-				Case Is = EnumSpiritTypes.Deer
-				Case Is = EnumSpiritTypes.Unicorn
-				Case Is = EnumSpiritTypes.Pegasus
-				Case Is = EnumSpiritTypes.Tengu
+				Case Is = EnumSpiritTypes.BlueAttacker
+				Case Is = EnumSpiritTypes.BlueDefender
+				Case Is = EnumSpiritTypes.BlueAttackerOnBase
+				Case Is = EnumSpiritTypes.BlueDefenderOnBase
+				Case Is = EnumSpiritTypes.RedAttacker
+				Case Is = EnumSpiritTypes.RedDefender
+				Case Is = EnumSpiritTypes.RedAttackerOnBase
+				Case Is = EnumSpiritTypes.RedDefenderOnBase
+				Case Is = EnumSpiritTypes.BlueTransporter
+				Case Is = EnumSpiritTypes.BlueTransporterOnBase
+				Case Is = EnumSpiritTypes.RedTransporter
+				Case Is = EnumSpiritTypes.RedTransporterOnBase
 				Case Else
 					Exit Sub
 					
@@ -715,18 +715,18 @@ Partial Public Class FormGame
 			
 			Select Case script.FieldState(34, 26)
 				
-				Case Is = EnumSpiritTypes.Owl
-				Case Is = EnumSpiritTypes.Rabbit
-				Case Is = EnumSpiritTypes.Squirrel
-				Case Is = EnumSpiritTypes.Skunk
-				Case Is = EnumSpiritTypes.PigeonLight
-				Case Is = EnumSpiritTypes.SnakeBlue
-				Case Is = EnumSpiritTypes.PanteraPink
-				Case Is = EnumSpiritTypes.HorseGreen
-				Case Is = EnumSpiritTypes.Deer
-				Case Is = EnumSpiritTypes.Unicorn
-				Case Is = EnumSpiritTypes.Pegasus
-				Case Is = EnumSpiritTypes.Tengu
+				Case Is = EnumSpiritTypes.BlueAttacker
+				Case Is = EnumSpiritTypes.BlueDefender
+				Case Is = EnumSpiritTypes.BlueAttackerOnBase
+				Case Is = EnumSpiritTypes.BlueDefenderOnBase
+				Case Is = EnumSpiritTypes.RedAttacker
+				Case Is = EnumSpiritTypes.RedDefender
+				Case Is = EnumSpiritTypes.RedAttackerOnBase
+				Case Is = EnumSpiritTypes.RedDefenderOnBase
+				Case Is = EnumSpiritTypes.BlueTransporter
+				Case Is = EnumSpiritTypes.BlueTransporterOnBase
+				Case Is = EnumSpiritTypes.RedTransporter
+				Case Is = EnumSpiritTypes.RedTransporterOnBase
 				Case Else
 					Exit Sub
 					
@@ -757,18 +757,18 @@ Partial Public Class FormGame
 			
 			Select Case script.FieldState(34, 27)
 				
-				Case Is = EnumSpiritTypes.Owl
-				Case Is = EnumSpiritTypes.Rabbit
-				Case Is = EnumSpiritTypes.Squirrel
-				Case Is = EnumSpiritTypes.Skunk
-				Case Is = EnumSpiritTypes.PigeonLight
-				Case Is = EnumSpiritTypes.SnakeBlue
-				Case Is = EnumSpiritTypes.PanteraPink
-				Case Is = EnumSpiritTypes.HorseGreen
-				Case Is = EnumSpiritTypes.Deer
-				Case Is = EnumSpiritTypes.Unicorn
-				Case Is = EnumSpiritTypes.Pegasus
-				Case Is = EnumSpiritTypes.Tengu
+				Case Is = EnumSpiritTypes.BlueAttacker
+				Case Is = EnumSpiritTypes.BlueDefender
+				Case Is = EnumSpiritTypes.BlueAttackerOnBase
+				Case Is = EnumSpiritTypes.BlueDefenderOnBase
+				Case Is = EnumSpiritTypes.RedAttacker
+				Case Is = EnumSpiritTypes.RedDefender
+				Case Is = EnumSpiritTypes.RedAttackerOnBase
+				Case Is = EnumSpiritTypes.RedDefenderOnBase
+				Case Is = EnumSpiritTypes.BlueTransporter
+				Case Is = EnumSpiritTypes.BlueTransporterOnBase
+				Case Is = EnumSpiritTypes.RedTransporter
+				Case Is = EnumSpiritTypes.RedTransporterOnBase
 				Case Else
 					Exit Sub
 					
@@ -799,18 +799,18 @@ Partial Public Class FormGame
 			
 			Select Case script.FieldState(34, 28)
 				
-				Case Is = EnumSpiritTypes.Owl
-				Case Is = EnumSpiritTypes.Rabbit
-				Case Is = EnumSpiritTypes.Squirrel
-				Case Is = EnumSpiritTypes.Skunk
-				Case Is = EnumSpiritTypes.PigeonLight
-				Case Is = EnumSpiritTypes.SnakeBlue
-				Case Is = EnumSpiritTypes.PanteraPink
-				Case Is = EnumSpiritTypes.HorseGreen
-				Case Is = EnumSpiritTypes.Deer
-				Case Is = EnumSpiritTypes.Unicorn
-				Case Is = EnumSpiritTypes.Pegasus
-				Case Is = EnumSpiritTypes.Tengu
+				Case Is = EnumSpiritTypes.BlueAttacker
+				Case Is = EnumSpiritTypes.BlueDefender
+				Case Is = EnumSpiritTypes.BlueAttackerOnBase
+				Case Is = EnumSpiritTypes.BlueDefenderOnBase
+				Case Is = EnumSpiritTypes.RedAttacker
+				Case Is = EnumSpiritTypes.RedDefender
+				Case Is = EnumSpiritTypes.RedAttackerOnBase
+				Case Is = EnumSpiritTypes.RedDefenderOnBase
+				Case Is = EnumSpiritTypes.BlueTransporter
+				Case Is = EnumSpiritTypes.BlueTransporterOnBase
+				Case Is = EnumSpiritTypes.RedTransporter
+				Case Is = EnumSpiritTypes.RedTransporterOnBase
 				Case Else
 					Exit Sub
 					
@@ -842,18 +842,18 @@ Partial Public Class FormGame
 			
 			Select Case script.FieldState(34, 29)
 				
-				Case Is = EnumSpiritTypes.Owl
-				Case Is = EnumSpiritTypes.Rabbit
-				Case Is = EnumSpiritTypes.Squirrel
-				Case Is = EnumSpiritTypes.Skunk
-				Case Is = EnumSpiritTypes.PigeonLight
-				Case Is = EnumSpiritTypes.SnakeBlue
-				Case Is = EnumSpiritTypes.PanteraPink
-				Case Is = EnumSpiritTypes.HorseGreen
-				Case Is = EnumSpiritTypes.Deer
-				Case Is = EnumSpiritTypes.Unicorn
-				Case Is = EnumSpiritTypes.Pegasus
-				Case Is = EnumSpiritTypes.Tengu
+				Case Is = EnumSpiritTypes.BlueAttacker
+				Case Is = EnumSpiritTypes.BlueDefender
+				Case Is = EnumSpiritTypes.BlueAttackerOnBase
+				Case Is = EnumSpiritTypes.BlueDefenderOnBase
+				Case Is = EnumSpiritTypes.RedAttacker
+				Case Is = EnumSpiritTypes.RedDefender
+				Case Is = EnumSpiritTypes.RedAttackerOnBase
+				Case Is = EnumSpiritTypes.RedDefenderOnBase
+				Case Is = EnumSpiritTypes.BlueTransporter
+				Case Is = EnumSpiritTypes.BlueTransporterOnBase
+				Case Is = EnumSpiritTypes.RedTransporter
+				Case Is = EnumSpiritTypes.RedTransporterOnBase
 				Case Else
 					Exit Sub
 					
@@ -885,18 +885,18 @@ Partial Public Class FormGame
 			
 			Select Case script.FieldState(35, 0)
 				
-				Case Is = EnumSpiritTypes.Owl
-				Case Is = EnumSpiritTypes.Rabbit
-				Case Is = EnumSpiritTypes.Squirrel
-				Case Is = EnumSpiritTypes.Skunk
-				Case Is = EnumSpiritTypes.PigeonLight
-				Case Is = EnumSpiritTypes.SnakeBlue
-				Case Is = EnumSpiritTypes.PanteraPink
-				Case Is = EnumSpiritTypes.HorseGreen
-				Case Is = EnumSpiritTypes.Deer
-				Case Is = EnumSpiritTypes.Unicorn
-				Case Is = EnumSpiritTypes.Pegasus
-				Case Is = EnumSpiritTypes.Tengu
+				Case Is = EnumSpiritTypes.BlueAttacker
+				Case Is = EnumSpiritTypes.BlueDefender
+				Case Is = EnumSpiritTypes.BlueAttackerOnBase
+				Case Is = EnumSpiritTypes.BlueDefenderOnBase
+				Case Is = EnumSpiritTypes.RedAttacker
+				Case Is = EnumSpiritTypes.RedDefender
+				Case Is = EnumSpiritTypes.RedAttackerOnBase
+				Case Is = EnumSpiritTypes.RedDefenderOnBase
+				Case Is = EnumSpiritTypes.BlueTransporter
+				Case Is = EnumSpiritTypes.BlueTransporterOnBase
+				Case Is = EnumSpiritTypes.RedTransporter
+				Case Is = EnumSpiritTypes.RedTransporterOnBase
 				Case Else
 					Exit Sub
 					
@@ -927,18 +927,18 @@ Partial Public Class FormGame
 			
 			Select Case script.FieldState(35, 1)
 				
-				Case Is = EnumSpiritTypes.Owl
-				Case Is = EnumSpiritTypes.Rabbit
-				Case Is = EnumSpiritTypes.Squirrel
-				Case Is = EnumSpiritTypes.Skunk
-				Case Is = EnumSpiritTypes.PigeonLight
-				Case Is = EnumSpiritTypes.SnakeBlue
-				Case Is = EnumSpiritTypes.PanteraPink
-				Case Is = EnumSpiritTypes.HorseGreen
-				Case Is = EnumSpiritTypes.Deer
-				Case Is = EnumSpiritTypes.Unicorn
-				Case Is = EnumSpiritTypes.Pegasus
-				Case Is = EnumSpiritTypes.Tengu
+				Case Is = EnumSpiritTypes.BlueAttacker
+				Case Is = EnumSpiritTypes.BlueDefender
+				Case Is = EnumSpiritTypes.BlueAttackerOnBase
+				Case Is = EnumSpiritTypes.BlueDefenderOnBase
+				Case Is = EnumSpiritTypes.RedAttacker
+				Case Is = EnumSpiritTypes.RedDefender
+				Case Is = EnumSpiritTypes.RedAttackerOnBase
+				Case Is = EnumSpiritTypes.RedDefenderOnBase
+				Case Is = EnumSpiritTypes.BlueTransporter
+				Case Is = EnumSpiritTypes.BlueTransporterOnBase
+				Case Is = EnumSpiritTypes.RedTransporter
+				Case Is = EnumSpiritTypes.RedTransporterOnBase
 				Case Else
 					Exit Sub
 					

@@ -25,7 +25,7 @@ Partial Public Class FormGame
             ' Only the twelve states listed draw bars. Any other value of FieldState draws nothing
             ' and leaves the square's picture as it is.
             Select Case script.FieldState(45, 10)
-                Case IDs.State.Heal, IDs.State.UnHeal, IDs.State.SpellOrder, IDs.State.UnSpell, IDs.State.Move, IDs.State.UnMove, IDs.State.Occupy, IDs.State.UnOccupy, IDs.State.Attack, IDs.State.UnAttack, IDs.State.Throw, IDs.State.UnThrow
+                Case IDs.State.BlueAttacker, IDs.State.BlueDefender, IDs.State.BlueAttackerOnBase, IDs.State.BlueDefenderOnBase, IDs.State.RedAttacker, IDs.State.RedDefender, IDs.State.RedAttackerOnBase, IDs.State.RedDefenderOnBase, IDs.State.BlueTransporter, IDs.State.BlueTransporterOnBase, IDs.State.RedTransporter, IDs.State.RedTransporterOnBase
 
                     ' Coordinates are relative to this PictureBox's client area, so the bars stay
                     ' inside the square wherever the box sits on the form. x = 1 and width
@@ -72,7 +72,7 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn = True Then
 
             Select Case script.FieldState(45, 11)
-                Case IDs.State.Heal, IDs.State.UnHeal, IDs.State.SpellOrder, IDs.State.UnSpell, IDs.State.Move, IDs.State.UnMove, IDs.State.Occupy, IDs.State.UnOccupy, IDs.State.Attack, IDs.State.UnAttack, IDs.State.Throw, IDs.State.UnThrow
+                Case IDs.State.BlueAttacker, IDs.State.BlueDefender, IDs.State.BlueAttackerOnBase, IDs.State.BlueDefenderOnBase, IDs.State.RedAttacker, IDs.State.RedDefender, IDs.State.RedAttackerOnBase, IDs.State.RedDefenderOnBase, IDs.State.BlueTransporter, IDs.State.BlueTransporterOnBase, IDs.State.RedTransporter, IDs.State.RedTransporterOnBase
 
                     Dim RedRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim GreenRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, CInt(Round(script.Energy(45, 11) / 200 * (script.FieldSideLength - 2))), 3)
@@ -95,7 +95,7 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn = True Then
 
             Select Case script.FieldState(45, 12)
-                Case IDs.State.Heal, IDs.State.UnHeal, IDs.State.SpellOrder, IDs.State.UnSpell, IDs.State.Move, IDs.State.UnMove, IDs.State.Occupy, IDs.State.UnOccupy, IDs.State.Attack, IDs.State.UnAttack, IDs.State.Throw, IDs.State.UnThrow
+                Case IDs.State.BlueAttacker, IDs.State.BlueDefender, IDs.State.BlueAttackerOnBase, IDs.State.BlueDefenderOnBase, IDs.State.RedAttacker, IDs.State.RedDefender, IDs.State.RedAttackerOnBase, IDs.State.RedDefenderOnBase, IDs.State.BlueTransporter, IDs.State.BlueTransporterOnBase, IDs.State.RedTransporter, IDs.State.RedTransporterOnBase
 
                     Dim RedRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim GreenRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, CInt(Round(script.Energy(45, 12) / 200 * (script.FieldSideLength - 2))), 3)
@@ -118,7 +118,7 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn = True Then
 
             Select Case script.FieldState(45, 13)
-                Case IDs.State.Heal, IDs.State.UnHeal, IDs.State.SpellOrder, IDs.State.UnSpell, IDs.State.Move, IDs.State.UnMove, IDs.State.Occupy, IDs.State.UnOccupy, IDs.State.Attack, IDs.State.UnAttack, IDs.State.Throw, IDs.State.UnThrow
+                Case IDs.State.BlueAttacker, IDs.State.BlueDefender, IDs.State.BlueAttackerOnBase, IDs.State.BlueDefenderOnBase, IDs.State.RedAttacker, IDs.State.RedDefender, IDs.State.RedAttackerOnBase, IDs.State.RedDefenderOnBase, IDs.State.BlueTransporter, IDs.State.BlueTransporterOnBase, IDs.State.RedTransporter, IDs.State.RedTransporterOnBase
 
                     Dim RedRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim GreenRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, CInt(Round(script.Energy(45, 13) / 200 * (script.FieldSideLength - 2))), 3)
@@ -141,7 +141,7 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn = True Then
 
             Select Case script.FieldState(45, 14)
-                Case IDs.State.Heal, IDs.State.UnHeal, IDs.State.SpellOrder, IDs.State.UnSpell, IDs.State.Move, IDs.State.UnMove, IDs.State.Occupy, IDs.State.UnOccupy, IDs.State.Attack, IDs.State.UnAttack, IDs.State.Throw, IDs.State.UnThrow
+                Case IDs.State.BlueAttacker, IDs.State.BlueDefender, IDs.State.BlueAttackerOnBase, IDs.State.BlueDefenderOnBase, IDs.State.RedAttacker, IDs.State.RedDefender, IDs.State.RedAttackerOnBase, IDs.State.RedDefenderOnBase, IDs.State.BlueTransporter, IDs.State.BlueTransporterOnBase, IDs.State.RedTransporter, IDs.State.RedTransporterOnBase
 
                     Dim RedRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim GreenRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, CInt(Round(script.Energy(45, 14) / 200 * (script.FieldSideLength - 2))), 3)
@@ -164,7 +164,7 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn = True Then
 
             Select Case script.FieldState(45, 15)
-                Case IDs.State.Heal, IDs.State.UnHeal, IDs.State.SpellOrder, IDs.State.UnSpell, IDs.State.Move, IDs.State.UnMove, IDs.State.Occupy, IDs.State.UnOccupy, IDs.State.Attack, IDs.State.UnAttack, IDs.State.Throw, IDs.State.UnThrow
+                Case IDs.State.BlueAttacker, IDs.State.BlueDefender, IDs.State.BlueAttackerOnBase, IDs.State.BlueDefenderOnBase, IDs.State.RedAttacker, IDs.State.RedDefender, IDs.State.RedAttackerOnBase, IDs.State.RedDefenderOnBase, IDs.State.BlueTransporter, IDs.State.BlueTransporterOnBase, IDs.State.RedTransporter, IDs.State.RedTransporterOnBase
 
                     Dim RedRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim GreenRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, CInt(Round(script.Energy(45, 15) / 200 * (script.FieldSideLength - 2))), 3)
@@ -187,7 +187,7 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn = True Then
 
             Select Case script.FieldState(45, 16)
-                Case IDs.State.Heal, IDs.State.UnHeal, IDs.State.SpellOrder, IDs.State.UnSpell, IDs.State.Move, IDs.State.UnMove, IDs.State.Occupy, IDs.State.UnOccupy, IDs.State.Attack, IDs.State.UnAttack, IDs.State.Throw, IDs.State.UnThrow
+                Case IDs.State.BlueAttacker, IDs.State.BlueDefender, IDs.State.BlueAttackerOnBase, IDs.State.BlueDefenderOnBase, IDs.State.RedAttacker, IDs.State.RedDefender, IDs.State.RedAttackerOnBase, IDs.State.RedDefenderOnBase, IDs.State.BlueTransporter, IDs.State.BlueTransporterOnBase, IDs.State.RedTransporter, IDs.State.RedTransporterOnBase
 
                     Dim RedRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim GreenRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, CInt(Round(script.Energy(45, 16) / 200 * (script.FieldSideLength - 2))), 3)
@@ -210,7 +210,7 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn = True Then
 
             Select Case script.FieldState(45, 17)
-                Case IDs.State.Heal, IDs.State.UnHeal, IDs.State.SpellOrder, IDs.State.UnSpell, IDs.State.Move, IDs.State.UnMove, IDs.State.Occupy, IDs.State.UnOccupy, IDs.State.Attack, IDs.State.UnAttack, IDs.State.Throw, IDs.State.UnThrow
+                Case IDs.State.BlueAttacker, IDs.State.BlueDefender, IDs.State.BlueAttackerOnBase, IDs.State.BlueDefenderOnBase, IDs.State.RedAttacker, IDs.State.RedDefender, IDs.State.RedAttackerOnBase, IDs.State.RedDefenderOnBase, IDs.State.BlueTransporter, IDs.State.BlueTransporterOnBase, IDs.State.RedTransporter, IDs.State.RedTransporterOnBase
 
                     Dim RedRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim GreenRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, CInt(Round(script.Energy(45, 17) / 200 * (script.FieldSideLength - 2))), 3)
@@ -233,7 +233,7 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn = True Then
 
             Select Case script.FieldState(45, 18)
-                Case IDs.State.Heal, IDs.State.UnHeal, IDs.State.SpellOrder, IDs.State.UnSpell, IDs.State.Move, IDs.State.UnMove, IDs.State.Occupy, IDs.State.UnOccupy, IDs.State.Attack, IDs.State.UnAttack, IDs.State.Throw, IDs.State.UnThrow
+                Case IDs.State.BlueAttacker, IDs.State.BlueDefender, IDs.State.BlueAttackerOnBase, IDs.State.BlueDefenderOnBase, IDs.State.RedAttacker, IDs.State.RedDefender, IDs.State.RedAttackerOnBase, IDs.State.RedDefenderOnBase, IDs.State.BlueTransporter, IDs.State.BlueTransporterOnBase, IDs.State.RedTransporter, IDs.State.RedTransporterOnBase
 
                     Dim RedRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim GreenRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, CInt(Round(script.Energy(45, 18) / 200 * (script.FieldSideLength - 2))), 3)
@@ -256,7 +256,7 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn = True Then
 
             Select Case script.FieldState(45, 19)
-                Case IDs.State.Heal, IDs.State.UnHeal, IDs.State.SpellOrder, IDs.State.UnSpell, IDs.State.Move, IDs.State.UnMove, IDs.State.Occupy, IDs.State.UnOccupy, IDs.State.Attack, IDs.State.UnAttack, IDs.State.Throw, IDs.State.UnThrow
+                Case IDs.State.BlueAttacker, IDs.State.BlueDefender, IDs.State.BlueAttackerOnBase, IDs.State.BlueDefenderOnBase, IDs.State.RedAttacker, IDs.State.RedDefender, IDs.State.RedAttackerOnBase, IDs.State.RedDefenderOnBase, IDs.State.BlueTransporter, IDs.State.BlueTransporterOnBase, IDs.State.RedTransporter, IDs.State.RedTransporterOnBase
 
                     Dim RedRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim GreenRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, CInt(Round(script.Energy(45, 19) / 200 * (script.FieldSideLength - 2))), 3)
@@ -279,7 +279,7 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn = True Then
 
             Select Case script.FieldState(45, 20)
-                Case IDs.State.Heal, IDs.State.UnHeal, IDs.State.SpellOrder, IDs.State.UnSpell, IDs.State.Move, IDs.State.UnMove, IDs.State.Occupy, IDs.State.UnOccupy, IDs.State.Attack, IDs.State.UnAttack, IDs.State.Throw, IDs.State.UnThrow
+                Case IDs.State.BlueAttacker, IDs.State.BlueDefender, IDs.State.BlueAttackerOnBase, IDs.State.BlueDefenderOnBase, IDs.State.RedAttacker, IDs.State.RedDefender, IDs.State.RedAttackerOnBase, IDs.State.RedDefenderOnBase, IDs.State.BlueTransporter, IDs.State.BlueTransporterOnBase, IDs.State.RedTransporter, IDs.State.RedTransporterOnBase
 
                     Dim RedRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim GreenRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, CInt(Round(script.Energy(45, 20) / 200 * (script.FieldSideLength - 2))), 3)
@@ -302,7 +302,7 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn = True Then
 
             Select Case script.FieldState(45, 21)
-                Case IDs.State.Heal, IDs.State.UnHeal, IDs.State.SpellOrder, IDs.State.UnSpell, IDs.State.Move, IDs.State.UnMove, IDs.State.Occupy, IDs.State.UnOccupy, IDs.State.Attack, IDs.State.UnAttack, IDs.State.Throw, IDs.State.UnThrow
+                Case IDs.State.BlueAttacker, IDs.State.BlueDefender, IDs.State.BlueAttackerOnBase, IDs.State.BlueDefenderOnBase, IDs.State.RedAttacker, IDs.State.RedDefender, IDs.State.RedAttackerOnBase, IDs.State.RedDefenderOnBase, IDs.State.BlueTransporter, IDs.State.BlueTransporterOnBase, IDs.State.RedTransporter, IDs.State.RedTransporterOnBase
 
                     Dim RedRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim GreenRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, CInt(Round(script.Energy(45, 21) / 200 * (script.FieldSideLength - 2))), 3)
@@ -325,7 +325,7 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn = True Then
 
             Select Case script.FieldState(45, 22)
-                Case IDs.State.Heal, IDs.State.UnHeal, IDs.State.SpellOrder, IDs.State.UnSpell, IDs.State.Move, IDs.State.UnMove, IDs.State.Occupy, IDs.State.UnOccupy, IDs.State.Attack, IDs.State.UnAttack, IDs.State.Throw, IDs.State.UnThrow
+                Case IDs.State.BlueAttacker, IDs.State.BlueDefender, IDs.State.BlueAttackerOnBase, IDs.State.BlueDefenderOnBase, IDs.State.RedAttacker, IDs.State.RedDefender, IDs.State.RedAttackerOnBase, IDs.State.RedDefenderOnBase, IDs.State.BlueTransporter, IDs.State.BlueTransporterOnBase, IDs.State.RedTransporter, IDs.State.RedTransporterOnBase
 
                     Dim RedRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim GreenRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, CInt(Round(script.Energy(45, 22) / 200 * (script.FieldSideLength - 2))), 3)
@@ -348,7 +348,7 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn = True Then
 
             Select Case script.FieldState(45, 23)
-                Case IDs.State.Heal, IDs.State.UnHeal, IDs.State.SpellOrder, IDs.State.UnSpell, IDs.State.Move, IDs.State.UnMove, IDs.State.Occupy, IDs.State.UnOccupy, IDs.State.Attack, IDs.State.UnAttack, IDs.State.Throw, IDs.State.UnThrow
+                Case IDs.State.BlueAttacker, IDs.State.BlueDefender, IDs.State.BlueAttackerOnBase, IDs.State.BlueDefenderOnBase, IDs.State.RedAttacker, IDs.State.RedDefender, IDs.State.RedAttackerOnBase, IDs.State.RedDefenderOnBase, IDs.State.BlueTransporter, IDs.State.BlueTransporterOnBase, IDs.State.RedTransporter, IDs.State.RedTransporterOnBase
 
                     Dim RedRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim GreenRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, CInt(Round(script.Energy(45, 23) / 200 * (script.FieldSideLength - 2))), 3)
@@ -371,7 +371,7 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn = True Then
 
             Select Case script.FieldState(45, 24)
-                Case IDs.State.Heal, IDs.State.UnHeal, IDs.State.SpellOrder, IDs.State.UnSpell, IDs.State.Move, IDs.State.UnMove, IDs.State.Occupy, IDs.State.UnOccupy, IDs.State.Attack, IDs.State.UnAttack, IDs.State.Throw, IDs.State.UnThrow
+                Case IDs.State.BlueAttacker, IDs.State.BlueDefender, IDs.State.BlueAttackerOnBase, IDs.State.BlueDefenderOnBase, IDs.State.RedAttacker, IDs.State.RedDefender, IDs.State.RedAttackerOnBase, IDs.State.RedDefenderOnBase, IDs.State.BlueTransporter, IDs.State.BlueTransporterOnBase, IDs.State.RedTransporter, IDs.State.RedTransporterOnBase
 
                     Dim RedRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim GreenRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, CInt(Round(script.Energy(45, 24) / 200 * (script.FieldSideLength - 2))), 3)
@@ -394,7 +394,7 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn = True Then
 
             Select Case script.FieldState(45, 25)
-                Case IDs.State.Heal, IDs.State.UnHeal, IDs.State.SpellOrder, IDs.State.UnSpell, IDs.State.Move, IDs.State.UnMove, IDs.State.Occupy, IDs.State.UnOccupy, IDs.State.Attack, IDs.State.UnAttack, IDs.State.Throw, IDs.State.UnThrow
+                Case IDs.State.BlueAttacker, IDs.State.BlueDefender, IDs.State.BlueAttackerOnBase, IDs.State.BlueDefenderOnBase, IDs.State.RedAttacker, IDs.State.RedDefender, IDs.State.RedAttackerOnBase, IDs.State.RedDefenderOnBase, IDs.State.BlueTransporter, IDs.State.BlueTransporterOnBase, IDs.State.RedTransporter, IDs.State.RedTransporterOnBase
 
                     Dim RedRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim GreenRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, CInt(Round(script.Energy(45, 25) / 200 * (script.FieldSideLength - 2))), 3)
@@ -417,7 +417,7 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn = True Then
 
             Select Case script.FieldState(45, 26)
-                Case IDs.State.Heal, IDs.State.UnHeal, IDs.State.SpellOrder, IDs.State.UnSpell, IDs.State.Move, IDs.State.UnMove, IDs.State.Occupy, IDs.State.UnOccupy, IDs.State.Attack, IDs.State.UnAttack, IDs.State.Throw, IDs.State.UnThrow
+                Case IDs.State.BlueAttacker, IDs.State.BlueDefender, IDs.State.BlueAttackerOnBase, IDs.State.BlueDefenderOnBase, IDs.State.RedAttacker, IDs.State.RedDefender, IDs.State.RedAttackerOnBase, IDs.State.RedDefenderOnBase, IDs.State.BlueTransporter, IDs.State.BlueTransporterOnBase, IDs.State.RedTransporter, IDs.State.RedTransporterOnBase
 
                     Dim RedRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim GreenRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, CInt(Round(script.Energy(45, 26) / 200 * (script.FieldSideLength - 2))), 3)
@@ -440,7 +440,7 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn = True Then
 
             Select Case script.FieldState(45, 27)
-                Case IDs.State.Heal, IDs.State.UnHeal, IDs.State.SpellOrder, IDs.State.UnSpell, IDs.State.Move, IDs.State.UnMove, IDs.State.Occupy, IDs.State.UnOccupy, IDs.State.Attack, IDs.State.UnAttack, IDs.State.Throw, IDs.State.UnThrow
+                Case IDs.State.BlueAttacker, IDs.State.BlueDefender, IDs.State.BlueAttackerOnBase, IDs.State.BlueDefenderOnBase, IDs.State.RedAttacker, IDs.State.RedDefender, IDs.State.RedAttackerOnBase, IDs.State.RedDefenderOnBase, IDs.State.BlueTransporter, IDs.State.BlueTransporterOnBase, IDs.State.RedTransporter, IDs.State.RedTransporterOnBase
 
                     Dim RedRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim GreenRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, CInt(Round(script.Energy(45, 27) / 200 * (script.FieldSideLength - 2))), 3)
@@ -463,7 +463,7 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn = True Then
 
             Select Case script.FieldState(45, 28)
-                Case IDs.State.Heal, IDs.State.UnHeal, IDs.State.SpellOrder, IDs.State.UnSpell, IDs.State.Move, IDs.State.UnMove, IDs.State.Occupy, IDs.State.UnOccupy, IDs.State.Attack, IDs.State.UnAttack, IDs.State.Throw, IDs.State.UnThrow
+                Case IDs.State.BlueAttacker, IDs.State.BlueDefender, IDs.State.BlueAttackerOnBase, IDs.State.BlueDefenderOnBase, IDs.State.RedAttacker, IDs.State.RedDefender, IDs.State.RedAttackerOnBase, IDs.State.RedDefenderOnBase, IDs.State.BlueTransporter, IDs.State.BlueTransporterOnBase, IDs.State.RedTransporter, IDs.State.RedTransporterOnBase
 
                     Dim RedRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim GreenRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, CInt(Round(script.Energy(45, 28) / 200 * (script.FieldSideLength - 2))), 3)
@@ -486,7 +486,7 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn = True Then
 
             Select Case script.FieldState(45, 29)
-                Case IDs.State.Heal, IDs.State.UnHeal, IDs.State.SpellOrder, IDs.State.UnSpell, IDs.State.Move, IDs.State.UnMove, IDs.State.Occupy, IDs.State.UnOccupy, IDs.State.Attack, IDs.State.UnAttack, IDs.State.Throw, IDs.State.UnThrow
+                Case IDs.State.BlueAttacker, IDs.State.BlueDefender, IDs.State.BlueAttackerOnBase, IDs.State.BlueDefenderOnBase, IDs.State.RedAttacker, IDs.State.RedDefender, IDs.State.RedAttackerOnBase, IDs.State.RedDefenderOnBase, IDs.State.BlueTransporter, IDs.State.BlueTransporterOnBase, IDs.State.RedTransporter, IDs.State.RedTransporterOnBase
 
                     Dim RedRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim GreenRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, CInt(Round(script.Energy(45, 29) / 200 * (script.FieldSideLength - 2))), 3)
@@ -510,7 +510,7 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn = True Then
 
             Select Case script.FieldState(46, 0)
-                Case IDs.State.Heal, IDs.State.UnHeal, IDs.State.SpellOrder, IDs.State.UnSpell, IDs.State.Move, IDs.State.UnMove, IDs.State.Occupy, IDs.State.UnOccupy, IDs.State.Attack, IDs.State.UnAttack, IDs.State.Throw, IDs.State.UnThrow
+                Case IDs.State.BlueAttacker, IDs.State.BlueDefender, IDs.State.BlueAttackerOnBase, IDs.State.BlueDefenderOnBase, IDs.State.RedAttacker, IDs.State.RedDefender, IDs.State.RedAttackerOnBase, IDs.State.RedDefenderOnBase, IDs.State.BlueTransporter, IDs.State.BlueTransporterOnBase, IDs.State.RedTransporter, IDs.State.RedTransporterOnBase
 
                     Dim RedRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim GreenRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, CInt(Round(script.Energy(46, 0) / 200 * (script.FieldSideLength - 2))), 3)
@@ -533,7 +533,7 @@ Partial Public Class FormGame
         If script.MiniUnitInfoOn = True Then
 
             Select Case script.FieldState(46, 1)
-                Case IDs.State.Heal, IDs.State.UnHeal, IDs.State.SpellOrder, IDs.State.UnSpell, IDs.State.Move, IDs.State.UnMove, IDs.State.Occupy, IDs.State.UnOccupy, IDs.State.Attack, IDs.State.UnAttack, IDs.State.Throw, IDs.State.UnThrow
+                Case IDs.State.BlueAttacker, IDs.State.BlueDefender, IDs.State.BlueAttackerOnBase, IDs.State.BlueDefenderOnBase, IDs.State.RedAttacker, IDs.State.RedDefender, IDs.State.RedAttackerOnBase, IDs.State.RedDefenderOnBase, IDs.State.BlueTransporter, IDs.State.BlueTransporterOnBase, IDs.State.RedTransporter, IDs.State.RedTransporterOnBase
 
                     Dim RedRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, script.FieldSideLength - 2, 3)
                     Dim GreenRect As Rectangle = New Rectangle(1, script.FieldSideLength - 8, CInt(Round(script.Energy(46, 1) / 200 * (script.FieldSideLength - 2))), 3)

@@ -12,23 +12,23 @@ Partial Public Class FormGame
         ' display on or off changes a box only when that box next repaints.
         If script.MiniUnitInfoOn = True Then
             ' A Visual Basic Select Case runs only the first matching branch and has no
-            ' fall-through. The empty branches below therefore accept their terrain and carry on
-            ' past End Select. The list acts as a whitelist: a terrain added to TileState gets no
+            ' fall-through. The empty branches below therefore accept their state and carry on
+            ' past End Select. The list acts as a whitelist: a state added to TileState gets no
             ' bars until it has its own Case here and in every other tile handler.
             Select Case script.FieldState(46, 24)
-                Case TileState.Sand
-                Case TileState.Multigrain
-                Case TileState.Candyland
-                Case TileState.Rhine
-                Case TileState.Girlpower
-                Case TileState.Jungle
-                Case TileState.Arctic
-                Case TileState.Ice
-                Case TileState.Scorched
-                Case TileState.Desert
-                Case TileState.Moorland
-                Case TileState.City
-                ' Any terrain not listed leaves without drawing, whatever energy and ammo the cell
+                Case TileState.BlueAttacker
+                Case TileState.BlueDefender
+                Case TileState.BlueAttackerOnBase
+                Case TileState.BlueDefenderOnBase
+                Case TileState.RedAttacker
+                Case TileState.RedDefender
+                Case TileState.RedAttackerOnBase
+                Case TileState.RedDefenderOnBase
+                Case TileState.BlueTransporter
+                Case TileState.BlueTransporterOnBase
+                Case TileState.RedTransporter
+                Case TileState.RedTransporterOnBase
+                ' Any state not listed leaves without drawing, whatever energy and ammo the cell
                 ' holds.
                 Case Else
                     Exit Sub
@@ -62,18 +62,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField1406_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField1406.Paint
         If script.MiniUnitInfoOn = True Then
             Select Case script.FieldState(46, 25)
-                Case TileState.Sand
-                Case TileState.Multigrain
-                Case TileState.Candyland
-                Case TileState.Rhine
-                Case TileState.Girlpower
-                Case TileState.Jungle
-                Case TileState.Arctic
-                Case TileState.Ice
-                Case TileState.Scorched
-                Case TileState.Desert
-                Case TileState.Moorland
-                Case TileState.City
+                Case TileState.BlueAttacker
+                Case TileState.BlueDefender
+                Case TileState.BlueAttackerOnBase
+                Case TileState.BlueDefenderOnBase
+                Case TileState.RedAttacker
+                Case TileState.RedDefender
+                Case TileState.RedAttackerOnBase
+                Case TileState.RedDefenderOnBase
+                Case TileState.BlueTransporter
+                Case TileState.BlueTransporterOnBase
+                Case TileState.RedTransporter
+                Case TileState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -86,24 +86,24 @@ Partial Public Class FormGame
         End If
     End Sub
     ''' <summary>
-    ''' Bars for cell (46, 26): 46 * 30 + 26 + 1 = 1407. The terrain list must match the other tile
+    ''' Bars for cell (46, 26): 46 * 30 + 26 + 1 = 1407. The state list must match the other tile
     ''' handlers, or this tile alone shows different behaviour.
     ''' </summary>
     Private Sub PictureBoxField1407_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField1407.Paint
         If script.MiniUnitInfoOn = True Then
             Select Case script.FieldState(46, 26)
-                Case TileState.Sand
-                Case TileState.Multigrain
-                Case TileState.Candyland
-                Case TileState.Rhine
-                Case TileState.Girlpower
-                Case TileState.Jungle
-                Case TileState.Arctic
-                Case TileState.Ice
-                Case TileState.Scorched
-                Case TileState.Desert
-                Case TileState.Moorland
-                Case TileState.City
+                Case TileState.BlueAttacker
+                Case TileState.BlueDefender
+                Case TileState.BlueAttackerOnBase
+                Case TileState.BlueDefenderOnBase
+                Case TileState.RedAttacker
+                Case TileState.RedDefender
+                Case TileState.RedAttackerOnBase
+                Case TileState.RedDefenderOnBase
+                Case TileState.BlueTransporter
+                Case TileState.BlueTransporterOnBase
+                Case TileState.RedTransporter
+                Case TileState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -117,23 +117,23 @@ Partial Public Class FormGame
     End Sub
     ''' <summary>
     ''' Bars for cell (46, 27): 46 * 30 + 27 + 1 = 1408. Energy is read from the same cell as the
-    ''' terrain, so the bar always belongs to the tile that passed the check.
+    ''' state, so the bar always belongs to the tile that passed the check.
     ''' </summary>
     Private Sub PictureBoxField1408_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField1408.Paint
         If script.MiniUnitInfoOn = True Then
             Select Case script.FieldState(46, 27)
-                Case TileState.Sand
-                Case TileState.Multigrain
-                Case TileState.Candyland
-                Case TileState.Rhine
-                Case TileState.Girlpower
-                Case TileState.Jungle
-                Case TileState.Arctic
-                Case TileState.Ice
-                Case TileState.Scorched
-                Case TileState.Desert
-                Case TileState.Moorland
-                Case TileState.City
+                Case TileState.BlueAttacker
+                Case TileState.BlueDefender
+                Case TileState.BlueAttackerOnBase
+                Case TileState.BlueDefenderOnBase
+                Case TileState.RedAttacker
+                Case TileState.RedDefender
+                Case TileState.RedAttackerOnBase
+                Case TileState.RedDefenderOnBase
+                Case TileState.BlueTransporter
+                Case TileState.BlueTransporterOnBase
+                Case TileState.RedTransporter
+                Case TileState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -152,18 +152,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField1409_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField1409.Paint
         If script.MiniUnitInfoOn = True Then
             Select Case script.FieldState(46, 28)
-                Case TileState.Sand
-                Case TileState.Multigrain
-                Case TileState.Candyland
-                Case TileState.Rhine
-                Case TileState.Girlpower
-                Case TileState.Jungle
-                Case TileState.Arctic
-                Case TileState.Ice
-                Case TileState.Scorched
-                Case TileState.Desert
-                Case TileState.Moorland
-                Case TileState.City
+                Case TileState.BlueAttacker
+                Case TileState.BlueDefender
+                Case TileState.BlueAttackerOnBase
+                Case TileState.BlueDefenderOnBase
+                Case TileState.RedAttacker
+                Case TileState.RedDefender
+                Case TileState.RedAttackerOnBase
+                Case TileState.RedDefenderOnBase
+                Case TileState.BlueTransporter
+                Case TileState.BlueTransporterOnBase
+                Case TileState.RedTransporter
+                Case TileState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -182,18 +182,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField1410_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField1410.Paint
         If script.MiniUnitInfoOn = True Then
             Select Case script.FieldState(46, 29)
-                Case TileState.Sand
-                Case TileState.Multigrain
-                Case TileState.Candyland
-                Case TileState.Rhine
-                Case TileState.Girlpower
-                Case TileState.Jungle
-                Case TileState.Arctic
-                Case TileState.Ice
-                Case TileState.Scorched
-                Case TileState.Desert
-                Case TileState.Moorland
-                Case TileState.City
+                Case TileState.BlueAttacker
+                Case TileState.BlueDefender
+                Case TileState.BlueAttackerOnBase
+                Case TileState.BlueDefenderOnBase
+                Case TileState.RedAttacker
+                Case TileState.RedDefender
+                Case TileState.RedAttackerOnBase
+                Case TileState.RedDefenderOnBase
+                Case TileState.BlueTransporter
+                Case TileState.BlueTransporterOnBase
+                Case TileState.RedTransporter
+                Case TileState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -212,18 +212,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField1411_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField1411.Paint
         If script.MiniUnitInfoOn = True Then
             Select Case script.FieldState(47, 0)
-                Case TileState.Sand
-                Case TileState.Multigrain
-                Case TileState.Candyland
-                Case TileState.Rhine
-                Case TileState.Girlpower
-                Case TileState.Jungle
-                Case TileState.Arctic
-                Case TileState.Ice
-                Case TileState.Scorched
-                Case TileState.Desert
-                Case TileState.Moorland
-                Case TileState.City
+                Case TileState.BlueAttacker
+                Case TileState.BlueDefender
+                Case TileState.BlueAttackerOnBase
+                Case TileState.BlueDefenderOnBase
+                Case TileState.RedAttacker
+                Case TileState.RedDefender
+                Case TileState.RedAttackerOnBase
+                Case TileState.RedDefenderOnBase
+                Case TileState.BlueTransporter
+                Case TileState.BlueTransporterOnBase
+                Case TileState.RedTransporter
+                Case TileState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -241,18 +241,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField1412_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField1412.Paint
         If script.MiniUnitInfoOn = True Then
             Select Case script.FieldState(47, 1)
-                Case TileState.Sand
-                Case TileState.Multigrain
-                Case TileState.Candyland
-                Case TileState.Rhine
-                Case TileState.Girlpower
-                Case TileState.Jungle
-                Case TileState.Arctic
-                Case TileState.Ice
-                Case TileState.Scorched
-                Case TileState.Desert
-                Case TileState.Moorland
-                Case TileState.City
+                Case TileState.BlueAttacker
+                Case TileState.BlueDefender
+                Case TileState.BlueAttackerOnBase
+                Case TileState.BlueDefenderOnBase
+                Case TileState.RedAttacker
+                Case TileState.RedDefender
+                Case TileState.RedAttackerOnBase
+                Case TileState.RedDefenderOnBase
+                Case TileState.BlueTransporter
+                Case TileState.BlueTransporterOnBase
+                Case TileState.RedTransporter
+                Case TileState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -265,24 +265,24 @@ Partial Public Class FormGame
         End If
     End Sub
     ''' <summary>
-    ''' Bars for cell (47, 2): 47 * 30 + 2 + 1 = 1413. The terrain list and bar layout match box
+    ''' Bars for cell (47, 2): 47 * 30 + 2 + 1 = 1413. The state list and bar layout match box
     ''' 1405.
     ''' </summary>
     Private Sub PictureBoxField1413_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField1413.Paint
         If script.MiniUnitInfoOn = True Then
             Select Case script.FieldState(47, 2)
-                Case TileState.Sand
-                Case TileState.Multigrain
-                Case TileState.Candyland
-                Case TileState.Rhine
-                Case TileState.Girlpower
-                Case TileState.Jungle
-                Case TileState.Arctic
-                Case TileState.Ice
-                Case TileState.Scorched
-                Case TileState.Desert
-                Case TileState.Moorland
-                Case TileState.City
+                Case TileState.BlueAttacker
+                Case TileState.BlueDefender
+                Case TileState.BlueAttackerOnBase
+                Case TileState.BlueDefenderOnBase
+                Case TileState.RedAttacker
+                Case TileState.RedDefender
+                Case TileState.RedAttackerOnBase
+                Case TileState.RedDefenderOnBase
+                Case TileState.BlueTransporter
+                Case TileState.BlueTransporterOnBase
+                Case TileState.RedTransporter
+                Case TileState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -300,18 +300,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField1414_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField1414.Paint
         If script.MiniUnitInfoOn = True Then
             Select Case script.FieldState(47, 3)
-                Case TileState.Sand
-                Case TileState.Multigrain
-                Case TileState.Candyland
-                Case TileState.Rhine
-                Case TileState.Girlpower
-                Case TileState.Jungle
-                Case TileState.Arctic
-                Case TileState.Ice
-                Case TileState.Scorched
-                Case TileState.Desert
-                Case TileState.Moorland
-                Case TileState.City
+                Case TileState.BlueAttacker
+                Case TileState.BlueDefender
+                Case TileState.BlueAttackerOnBase
+                Case TileState.BlueDefenderOnBase
+                Case TileState.RedAttacker
+                Case TileState.RedDefender
+                Case TileState.RedAttackerOnBase
+                Case TileState.RedDefenderOnBase
+                Case TileState.BlueTransporter
+                Case TileState.BlueTransporterOnBase
+                Case TileState.RedTransporter
+                Case TileState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -330,18 +330,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField1415_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField1415.Paint
         If script.MiniUnitInfoOn = True Then
             Select Case script.FieldState(47, 4)
-                Case TileState.Sand
-                Case TileState.Multigrain
-                Case TileState.Candyland
-                Case TileState.Rhine
-                Case TileState.Girlpower
-                Case TileState.Jungle
-                Case TileState.Arctic
-                Case TileState.Ice
-                Case TileState.Scorched
-                Case TileState.Desert
-                Case TileState.Moorland
-                Case TileState.City
+                Case TileState.BlueAttacker
+                Case TileState.BlueDefender
+                Case TileState.BlueAttackerOnBase
+                Case TileState.BlueDefenderOnBase
+                Case TileState.RedAttacker
+                Case TileState.RedDefender
+                Case TileState.RedAttackerOnBase
+                Case TileState.RedDefenderOnBase
+                Case TileState.BlueTransporter
+                Case TileState.BlueTransporterOnBase
+                Case TileState.RedTransporter
+                Case TileState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -359,18 +359,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField1416_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField1416.Paint
         If script.MiniUnitInfoOn = True Then
             Select Case script.FieldState(47, 5)
-                Case TileState.Sand
-                Case TileState.Multigrain
-                Case TileState.Candyland
-                Case TileState.Rhine
-                Case TileState.Girlpower
-                Case TileState.Jungle
-                Case TileState.Arctic
-                Case TileState.Ice
-                Case TileState.Scorched
-                Case TileState.Desert
-                Case TileState.Moorland
-                Case TileState.City
+                Case TileState.BlueAttacker
+                Case TileState.BlueDefender
+                Case TileState.BlueAttackerOnBase
+                Case TileState.BlueDefenderOnBase
+                Case TileState.RedAttacker
+                Case TileState.RedDefender
+                Case TileState.RedAttackerOnBase
+                Case TileState.RedDefenderOnBase
+                Case TileState.BlueTransporter
+                Case TileState.BlueTransporterOnBase
+                Case TileState.RedTransporter
+                Case TileState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -383,24 +383,24 @@ Partial Public Class FormGame
         End If
     End Sub
     ''' <summary>
-    ''' Bars for cell (47, 6): 47 * 30 + 6 + 1 = 1417. The tile is skipped whenever its terrain is
+    ''' Bars for cell (47, 6): 47 * 30 + 6 + 1 = 1417. The tile is skipped whenever its state is
     ''' not in the list.
     ''' </summary>
     Private Sub PictureBoxField1417_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField1417.Paint
         If script.MiniUnitInfoOn = True Then
             Select Case script.FieldState(47, 6)
-                Case TileState.Sand
-                Case TileState.Multigrain
-                Case TileState.Candyland
-                Case TileState.Rhine
-                Case TileState.Girlpower
-                Case TileState.Jungle
-                Case TileState.Arctic
-                Case TileState.Ice
-                Case TileState.Scorched
-                Case TileState.Desert
-                Case TileState.Moorland
-                Case TileState.City
+                Case TileState.BlueAttacker
+                Case TileState.BlueDefender
+                Case TileState.BlueAttackerOnBase
+                Case TileState.BlueDefenderOnBase
+                Case TileState.RedAttacker
+                Case TileState.RedDefender
+                Case TileState.RedAttackerOnBase
+                Case TileState.RedDefenderOnBase
+                Case TileState.BlueTransporter
+                Case TileState.BlueTransporterOnBase
+                Case TileState.RedTransporter
+                Case TileState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -418,18 +418,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField1418_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField1418.Paint
         If script.MiniUnitInfoOn = True Then
             Select Case script.FieldState(47, 7)
-                Case TileState.Sand
-                Case TileState.Multigrain
-                Case TileState.Candyland
-                Case TileState.Rhine
-                Case TileState.Girlpower
-                Case TileState.Jungle
-                Case TileState.Arctic
-                Case TileState.Ice
-                Case TileState.Scorched
-                Case TileState.Desert
-                Case TileState.Moorland
-                Case TileState.City
+                Case TileState.BlueAttacker
+                Case TileState.BlueDefender
+                Case TileState.BlueAttackerOnBase
+                Case TileState.BlueDefenderOnBase
+                Case TileState.RedAttacker
+                Case TileState.RedDefender
+                Case TileState.RedAttackerOnBase
+                Case TileState.RedDefenderOnBase
+                Case TileState.BlueTransporter
+                Case TileState.BlueTransporterOnBase
+                Case TileState.RedTransporter
+                Case TileState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -448,18 +448,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField1419_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField1419.Paint
         If script.MiniUnitInfoOn = True Then
             Select Case script.FieldState(47, 8)
-                Case TileState.Sand
-                Case TileState.Multigrain
-                Case TileState.Candyland
-                Case TileState.Rhine
-                Case TileState.Girlpower
-                Case TileState.Jungle
-                Case TileState.Arctic
-                Case TileState.Ice
-                Case TileState.Scorched
-                Case TileState.Desert
-                Case TileState.Moorland
-                Case TileState.City
+                Case TileState.BlueAttacker
+                Case TileState.BlueDefender
+                Case TileState.BlueAttackerOnBase
+                Case TileState.BlueDefenderOnBase
+                Case TileState.RedAttacker
+                Case TileState.RedDefender
+                Case TileState.RedAttackerOnBase
+                Case TileState.RedDefenderOnBase
+                Case TileState.BlueTransporter
+                Case TileState.BlueTransporterOnBase
+                Case TileState.RedTransporter
+                Case TileState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -477,18 +477,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField1420_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField1420.Paint
         If script.MiniUnitInfoOn = True Then
             Select Case script.FieldState(47, 9)
-                Case TileState.Sand
-                Case TileState.Multigrain
-                Case TileState.Candyland
-                Case TileState.Rhine
-                Case TileState.Girlpower
-                Case TileState.Jungle
-                Case TileState.Arctic
-                Case TileState.Ice
-                Case TileState.Scorched
-                Case TileState.Desert
-                Case TileState.Moorland
-                Case TileState.City
+                Case TileState.BlueAttacker
+                Case TileState.BlueDefender
+                Case TileState.BlueAttackerOnBase
+                Case TileState.BlueDefenderOnBase
+                Case TileState.RedAttacker
+                Case TileState.RedDefender
+                Case TileState.RedAttackerOnBase
+                Case TileState.RedDefenderOnBase
+                Case TileState.BlueTransporter
+                Case TileState.BlueTransporterOnBase
+                Case TileState.RedTransporter
+                Case TileState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -507,18 +507,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField1421_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField1421.Paint
         If script.MiniUnitInfoOn = True Then
             Select Case script.FieldState(47, 10)
-                Case TileState.Sand
-                Case TileState.Multigrain
-                Case TileState.Candyland
-                Case TileState.Rhine
-                Case TileState.Girlpower
-                Case TileState.Jungle
-                Case TileState.Arctic
-                Case TileState.Ice
-                Case TileState.Scorched
-                Case TileState.Desert
-                Case TileState.Moorland
-                Case TileState.City
+                Case TileState.BlueAttacker
+                Case TileState.BlueDefender
+                Case TileState.BlueAttackerOnBase
+                Case TileState.BlueDefenderOnBase
+                Case TileState.RedAttacker
+                Case TileState.RedDefender
+                Case TileState.RedAttackerOnBase
+                Case TileState.RedDefenderOnBase
+                Case TileState.BlueTransporter
+                Case TileState.BlueTransporterOnBase
+                Case TileState.RedTransporter
+                Case TileState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -536,18 +536,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField1422_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField1422.Paint
         If script.MiniUnitInfoOn = True Then
             Select Case script.FieldState(47, 11)
-                Case TileState.Sand
-                Case TileState.Multigrain
-                Case TileState.Candyland
-                Case TileState.Rhine
-                Case TileState.Girlpower
-                Case TileState.Jungle
-                Case TileState.Arctic
-                Case TileState.Ice
-                Case TileState.Scorched
-                Case TileState.Desert
-                Case TileState.Moorland
-                Case TileState.City
+                Case TileState.BlueAttacker
+                Case TileState.BlueDefender
+                Case TileState.BlueAttackerOnBase
+                Case TileState.BlueDefenderOnBase
+                Case TileState.RedAttacker
+                Case TileState.RedDefender
+                Case TileState.RedAttackerOnBase
+                Case TileState.RedDefenderOnBase
+                Case TileState.BlueTransporter
+                Case TileState.BlueTransporterOnBase
+                Case TileState.RedTransporter
+                Case TileState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -566,18 +566,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField1423_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField1423.Paint
         If script.MiniUnitInfoOn = True Then
             Select Case script.FieldState(47, 12)
-                Case TileState.Sand
-                Case TileState.Multigrain
-                Case TileState.Candyland
-                Case TileState.Rhine
-                Case TileState.Girlpower
-                Case TileState.Jungle
-                Case TileState.Arctic
-                Case TileState.Ice
-                Case TileState.Scorched
-                Case TileState.Desert
-                Case TileState.Moorland
-                Case TileState.City
+                Case TileState.BlueAttacker
+                Case TileState.BlueDefender
+                Case TileState.BlueAttackerOnBase
+                Case TileState.BlueDefenderOnBase
+                Case TileState.RedAttacker
+                Case TileState.RedDefender
+                Case TileState.RedAttackerOnBase
+                Case TileState.RedDefenderOnBase
+                Case TileState.BlueTransporter
+                Case TileState.BlueTransporterOnBase
+                Case TileState.RedTransporter
+                Case TileState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -595,18 +595,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField1424_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField1424.Paint
         If script.MiniUnitInfoOn = True Then
             Select Case script.FieldState(47, 13)
-                Case TileState.Sand
-                Case TileState.Multigrain
-                Case TileState.Candyland
-                Case TileState.Rhine
-                Case TileState.Girlpower
-                Case TileState.Jungle
-                Case TileState.Arctic
-                Case TileState.Ice
-                Case TileState.Scorched
-                Case TileState.Desert
-                Case TileState.Moorland
-                Case TileState.City
+                Case TileState.BlueAttacker
+                Case TileState.BlueDefender
+                Case TileState.BlueAttackerOnBase
+                Case TileState.BlueDefenderOnBase
+                Case TileState.RedAttacker
+                Case TileState.RedDefender
+                Case TileState.RedAttackerOnBase
+                Case TileState.RedDefenderOnBase
+                Case TileState.BlueTransporter
+                Case TileState.BlueTransporterOnBase
+                Case TileState.RedTransporter
+                Case TileState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -625,18 +625,18 @@ Partial Public Class FormGame
     Private Sub PictureBoxField1425_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField1425.Paint
         If script.MiniUnitInfoOn = True Then
             Select Case script.FieldState(47, 14)
-                Case TileState.Sand
-                Case TileState.Multigrain
-                Case TileState.Candyland
-                Case TileState.Rhine
-                Case TileState.Girlpower
-                Case TileState.Jungle
-                Case TileState.Arctic
-                Case TileState.Ice
-                Case TileState.Scorched
-                Case TileState.Desert
-                Case TileState.Moorland
-                Case TileState.City
+                Case TileState.BlueAttacker
+                Case TileState.BlueDefender
+                Case TileState.BlueAttackerOnBase
+                Case TileState.BlueDefenderOnBase
+                Case TileState.RedAttacker
+                Case TileState.RedDefender
+                Case TileState.RedAttackerOnBase
+                Case TileState.RedDefenderOnBase
+                Case TileState.BlueTransporter
+                Case TileState.BlueTransporterOnBase
+                Case TileState.RedTransporter
+                Case TileState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
@@ -650,23 +650,23 @@ Partial Public Class FormGame
     End Sub
     ''' <summary>
     ''' Bars for cell (47, 15): 47 * 30 + 15 + 1 = 1426. Like every tile handler, this one reads the
-    ''' terrain fresh on each repaint, so a terrain change shows once the box is redrawn.
+    ''' state fresh on each repaint, so a state change shows once the box is redrawn.
     ''' </summary>
     Private Sub PictureBoxField1426_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxField1426.Paint
         If script.MiniUnitInfoOn = True Then
             Select Case script.FieldState(47, 15)
-                Case TileState.Sand
-                Case TileState.Multigrain
-                Case TileState.Candyland
-                Case TileState.Rhine
-                Case TileState.Girlpower
-                Case TileState.Jungle
-                Case TileState.Arctic
-                Case TileState.Ice
-                Case TileState.Scorched
-                Case TileState.Desert
-                Case TileState.Moorland
-                Case TileState.City
+                Case TileState.BlueAttacker
+                Case TileState.BlueDefender
+                Case TileState.BlueAttackerOnBase
+                Case TileState.BlueDefenderOnBase
+                Case TileState.RedAttacker
+                Case TileState.RedDefender
+                Case TileState.RedAttackerOnBase
+                Case TileState.RedDefenderOnBase
+                Case TileState.BlueTransporter
+                Case TileState.BlueTransporterOnBase
+                Case TileState.RedTransporter
+                Case TileState.RedTransporterOnBase
                 Case Else
                     Exit Sub
             End Select
