@@ -233,10 +233,10 @@ End Enum
 ''' script.Language: each value is the suffix of the resources written in that language.
 ''' </summary>
 Public Enum Languages
-    English = 0
-    French = 1
-    Italian = 2
-    Spanish = 3
+    German = 0
+    English = 1
+    French = 2
+    Italian = 3
 End Enum
 
 ''' <summary>
@@ -244,11 +244,11 @@ End Enum
 ''' transporter.
 ''' </summary>
 Public Enum UnitClasses
-    FreeArtillery = 0
-    MortarArtillery = 1
-    ShipArtillery = 2
-    FreeDetectionUnit = 3
-    MortarDetectionUnit = 4
-    RadarDetectionUnit = 5
-    Tank = 6
+    FootAttacker = 0
+    MotorizedAttacker = 1
+    SuperfastAttacker = 2
+    FootDefender = 3
+    MotorizedDefender = 4
+    RocketDefender = 5
+    Transporter = 6
 End Enum

@@ -37,54 +37,54 @@ Partial Module script
             Select Case UnitClass(Col, Row)
                 ' A class or language with no case here leaves the label with the previous unit's
                 ' text.
-                Case UnitClasses.FreeArtillery
+                Case UnitClasses.FootAttacker
                     Select Case Language
-                        Case Languages.English : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassFA0
-                        Case Languages.French : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassFA1
-                        Case Languages.Italian : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassFA2
-                        Case Languages.Spanish : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassFA3
+                        Case Languages.German : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassFA0
+                        Case Languages.English : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassFA1
+                        Case Languages.French : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassFA2
+                        Case Languages.Italian : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassFA3
                     End Select
-                Case UnitClasses.MortarArtillery
+                Case UnitClasses.MotorizedAttacker
                     Select Case Language
-                        Case Languages.English : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassMA0
-                        Case Languages.French : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassMA1
-                        Case Languages.Italian : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassMA2
-                        Case Languages.Spanish : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassMA3
+                        Case Languages.German : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassMA0
+                        Case Languages.English : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassMA1
+                        Case Languages.French : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassMA2
+                        Case Languages.Italian : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassMA3
                     End Select
-                Case UnitClasses.ShipArtillery
+                Case UnitClasses.SuperfastAttacker
                     Select Case Language
-                        Case Languages.English : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassSA0
-                        Case Languages.French : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassSA1
-                        Case Languages.Italian : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassSA2
-                        Case Languages.Spanish : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassSA3
+                        Case Languages.German : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassSA0
+                        Case Languages.English : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassSA1
+                        Case Languages.French : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassSA2
+                        Case Languages.Italian : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassSA3
                     End Select
-                Case UnitClasses.FreeDetectionUnit
+                Case UnitClasses.FootDefender
                     Select Case Language
-                        Case Languages.English : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassFD0
-                        Case Languages.French : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassFD1
-                        Case Languages.Italian : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassFD2
-                        Case Languages.Spanish : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassFD3
+                        Case Languages.German : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassFD0
+                        Case Languages.English : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassFD1
+                        Case Languages.French : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassFD2
+                        Case Languages.Italian : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassFD3
                     End Select
-                Case UnitClasses.MortarDetectionUnit
+                Case UnitClasses.MotorizedDefender
                     Select Case Language
-                        Case Languages.English : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassMD0
-                        Case Languages.French : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassMD1
-                        Case Languages.Italian : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassMD2
-                        Case Languages.Spanish : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassMD3
+                        Case Languages.German : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassMD0
+                        Case Languages.English : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassMD1
+                        Case Languages.French : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassMD2
+                        Case Languages.Italian : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassMD3
                     End Select
-                Case UnitClasses.RadarDetectionUnit
+                Case UnitClasses.RocketDefender
                     Select Case Language
-                        Case Languages.English : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassRD0
-                        Case Languages.French : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassRD1
-                        Case Languages.Italian : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassRD2
-                        Case Languages.Spanish : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassRD3
+                        Case Languages.German : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassRD0
+                        Case Languages.English : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassRD1
+                        Case Languages.French : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassRD2
+                        Case Languages.Italian : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassRD3
                     End Select
-                Case UnitClasses.Tank
+                Case UnitClasses.Transporter
                     Select Case Language
-                        Case Languages.English : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassT0
-                        Case Languages.French : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassT1
-                        Case Languages.Italian : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassT2
-                        Case Languages.Spanish : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassT3
+                        Case Languages.German : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassT0
+                        Case Languages.English : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassT1
+                        Case Languages.French : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassT2
+                        Case Languages.Italian : FormUnitInfo.LabelUnitName.Text = My.Resources.UnitClassT3
                     End Select
 
 
