@@ -23,7 +23,7 @@ Partial Public Class FormGame
         TimeFlag = Format(TimeNow.Hour, "00") & Format(TimeNow.Minute, "00")
 
         ' PictureBoxClock (12 Hr)
-        Dim OldImage As System.Drawing.Image = PictureBoxClock.Image
+        Dim OldImage As Image = PictureBoxClock.Image
         If TimeFlag = "0000" Or TimeFlag = "1200" Then PictureBoxClock.Image = My.Resources.Resources.Clock1200
         ' Each line below maps two keys twelve hours apart to one image named "Clock" plus the
         ' 12-hour time. Hour 0 counts as 12, so midnight and noon share the Clock12xx images; for
